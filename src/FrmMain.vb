@@ -1,0 +1,134 @@
+Imports System.Xml.Serialization
+Imports GasenJidoTyouryoku.ComFunc
+Imports GasenJidoTyouryoku.DB_Connect
+Imports GasenJidoTyouryoku.Struct
+Imports GasenJidoTyouryoku.EBaseCalculator.Particular
+Imports GasenJidoTyouryoku.EBaseStruct
+Imports GasenJidoTyouryoku.EBaseCalculator
+Imports GasenJidoTyouryoku.EBaseCalculator.EBaseSekkeiKeisan
+Imports GasenJidoTyouryoku.EBaseCalculator.EBaseKeikanKeisan
+Imports GasenJidoTyouryoku.EBaseCalculator.EBaseKouonKeisan
+Imports GasenJidoTyouryoku.EBaseCalculator.EBaseTeionKeisan
+Imports GasenJidoTyouryoku.FrmTaniCalc
+Imports Microsoft.VisualBasic.FileIO.FileSystem
+Imports dllNOUKA.FrmBase
+Imports ComFunc_ADV = dllNOUKA.ComFunc.ComFunc_ADV
+Imports ComFunc_BAS = dllNOUKA.ComFunc.ComFunc_BAS
+Imports GasenJidoTyouryoku.DMHideFunc
+
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class FrmMain
+    Inherits System.Windows.Forms.Form
+
+    'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Try/Finally makes sure the base Dispose still runs if disposing the component container
+        ' throws, so the window handle is always released.
+        Try
+            ' When disposing is False the call comes from the finalizer, and managed objects such
+            ' as the container must not be touched. The container is Nothing when the designer
+            ' added no components.
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            ' The base call must stay last, so the form's own resources are released after its
+            ' components.
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Windows フォーム デザイナで必要です。
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents lblTmax As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents lblTeionFuuatsu As System.Windows.Forms.Label
+    Friend WithEvents lblKouonFuuatsu As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents gpbCalc As System.Windows.Forms.GroupBox
+    Friend WithEvents btnKeisan As System.Windows.Forms.Button
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents gpbMessage As System.Windows.Forms.GroupBox
+    Friend WithEvents btnReSelect As System.Windows.Forms.Button
+    Friend WithEvents rdoPrintCGS As System.Windows.Forms.RadioButton
+    Friend WithEvents rdoPrintSI As System.Windows.Forms.RadioButton
+    Friend WithEvents tsmDenryokusenMente As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents tsmKinsenMente As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents gpbFile As System.Windows.Forms.GroupBox
+    Friend WithEvents btnPreDataImport As System.Windows.Forms.Button
+    Friend WithEvents tspPreDataImport As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+
+#Region " CONST "
+    ''' <summary>
+    ''' This is an absolute path on drive C. Windows accepts forward slashes in file paths, so the
+    ''' separators work as written.
+    ''' </summary>
+    Public Const MDBFOLDER_PASS As String = "C:/PLCData/"
+
+    ''' <summary>
+    ''' These strings are display text only. Editing a range here does not change which values are
+    ''' accepted.
+    ''' </summary>
+    Private Const SAIDAIKEIKAN As String = "【入力可能範囲 10～999】"
+    Private Const KEIKANSTEP As String = "【入力可能範囲 1～10】"
+    Private Const SAISYOUONDO As String = "【入力可能範囲 50～200】"
+    Private Const FUUSOKU As String = "【入力可能範囲 0～70】"
+    Private Const KEISANSURITO As String = "【入力可能範囲 0～50】"
+    ''' <summary>
+    ''' The maximum tension range has a CGS (kgf) and an SI (kN) text, since the number entered
+    ''' depends on the unit system. The SI bounds are rounded rather than exact conversions: 1 kN is
+    ''' about 102 kgf, so 9000 kgf is about 88.3 kN, not 90.00.
+    ''' </summary>
+    Private Const CGS_SAIDAITYOURYOKU As String = "【入力可能範囲 100～9000】"
+    Private Const SI_SAIDAITYOURYOKU As String = "【入力可能範囲 1.00～90.00】"
+    ''' <summary>
+    ''' The high- and low-temperature ranges are separate constants even though their text is the
+    ''' same, so either can be changed alone.
+    ''' </summary>
+    Private Const KOUONKIONDO As String = "【入力可能範囲 -50～50】"
+    Private Const TEIONKIONDO As String = "【入力可能範囲 -50～50】"
+    ''' <summary>
+    ''' The CGS wind pressure has one constant per season, while SI_FUATSU serves both seasons.
+    ''' Changing the SI range changes the text for both.
+    ''' </summary>
+    Private Const CGS_KOUONFUUATSU As String = "【入力可能範囲 1～200】"
+    Private Const CGS_TEIONFUUATSU As String = "【入力可能範囲 1～200】"
+    Private Const SI_FUATSU As String = "【入力可能範囲 0.01～2.00】"
+    Private Const SEKKEISURITO As String = "【入力可能範囲 0～50】"
+    ''' <summary>
+    ''' These are bare file names with no folder.
+    ''' </summary>
+    Private Const KINSEN_NAME As String = "KinsenSekou.mdb"
+    Private Const POWERLINE As String = "PowerLine.mdb"
+    Private Const MSGKGF As String = "CGS単位系 [ kgf ]"
+    Private Const MSGKN As String = "SI単位系 [ kN ]"
+
+#End Region
+
+#Region "PRIVATE変数"
+    Private lineCnt As Integer
+
+    Private _lineState() As Boolean
+
+    Private Const MAXLINE As Integer = 10
+
+#End Region
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class rptTandoku
+    Inherits DataDynamics.ActiveReports.ActiveReport3
+
+End Class
