@@ -32,6 +32,9 @@ Namespace DMKinsenSekou
             Me.btnLineDelete = New System.Windows.Forms.Button
             Me.lblTower = New System.Windows.Forms.Label
             Me.dgvTower = New System.Windows.Forms.DataGridView
+            Me.btnTowerAdd = New System.Windows.Forms.Button
+            Me.btnTowerInsert = New System.Windows.Forms.Button
+            Me.btnTowerDelete = New System.Windows.Forms.Button
             Me.btnSave = New System.Windows.Forms.Button
             Me.btnClose = New System.Windows.Forms.Button
             CType(Me.dgvLine, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -109,11 +112,11 @@ Namespace DMKinsenSekou
             Me.lblTower.Name = "lblTower"
             Me.lblTower.Size = New System.Drawing.Size(300, 12)
             Me.lblTower.TabIndex = 6
-            Me.lblTower.Text = "鉄塔データ（上から鉄塔順。行の追加・変更・削除ができます）"
+            Me.lblTower.Text = "鉄塔データ（上から鉄塔順）"
             '
             'dgvTower
             '
-            Me.dgvTower.AllowUserToAddRows = True
+            Me.dgvTower.AllowUserToAddRows = False
             Me.dgvTower.AllowUserToDeleteRows = True
             Me.dgvTower.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                         Or System.Windows.Forms.AnchorStyles.Left) _
@@ -125,6 +128,36 @@ Namespace DMKinsenSekou
             Me.dgvTower.RowTemplate.Height = 21
             Me.dgvTower.Size = New System.Drawing.Size(744, 427)
             Me.dgvTower.TabIndex = 7
+            '
+            'btnTowerAdd
+            '
+            Me.btnTowerAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+            Me.btnTowerAdd.Location = New System.Drawing.Point(304, 468)
+            Me.btnTowerAdd.Name = "btnTowerAdd"
+            Me.btnTowerAdd.Size = New System.Drawing.Size(93, 30)
+            Me.btnTowerAdd.TabIndex = 10
+            Me.btnTowerAdd.Text = "行追加"
+            Me.btnTowerAdd.UseVisualStyleBackColor = True
+            '
+            'btnTowerInsert
+            '
+            Me.btnTowerInsert.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+            Me.btnTowerInsert.Location = New System.Drawing.Point(403, 468)
+            Me.btnTowerInsert.Name = "btnTowerInsert"
+            Me.btnTowerInsert.Size = New System.Drawing.Size(93, 30)
+            Me.btnTowerInsert.TabIndex = 11
+            Me.btnTowerInsert.Text = "行挿入"
+            Me.btnTowerInsert.UseVisualStyleBackColor = True
+            '
+            'btnTowerDelete
+            '
+            Me.btnTowerDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+            Me.btnTowerDelete.Location = New System.Drawing.Point(502, 468)
+            Me.btnTowerDelete.Name = "btnTowerDelete"
+            Me.btnTowerDelete.Size = New System.Drawing.Size(93, 30)
+            Me.btnTowerDelete.TabIndex = 12
+            Me.btnTowerDelete.Text = "行削除"
+            Me.btnTowerDelete.UseVisualStyleBackColor = True
             '
             'btnSave
             '
@@ -159,6 +192,9 @@ Namespace DMKinsenSekou
             Me.Controls.Add(Me.btnLineDelete)
             Me.Controls.Add(Me.lblTower)
             Me.Controls.Add(Me.dgvTower)
+            Me.Controls.Add(Me.btnTowerAdd)
+            Me.Controls.Add(Me.btnTowerInsert)
+            Me.Controls.Add(Me.btnTowerDelete)
             Me.Controls.Add(Me.btnSave)
             Me.Controls.Add(Me.btnClose)
             Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -182,6 +218,9 @@ Namespace DMKinsenSekou
         Friend WithEvents btnLineDelete As System.Windows.Forms.Button
         Friend WithEvents lblTower As System.Windows.Forms.Label
         Friend WithEvents dgvTower As System.Windows.Forms.DataGridView
+        Friend WithEvents btnTowerAdd As System.Windows.Forms.Button
+        Friend WithEvents btnTowerInsert As System.Windows.Forms.Button
+        Friend WithEvents btnTowerDelete As System.Windows.Forms.Button
         Friend WithEvents btnSave As System.Windows.Forms.Button
         Friend WithEvents btnClose As System.Windows.Forms.Button
     End Class

@@ -146,12 +146,14 @@ Namespace DMKinsenSekou
                 _currentCode = Nothing
                 dgvTower.DataSource = Nothing
                 dgvTower.Enabled = False
+                SetTowerButtons(False)
                 lblTower.Text = "鉄塔データ"
             Else
                 _currentCode = code
                 dgvTower.DataSource = dt
                 dgvTower.Enabled = True
-                lblTower.Text = "鉄塔データ：" & LineNameOf(code) & "（上から鉄塔順。行の追加・変更・削除ができます）"
+                SetTowerButtons(True)
+                lblTower.Text = "鉄塔データ：" & LineNameOf(code) & "（上から鉄塔順）"
             End If
         End Sub
 
@@ -396,6 +398,69 @@ Namespace DMKinsenSekou
                 ShowTowers(Nothing)
             Else
                 SelectLine(nextCode)
+            End If
+        End Sub
+
+#End Region
+
+#Region "鉄塔の行の追加・挿入・削除"
+
+        ' 行の追加は表の新規行ではなくボタンで行う（Mono の DataGridView は、バインドした表の
+        ' 新規行を編集中に確定させると例外になることがあるため）。
+
+        Private Sub SetTowerButtons(ByVal enabled As Boolean)
+            btnTowerAdd.Enabled = enabled
+            btnTowerInsert.Enabled = enabled
+            btnTowerDelete.Enabled = enabled
+        End Sub
+
+        ''' <summary>表の現在行の DataRow。無ければ Nothing。</summary>
+        Private Function CurrentTowerRow() As DataRow
+            If dgvTower.CurrentRow Is Nothing Then
+                Return Nothing
+            End If
+            Dim drv As DataRowView = TryCast(dgvTower.CurrentRow.DataBoundItem, DataRowView)
+            If drv Is Nothing Then
+                Return Nothing
+            End If
+            Return drv.Row
+        End Function
+
+        ''' <summary>末尾に空の鉄塔を加える。</summary>
+        Private Sub btnTowerAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTowerAdd.Click
+            Dim dt As DataTable = TryCast(dgvTower.DataSource, DataTable)
+            If dt Is Nothing Then
+                Exit Sub
+            End If
+            CommitTowerEdit()
+            Dim r As DataRow = dt.NewRow
+            dt.Rows.Add(r)
+            SelectTowerCell(r, ClsCH.KINSEN1_CN_TNO)
+        End Sub
+
+        ''' <summary>選んでいる鉄塔の前に空の鉄塔を入れる。選んでいなければ末尾。</summary>
+        Private Sub btnTowerInsert_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTowerInsert.Click
+            Dim dt As DataTable = TryCast(dgvTower.DataSource, DataTable)
+            If dt Is Nothing Then
+                Exit Sub
+            End If
+            CommitTowerEdit()
+            Dim cur As DataRow = CurrentTowerRow()
+            Dim r As DataRow = dt.NewRow
+            If cur Is Nothing Then
+                dt.Rows.Add(r)
+            Else
+                dt.Rows.InsertAt(r, dt.Rows.IndexOf(cur))
+            End If
+            SelectTowerCell(r, ClsCH.KINSEN1_CN_TNO)
+        End Sub
+
+        ''' <summary>選んでいる鉄塔を消す（保存までは書き込まない）。</summary>
+        Private Sub btnTowerDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTowerDelete.Click
+            CommitTowerEdit()
+            Dim cur As DataRow = CurrentTowerRow()
+            If cur IsNot Nothing Then
+                cur.Delete()
             End If
         End Sub
 

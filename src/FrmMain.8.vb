@@ -465,7 +465,7 @@ Partial Public Class FrmMain
         ElseIf String.IsNullOrEmpty(txtSetOndoStep.Text) = False Then
             'SetOndoStepの入力範囲を求める処理(10m～30m単位)はSetOndoStepのstep数が
             'max,minの差分(max - min)に対する約数である場合に正常に行われる。
-            Min = MathSn.MyRoundDown((Convert.ToInt32(txtSetOndoStep.Text) - Convert.ToInt32(txtMinSetOndo.Text)) / 10D + 1, 0, False, "")
+            Min = MathSn.MyRoundDown((Convert.ToInt32(txtMaxSetOndo.Text) - Convert.ToInt32(txtMinSetOndo.Text)) / 10D + 1, 0, False, "")
             ' The largest allowed step is the temperature range plus 1. Example: 0 to 40 gives 41.
             Max = Convert.ToInt32(txtMaxSetOndo.Text) - Convert.ToInt32(txtMinSetOndo.Text) + 1
 

@@ -26,6 +26,8 @@ Namespace DMPowerLine
         Private Sub InitializeComponent()
             Me.lblTitle = New System.Windows.Forms.Label
             Me.dgvPowerLine = New System.Windows.Forms.DataGridView
+            Me.btnRowAdd = New System.Windows.Forms.Button
+            Me.btnRowDelete = New System.Windows.Forms.Button
             Me.btnSave = New System.Windows.Forms.Button
             Me.btnClose = New System.Windows.Forms.Button
             CType(Me.dgvPowerLine, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -38,11 +40,11 @@ Namespace DMPowerLine
             Me.lblTitle.Name = "lblTitle"
             Me.lblTitle.Size = New System.Drawing.Size(300, 12)
             Me.lblTitle.TabIndex = 0
-            Me.lblTitle.Text = "電力線データ（行の追加・変更・削除ができます）"
+            Me.lblTitle.Text = "電力線データ（行追加・行削除のボタンとセルの編集で変更し、保存で書き込みます）"
             '
             'dgvPowerLine
             '
-            Me.dgvPowerLine.AllowUserToAddRows = True
+            Me.dgvPowerLine.AllowUserToAddRows = False
             Me.dgvPowerLine.AllowUserToDeleteRows = True
             Me.dgvPowerLine.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                         Or System.Windows.Forms.AnchorStyles.Left) _
@@ -54,6 +56,26 @@ Namespace DMPowerLine
             Me.dgvPowerLine.RowTemplate.Height = 21
             Me.dgvPowerLine.Size = New System.Drawing.Size(936, 404)
             Me.dgvPowerLine.TabIndex = 1
+            '
+            'btnRowAdd
+            '
+            Me.btnRowAdd.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+            Me.btnRowAdd.Location = New System.Drawing.Point(12, 448)
+            Me.btnRowAdd.Name = "btnRowAdd"
+            Me.btnRowAdd.Size = New System.Drawing.Size(93, 30)
+            Me.btnRowAdd.TabIndex = 4
+            Me.btnRowAdd.Text = "行追加"
+            Me.btnRowAdd.UseVisualStyleBackColor = True
+            '
+            'btnRowDelete
+            '
+            Me.btnRowDelete.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+            Me.btnRowDelete.Location = New System.Drawing.Point(115, 448)
+            Me.btnRowDelete.Name = "btnRowDelete"
+            Me.btnRowDelete.Size = New System.Drawing.Size(93, 30)
+            Me.btnRowDelete.TabIndex = 5
+            Me.btnRowDelete.Text = "行削除"
+            Me.btnRowDelete.UseVisualStyleBackColor = True
             '
             'btnSave
             '
@@ -82,6 +104,8 @@ Namespace DMPowerLine
             Me.ClientSize = New System.Drawing.Size(960, 490)
             Me.Controls.Add(Me.lblTitle)
             Me.Controls.Add(Me.dgvPowerLine)
+            Me.Controls.Add(Me.btnRowAdd)
+            Me.Controls.Add(Me.btnRowDelete)
             Me.Controls.Add(Me.btnSave)
             Me.Controls.Add(Me.btnClose)
             Me.Font = New System.Drawing.Font("ＭＳ ゴシック", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
@@ -98,6 +122,8 @@ Namespace DMPowerLine
         End Sub
         Friend WithEvents lblTitle As System.Windows.Forms.Label
         Friend WithEvents dgvPowerLine As System.Windows.Forms.DataGridView
+        Friend WithEvents btnRowAdd As System.Windows.Forms.Button
+        Friend WithEvents btnRowDelete As System.Windows.Forms.Button
         Friend WithEvents btnSave As System.Windows.Forms.Button
         Friend WithEvents btnClose As System.Windows.Forms.Button
     End Class

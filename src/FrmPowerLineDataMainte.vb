@@ -51,6 +51,8 @@ Namespace DMPowerLine
                                     MessageBoxIcon.Error)
                 ' 読めなかった表を保存すると元のデータを消してしまうため、保存させない。
                 btnSave.Enabled = False
+                btnRowAdd.Enabled = False
+                btnRowDelete.Enabled = False
             Else
                 For Each src As DataRow In dt.Rows
                     Dim r As DataRow = _dtPowerLine.NewRow
@@ -122,13 +124,46 @@ Namespace DMPowerLine
 
 #End Region
 
+#Region "行の追加・削除"
+
+        ' 行の追加は表の新規行ではなくボタンで行う（Mono の DataGridView は、バインドした表の
+        ' 新規行を編集中に確定させると例外になることがあるため）。
+
+        ''' <summary>
+        ''' 編集中のセルの値を表に確定させる。
+        ''' </summary>
+        Private Sub CommitGridEdit()
+            dgvPowerLine.CommitEdit(DataGridViewDataErrorContexts.Commit)
+            Me.BindingContext(_dtPowerLine).EndCurrentEdit()
+        End Sub
+
+        ''' <summary>空の行を加え、その種別のセルへ移る。</summary>
+        Private Sub btnRowAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowAdd.Click
+            CommitGridEdit()
+            Dim r As DataRow = _dtPowerLine.NewRow
+            _dtPowerLine.Rows.Add(r)
+            SelectCell(r, ClsCH.PL_DT_CN_SYUBETSU)
+        End Sub
+
+        ''' <summary>選んでいる行を消す（保存までは書き込まない）。</summary>
+        Private Sub btnRowDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRowDelete.Click
+            CommitGridEdit()
+            If dgvPowerLine.CurrentRow Is Nothing Then
+                Exit Sub
+            End If
+            Dim drv As DataRowView = TryCast(dgvPowerLine.CurrentRow.DataBoundItem, DataRowView)
+            If drv IsNot Nothing Then
+                drv.Row.Delete()
+            End If
+        End Sub
+
+#End Region
+
 #Region "保存"
 
         Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
 
-            ' 編集中のセル・追加中の行を表に確定させる。
-            dgvPowerLine.CommitEdit(DataGridViewDataErrorContexts.Commit)
-            Me.BindingContext(_dtPowerLine).EndCurrentEdit()
+            CommitGridEdit()
 
             ' 表の表示順（並べ替え後も含む）で、削除されていない行。全部空の行は無視する。
             Dim rows As New List(Of DataRow)

@@ -152,4 +152,31 @@ Public Class CalculationTests
         Assert.Contains("「先頭鉄塔」が", LastDialog())
     End Sub
 
+    <Fact>
+    Public Sub Sheet_is_saved_as_PDF_from_the_viewer()
+        Dim frm As FrmMain = Tandoku()
+        Dim pdf As String = Path.Combine(WorkDir, "sheet.pdf")
+        Dim pages As Integer = 0
+        Dim saveDialog = New Func(Of Form, DialogResult)(Function(f)
+                                                             Dim name = f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("弛度張力計算結果("))
+                                                             name.Text = pdf
+                                                             f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
+                                                             Return DialogResult.OK
+                                                         End Function)
+        Answer(New Func(Of Form, DialogResult)(Function(f)
+                                                   Dim viewer = CType(f, FrmActiveReport).Viewer1
+                                                   pages = viewer.Document.Pages.Count
+                                                   Answer(saveDialog, DialogResult.OK)
+                                                   viewer.Controls.OfType(Of ToolStrip)().Single().Items.Cast(Of ToolStripItem)().First(Function(b) b.Text = "PDFの保存").PerformClick()
+                                                   Return DialogResult.Cancel
+                                               End Function))
+        OnUi(Sub() Find(Of Button)(frm, "btnKeisan").PerformClick())
+
+        Assert.Contains("sheet.pdf" & vbCrLf & "に保存しました。", LastDialog())
+        Dim text As String = System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(pdf))
+        Assert.StartsWith("%PDF", text)
+        Assert.True(pages > 0)
+        Assert.Equal(pages, System.Text.RegularExpressions.Regex.Matches(text, "/Type\s*/Page[^s]").Count)
+    End Sub
+
 End Class

@@ -110,7 +110,10 @@ Public Module Harness
                 _handled.Add(f)
                 Dim fld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 Dialogs.Add(f.Text & "|" & If(fld Is Nothing, "", CStr(fld.GetValue(f))))
-                f.DialogResult = answer(f)
+                ' Answered from the message loop, not inside Tick, so that the timer still runs
+                ' for windows that the answer itself opens.
+                Dim target As Form = f
+                _ui.BeginInvoke(New MethodInvoker(Sub() target.DialogResult = answer(target)))
                 Exit Sub
             End If
         Next
