@@ -55,6 +55,7 @@ Namespace DMKinsenSekou
             Me.dgvLine.AllowUserToAddRows = False
             Me.dgvLine.AllowUserToDeleteRows = False
             Me.dgvLine.AllowUserToResizeRows = False
+            Me.dgvLine.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.Fill
             Me.dgvLine.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                         Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
             Me.dgvLine.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
@@ -118,6 +119,7 @@ Namespace DMKinsenSekou
             '
             Me.dgvTower.AllowUserToAddRows = False
             Me.dgvTower.AllowUserToDeleteRows = True
+            Me.dgvTower.AutoSizeColumnsMode = System.Windows.Forms.DataGridViewAutoSizeColumnsMode.AllCells
             Me.dgvTower.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                         Or System.Windows.Forms.AnchorStyles.Left) _
                         Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
@@ -171,6 +173,7 @@ Namespace DMKinsenSekou
             '
             'btnClose
             '
+            Me.btnClose.DialogResult = System.Windows.Forms.DialogResult.No
             Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Me.btnClose.Location = New System.Drawing.Point(955, 468)
             Me.btnClose.Name = "btnClose"

@@ -89,6 +89,7 @@ Namespace DMPowerLine
             '
             'btnClose
             '
+            Me.btnClose.DialogResult = System.Windows.Forms.DialogResult.No
             Me.btnClose.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
             Me.btnClose.Location = New System.Drawing.Point(855, 448)
             Me.btnClose.Name = "btnClose"

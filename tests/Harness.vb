@@ -53,7 +53,6 @@ Public Module Harness
         th.IsBackground = True
         th.Start()
         ready.WaitOne()
-        Environment.CurrentDirectory = NewWorkDir()
         ' Behind the key check: the stand-in never sets this, a test does.
         GetType(gshsck.FrmHsck).GetField("_IstFrmHaspCheck", BindingFlags.NonPublic Or BindingFlags.Static).SetValue(Nothing, New gshsck.FrmHsck(""))
     End Sub
@@ -99,13 +98,24 @@ Public Module Harness
         End Get
     End Property
 
+    Private _unanswered As Integer
+
     Private Sub AnswerTick(ByVal sender As Object, ByVal e As EventArgs)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If f.Modal AndAlso f.Visible AndAlso Not _handled.Contains(f) Then
                 Dim answer As Func(Of Form, DialogResult) = Nothing
                 SyncLock _answers
-                    If _answers.Count = 0 Then Exit Sub
-                    answer = _answers.Dequeue()
+                    If _answers.Count > 0 Then
+                        answer = _answers.Dequeue()
+                        _unanswered = 0
+                    Else
+                        ' A window no test expected is closed after a second, so a run never hangs.
+                        _unanswered += 1
+                        If _unanswered < 20 Then Exit Sub
+                        _unanswered = 0
+                        answer = Function(x) DialogResult.Cancel
+                        Dialogs.Add("UNEXPECTED")
+                    End If
                 End SyncLock
                 _handled.Add(f)
                 Dim fld As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
@@ -126,10 +136,11 @@ Public Module Harness
 
     ''' <summary>
     ''' The main screen as the program opens it (the default instance that the reports read), new
-    ''' and shown: any earlier one is disposed first.
+    ''' and shown, on fresh sample data unless told otherwise: any earlier one is disposed first.
     ''' </summary>
-    Public Function NewMain() As FrmMain
+    Public Function NewMain(Optional ByVal freshData As Boolean = True) As FrmMain
         Dim frm As FrmMain = Nothing
+        If freshData Then Environment.CurrentDirectory = NewWorkDir()
         OnUi(Sub()
                  Global.GasenJidoTyouryoku.My.MyProject.Forms.FrmMain = Nothing
                  frm = Global.GasenJidoTyouryoku.My.MyProject.Forms.FrmMain

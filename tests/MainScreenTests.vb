@@ -22,13 +22,12 @@ Public Class MainScreenTests
 
     <Fact>
     Public Sub A_missing_database_is_restored_from_backup()
-        OnUi(Sub() NewWorkDir())
-        Environment.CurrentDirectory = WorkDir
+        Environment.CurrentDirectory = NewWorkDir()
         Dim db As String = Path.Combine(WorkDir, "C:", "PLCData", "PowerLine.mdb")
         File.Delete(db)
         Answer(DialogResult.Yes, DialogResult.OK)
 
-        Dim frm As FrmMain = NewMain()
+        Dim frm As FrmMain = NewMain(False)
 
         Assert.True(File.Exists(db))
         Assert.Contains("C:/PLCData/PowerLine.mdbが見つかりません。", Dialogs(Dialogs.Count - 2))
@@ -179,6 +178,16 @@ Public Class MainScreenTests
 
     <Fact>
     Public Sub Saved_settings_come_back_at_the_next_start()
+        Try
+            SettingsComeBack()
+        Finally
+            Global.GasenJidoTyouryoku.My.MySettings.Default.tsmTaniTrans = False
+            Global.GasenJidoTyouryoku.My.MySettings.Default.AutoSave = False
+            Global.GasenJidoTyouryoku.My.MySettings.Default.Save()
+        End Try
+    End Sub
+
+    Private Sub SettingsComeBack()
         Dim frm As FrmMain = NewMain()
         ChooseMode(frm, "rdoTandoku")
         Answer(DialogResult.Yes)
@@ -256,6 +265,68 @@ Public Class MainScreenTests
                                                End Function))
         OnUi(Sub() frm.tsmVersion.PerformClick())
         Assert.Equal("架線弛度張力自動計算|バージョン 1.0.0.0", shown)
+    End Sub
+
+    ''' <summary>
+    ''' TextBox_Cust refuses text its rule does not allow; 注釈 takes no more key presses at 60
+    ''' Shift_JIS bytes (30 full-width characters); Enter moves on to the next box.
+    ''' </summary>
+    <Fact>
+    Public Sub Typing_rules_of_the_input_boxes()
+        Dim frm As FrmMain = NewMain()
+        ChooseMode(frm, "rdoTandoku")
+        Dim spanStep = Find(Of TextBox)(frm, "txtKeikanStep")
+        Answer(DialogResult.OK)
+        OnUi(Sub() spanStep.Text = "-5")
+        Assert.Contains("入力形式が間違っています。", LastDialog())
+        OnUi(Sub() Assert.Equal("", spanStep.Text))
+
+        Dim onKeyPress = GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance)
+        OnUi(Sub()
+                 Dim note = Find(Of TextBox)(frm, "TxtTyuusyaku")
+                 note.Text = New String("あ"c, 29)
+                 Dim e As New KeyPressEventArgs("a"c)
+                 onKeyPress.Invoke(note, {e})
+                 Assert.Equal("a"c, e.KeyChar)
+                 note.Text = New String("あ"c, 30)
+                 e = New KeyPressEventArgs("a"c)
+                 onKeyPress.Invoke(note, {e})
+                 Assert.Equal(ChrW(0), e.KeyChar)
+             End Sub)
+
+        OnUi(Sub()
+                 Find(Of TextBox)(frm, "txtMinkeikan").Focus()
+                 GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(frm, {New KeyEventArgs(Keys.Enter)})
+                 Assert.Equal("txtMaxKeikan", frm.ActiveControl.Name)
+             End Sub)
+    End Sub
+
+    ''' <summary>
+    ''' MyApplication shows an unhandled error through MessageBoxError and goes on; a missing
+    ''' protect-key library (gshsck) gets its own message and ends the program.
+    ''' </summary>
+    <Fact>
+    Public Sub Unhandled_errors_are_shown_and_a_missing_key_library_ends_the_program()
+        Dim handler = GetType(Global.GasenJidoTyouryoku.My.MyApplication).GetMethod("MyApplication_UnhandledException", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim app As Object = Nothing
+        Dim divide As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs = Nothing
+        Dim missing As Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs = Nothing
+        Answer(DialogResult.OK)
+        OnUi(Sub()
+                 app = New Global.GasenJidoTyouryoku.My.MyApplication()
+                 divide = New Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs(False, New DivideByZeroException())
+                 handler.Invoke(app, {Nothing, divide})
+             End Sub)
+        Assert.Contains("0での除算が行われました。", LastDialog())
+        Assert.False(divide.ExitApplication)
+
+        Answer(DialogResult.OK)
+        OnUi(Sub()
+                 missing = New Microsoft.VisualBasic.ApplicationServices.UnhandledExceptionEventArgs(False, New FileNotFoundException("", "gshsck.dll"))
+                 handler.Invoke(app, {Nothing, missing})
+             End Sub)
+        Assert.Contains("(EH001)", LastDialog())
+        Assert.True(missing.ExitApplication)
     End Sub
 
 End Class
