@@ -30,9 +30,6 @@ Namespace FrmTaniCalc
         End Sub
 
         Private Sub Setting()
-            If _istFrmOwner Is Nothing Then
-                Return
-            End If
             ' 親フォームの中央に表示する
             Me.StartPosition = Windows.Forms.FormStartPosition.Manual
             Me.Location = New Point(_istFrmOwner.Location.X + (_istFrmOwner.Width - Me.Width) \ 2, _
@@ -57,22 +54,13 @@ Namespace FrmTaniCalc
                 Return
             End If
 
-            Try
-                If Me.rdoKnToKgf.Checked OrElse Me.rdoKnm2ToKgfm2.Checked Then
-                    ' kN → kgf、kN/㎡ → kgf/㎡
-                    result = value * 1000D / GRAVITY
-                Else
-                    ' kgf → kN、kgf/㎡ → kN/㎡
-                    result = value * GRAVITY / 1000D
-                End If
-            Catch ex As OverflowException
-                MessageBoxCust.Show("入力値が大きすぎます。", _
-                                    "入力エラー", _
-                                    MessageBoxButtons.OK, _
-                                    MessageBoxIcon.Exclamation)
-                Me.txtInput.Focus()
-                Return
-            End Try
+            If Me.rdoKnToKgf.Checked OrElse Me.rdoKnm2ToKgfm2.Checked Then
+                ' kN → kgf、kN/㎡ → kgf/㎡
+                result = value * 1000D / GRAVITY
+            Else
+                ' kgf → kN、kgf/㎡ → kN/㎡
+                result = value * GRAVITY / 1000D
+            End If
 
             Me.txtResult.Text = Math.Round(result, 4, MidpointRounding.AwayFromZero).ToString("0.0000", CultureInfo.CurrentCulture)
         End Sub
