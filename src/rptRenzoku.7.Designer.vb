@@ -375,32 +375,32 @@ Partial Public Class rptRenzoku
         'Label26
         '
         Me.Label26.Height = 0.1666667!
-        Me.Label26.Left = 0.1041667!
+        Me.Label26.Left = 2.5!
         Me.Label26.Name = "Label26"
         Me.Label26.Style = "font-size: 9pt; font-family: ＭＳ 明朝; "
         Me.Label26.Text = "S ：径間長[m]"
-        Me.Label26.Top = 0.583744!
+        Me.Label26.Top = 0.2608274!
         Me.Label26.Width = 0.8958333!
         '
         'Label27
         '
         Me.Label27.Height = 0.1666667!
-        Me.Label27.Left = 1.041667!
+        Me.Label27.Left = 3.5!
         Me.Label27.Name = "Label27"
         Me.Label27.Style = "font-size: 9pt; font-family: ＭＳ 明朝; "
         Me.Label27.Text = "H ：高低差[m]"
-        Me.Label27.Top = 0.583744!
+        Me.Label27.Top = 0.2608274!
         Me.Label27.Width = 0.875!
         '
         'Label36
         '
         Me.Label36.Height = 0.1666667!
-        Me.Label36.Left = 1.958333!
+        Me.Label36.Left = 4.5!
         Me.Label36.Name = "Label36"
         Me.Label36.Style = "font-size: 9pt; font-family: ＭＳ 明朝; "
         Me.Label36.Text = "SR：ルーリングスパン[m]"
-        Me.Label36.Top = 0.583744!
-        Me.Label36.Width = 1.458333!
+        Me.Label36.Top = 0.2608274!
+        Me.Label36.Width = 1.6!
     End Sub
 
 End Class
