@@ -20,13 +20,13 @@ Namespace DMKinsenSekou
             ' この呼び出しは、Windows フォーム デザイナで必要です。
             InitializeComponent()
 
-            _dtMaster.Columns.Add("LineName", GetType(String))
-            _dtMaster.Columns.Add("ControlCode", GetType(String))
+            _dtMaster.Columns.Add(ClsCH.KINSEN_LINENAME, GetType(String))
+            _dtMaster.Columns.Add(ClsCH.KINSEN_CONTROLCODE, GetType(String))
             Dim src As DataTable = ClsDB.GetKinsenMasterDt()
             If src IsNot Nothing Then
                 For Each r As DataRow In src.Rows
                     _dtMaster.Rows.Add(r.ItemArray)
-                    _towers(r("ControlCode").ToString) = LoadTowers(r("ControlCode").ToString)
+                    _towers(r(ClsCH.KINSEN_CONTROLCODE).ToString) = LoadTowers(r(ClsCH.KINSEN_CONTROLCODE).ToString)
                 Next
             End If
             dgvLine.DataSource = _dtMaster
@@ -38,7 +38,7 @@ Namespace DMKinsenSekou
         Private Shared Function LoadTowers(ByVal code As String) As DataTable
             Dim src As DataTable = ClsDB.GetKinsenDt(code)
             ' 前に全線路を読んでいると、GetKinsenDt の表には空の ControlCode 列が残っている。
-            If src.Columns.Contains("ControlCode") Then src.Columns.Remove("ControlCode")
+            If src.Columns.Contains(ClsCH.KINSEN_CONTROLCODE) Then src.Columns.Remove(ClsCH.KINSEN_CONTROLCODE)
             Dim dt As New DataTable("KinsenSekou")
             For Each c As DataColumn In src.Columns
                 dt.Columns.Add(c.ColumnName, GetType(String))
@@ -55,14 +55,15 @@ Namespace DMKinsenSekou
             If dgvLine.CurrentRow Is Nothing Then
                 dgvTower.DataSource = Nothing
             Else
-                dgvTower.DataSource = _towers(CType(dgvLine.CurrentRow.DataBoundItem, DataRowView)("ControlCode").ToString)
+                dgvTower.DataSource = _towers(CType(dgvLine.CurrentRow.DataBoundItem, DataRowView)(ClsCH.KINSEN_CONTROLCODE).ToString)
             End If
         End Sub
 
         Private Sub dgvLine_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles dgvLine.DataBindingComplete
             For Each col As DataGridViewColumn In dgvLine.Columns
-                col.HeaderText = If(col.DataPropertyName = "LineName", "線路名", "管理コード")
-                col.ReadOnly = col.DataPropertyName <> "LineName"
+                col.HeaderText = If(col.DataPropertyName = ClsCH.KINSEN_LINENAME, "線路名", "管理コード")
+                col.ReadOnly = col.DataPropertyName <> ClsCH.KINSEN_LINENAME
+                If col.ReadOnly Then col.DefaultCellStyle.BackColor = ClsCH.readOnlyColor
             Next
         End Sub
 
@@ -115,7 +116,7 @@ Namespace DMKinsenSekou
             Dim lines As DataView = _dtMaster.DefaultView
 
             For i As Integer = 0 To lines.Count - 1
-                If lines(i)("LineName").ToString.Trim = "" Then
+                If lines(i)(ClsCH.KINSEN_LINENAME).ToString.Trim = "" Then
                     MessageBoxCust.Show((i + 1) & "行目の線路名が入力されていません。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
@@ -130,8 +131,8 @@ Namespace DMKinsenSekou
                         Exec(cn, tr, "DELETE FROM Master")
                         Exec(cn, tr, "DELETE FROM KinsenSekou")
                         For Each line As DataRowView In lines
-                            Dim code As String = line("ControlCode").ToString
-                            Exec(cn, tr, "INSERT INTO Master (LineName, ControlCode) VALUES (?, ?)", line("LineName").ToString.Trim, code)
+                            Dim code As String = line(ClsCH.KINSEN_CONTROLCODE).ToString
+                            Exec(cn, tr, "INSERT INTO Master (LineName, ControlCode) VALUES (?, ?)", line(ClsCH.KINSEN_LINENAME).ToString.Trim, code)
 
                             ' 鉄塔の表の列は No のあと GetKinsenDt の SQL の順。空欄は NULL。
                             Dim towers As DataView = _towers(code).DefaultView

@@ -7,7 +7,9 @@ Namespace DMPowerLine
     Public Class FrmPowerLineDataMainte
 
         ''' <summary>編集する列（表と PowerLineData で同じ名前）。種別のほかは数値。</summary>
-        Private Shared ReadOnly Cols() As String = {"種別", "サイズ", "弾性係数_SI", "弾性係数_CGS", "線膨張係数", "合計断面積", "直径", "重量", "張力_SI", "張力_CGS"}
+        Private Shared ReadOnly Cols() As String = {ClsCH.PL_DT_CN_SYUBETSU, ClsCH.PL_DT_CN_SIZE, ClsCH.PL_DT_CN_DANSEIKEISUU_SI, ClsCH.PL_DT_CN_DANSEIKEISUU_CGS, _
+            ClsCH.PL_DT_CN_SENBOUTYOUKEISUU, ClsCH.PL_DT_CN_GOUKEIDANMENSEKI, ClsCH.PL_DT_CN_TYOKKEI, ClsCH.PL_DT_CN_JYUURYOU, _
+            ClsCH.PL_DT_CN_TYORYOKU_SI, ClsCH.PL_DT_CN_TYORYOKU_CGS}
 
         ''' <summary>
         ''' 表の中身。列は GetPowerLineDt と同じだが、数値でない入力も保存時に断れるよう Key 以外は文字列。
@@ -20,11 +22,11 @@ Namespace DMPowerLine
             InitializeComponent()
 
             ' Key は読み込んだ値のまま。新しい行には最大値 + 1 が振られる。
-            _dt.Columns.Add("Key", GetType(Long)).AutoIncrement = True
+            _dt.Columns.Add(ClsCH.PL_DT_CN_KEY, GetType(Long)).AutoIncrement = True
             For Each c As String In Cols
                 _dt.Columns.Add(c, GetType(String))
             Next
-            _dt.Columns.Add("合成種別名", GetType(String))
+            _dt.Columns.Add(ClsCH.PL_DT_CN_SYUBETSU_FULL, GetType(String))
 
             Dim src As DataTable = ClsDB.GetPowerLineDt()
             If src IsNot Nothing Then
@@ -61,7 +63,7 @@ Namespace DMPowerLine
             For i As Integer = 0 To rows.Count - 1
                 For Each c As String In Cols
                     Dim msg As String = Nothing
-                    If c = "種別" Then
+                    If c = ClsCH.PL_DT_CN_SYUBETSU Then
                         If rows(i)(c).ToString.Trim = "" Then msg = "が入力されていません。"
                     ElseIf Not IsNumeric(rows(i)(c)) Then
                         msg = "が数値ではありません。"
@@ -85,9 +87,9 @@ Namespace DMPowerLine
                             cm.CommandText = "INSERT INTO PowerLineData ([Key], 種別, サイズ, 弾性係数_SI, 弾性係数_CGS, 線膨張係数, 合計断面積, 直径, 重量, 張力_SI, 張力_CGS) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?, ?)"
                             For Each row As DataRowView In rows
                                 cm.Parameters.Clear()
-                                cm.Parameters.AddWithValue("@Key", row("Key"))
+                                cm.Parameters.AddWithValue("@Key", row(ClsCH.PL_DT_CN_KEY))
                                 For Each c As String In Cols
-                                    cm.Parameters.AddWithValue("@" & c, If(c = "種別", CObj(row(c).ToString.Trim), CDbl(row(c))))
+                                    cm.Parameters.AddWithValue("@" & c, If(c = ClsCH.PL_DT_CN_SYUBETSU, CObj(row(c).ToString.Trim), CDbl(row(c))))
                                 Next
                                 cm.ExecuteNonQuery()
                             Next
