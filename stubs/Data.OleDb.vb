@@ -62,10 +62,6 @@ Namespace Data.OleDb
             Inner.Commit()
         End Sub
 
-        Public Sub Rollback()
-            Inner.Rollback()
-        End Sub
-
         Public Sub Dispose() Implements IDisposable.Dispose
             Inner.Dispose()
         End Sub

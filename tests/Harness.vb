@@ -89,15 +89,6 @@ Public Module Harness
         End SyncLock
     End Sub
 
-    ''' <summary>Answers still queued (a test expects them all used).</summary>
-    Public ReadOnly Property Pending() As Integer
-        Get
-            SyncLock _answers
-                Return _answers.Count
-            End SyncLock
-        End Get
-    End Property
-
     Private _unanswered As Integer
 
     Private Sub AnswerTick(ByVal sender As Object, ByVal e As EventArgs)
