@@ -33,7 +33,9 @@ Namespace Gslsn08.Win.Forms
         End Sub
 
         Public Shared Sub Show(ByVal title As String, ByVal message As String, ByVal e As UnhandledExceptionEventArgs, ByVal exitApp As Boolean)
-            MessageBox.Show(message & Environment.NewLine & Environment.NewLine & e.Exception.ToString(), title, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The exception's first lines only: a whole stack trace makes the box taller than the screen.
+            Dim lines() As String = e.Exception.ToString().Split({Environment.NewLine}, StringSplitOptions.None)
+            MessageBox.Show(message & Environment.NewLine & Environment.NewLine & String.Join(Environment.NewLine, lines.Take(15)), title, MessageBoxButtons.OK, MessageBoxIcon.Error)
             e.ExitApplication = exitApp
         End Sub
 
