@@ -30,14 +30,10 @@ Partial Public Class FrmMain
             rdoKn.Checked = True
             rdoKgf.Checked = False
             TaniTrans(MSGKN)
-            rdoPrintSI.Checked = True
-            rdoPrintCGS.Checked = False
         ElseIf tsmTaniTrans.Text.Contains(MSGKGF) Then
             rdoKgf.Checked = True
             rdoKn.Checked = False
             TaniTrans(MSGKGF)
-            rdoPrintCGS.Checked = True
-            rdoPrintSI.Checked = False
         End If
 
     End Sub
@@ -126,14 +122,14 @@ Partial Public Class FrmMain
             If TypeOf c Is TextBox Then
                 CType(c, TextBox).Clear()
             ElseIf TypeOf c Is ComboBox AndAlso Not cmbNotClear Then
-                ' Setting SelectedIndex to 0 needs the combo box to hold at least one item.
-                CType(c, ComboBox).SelectedIndex = 0
+                ' No item selected, so that any item, the first included, can be picked again.
+                CType(c, ComboBox).SelectedIndex = -1
             ElseIf TypeOf c Is GroupBox Then
                 For Each sc As Control In c.Controls
                     If TypeOf sc Is TextBox Then
                         CType(sc, TextBox).Clear()
                     ElseIf TypeOf sc Is ComboBox AndAlso Not cmbNotClear Then
-                        CType(sc, ComboBox).SelectedIndex = 0
+                        CType(sc, ComboBox).SelectedIndex = -1
                     End If
                 Next
             End If
@@ -141,6 +137,9 @@ Partial Public Class FrmMain
 
         '切替時はこれらをクリア
         If Not cmbNotClear Then
+            ' The bound list moves back to its first row and reselects it (Mono); from there the
+            ' selection can be taken off.
+            Me.cmbDenryokusen.SelectedIndex = -1
             ' Also blanks any typed text left in these two boxes.
             Me.cmbLineName.Text = ""
             Me.cmbDenryokusen.Text = ""

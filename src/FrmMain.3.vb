@@ -126,6 +126,11 @@ Partial Public Class FrmMain
             Me.Close()
         End If
 
+        ' 復元しなかった（できなかった）ときは、プロテクトキーの確認と同じく終了する
+        If _AppError Then
+            System.Environment.Exit(1)
+        End If
+
     End Sub
 
 #Region "FrmMain読込時処理"

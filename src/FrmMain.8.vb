@@ -95,10 +95,10 @@ Partial Public Class FrmMain
             Return False
         End If
 
-        ' This is the number of temperature steps after the first one. Example: min 0, max 100,
-        ' step 10 gives 10 and passes; step 5 gives 20 and is rejected. CDec is reached only after
-        ' every field above is known to be non-empty.
-        If (CDec(Me.txtMaxSetOndo.Text) - CDec(Me.txtMinSetOndo.Text)) / CDec(Me.txtSetOndoStep.Text) > 10 Then
+        ' This is the number of temperatures, the first one included, as the calculation's loop
+        ' counts them. Example: min 0, max 100, step 10 gives 11 and is rejected; step 11 gives 10
+        ' and passes. CDec is reached only after every field above is known to be non-empty.
+        If Int((CDec(Me.txtMaxSetOndo.Text) - CDec(Me.txtMinSetOndo.Text)) / CDec(Me.txtSetOndoStep.Text)) + 1 > 10 Then
             Dim messageboxresult As Windows.Forms.DialogResult = Windows.Forms.DialogResult.Yes
             messageboxresult = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", _
                             "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
@@ -673,9 +673,9 @@ Partial Public Class FrmMain
         encSjis = System.Text.Encoding.GetEncoding("Shift_JIS")
         ' バイト数文字列の長さを取得
         len = encSjis.GetByteCount(str)
-        ' Keys are filtered only when the text is exactly 60 bytes. At that point Enter moves to
+        ' Keys are filtered when the key would take the text past 60 bytes. Then Enter moves to
         ' the next control, Backspace and "." pass, and every other key is dropped.
-        If len = 60 Then 'len時の入力制御
+        If len + encSjis.GetByteCount(e.KeyChar.ToString) > 60 Then 'len時の入力制御
             Select Case e.KeyChar
                 Case Chr(13)
                     Me.SelectNextControl(Me.ActiveControl, True, True, True, True)

@@ -207,7 +207,7 @@ Partial Public Class FrmMain
         End If
 
         '計算する温度が10点を超えている場合
-        If (CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal) > 10 Then
+        If Int((CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal)) + 1 > 10 Then
             Dim ret As DialogResult = DialogResult.Yes
             ret = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
             Return False

@@ -77,8 +77,9 @@ Public Class CalculationTests
                  SetText(frm, "txtTmax", "2000")
                  SetText(frm, "txtMinSetOndo", "-10")
                  SetText(frm, "txtMaxSetOndo", "40")
-                 SetText(frm, "txtSetOndoStep", "4")
+                 SetText(frm, "txtSetOndoStep", "5")
              End Sub)
+        ' -10 to 40 by 5: 11 temperatures.
         Assert.Null(Calculate(frm, DialogResult.OK))
         Assert.Contains("計算温度が10段階を超えています。", LastDialog())
     End Sub

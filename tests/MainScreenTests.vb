@@ -62,6 +62,15 @@ Public Class MainScreenTests
                  Assert.False(Find(Of RadioButton)(frm, "rdoRenzoku").Checked)
                  Assert.False(Find(Of Button)(frm, "btnKeisan").Enabled)
              End Sub)
+
+        ' After 再選択 the first item of each combo can be picked again.
+        ChooseMode(frm, "rdoRenzoku")
+        OnUi(Sub()
+                 Find(Of ComboBox)(frm, "cmbLineName").SelectedIndex = 0
+                 Find(Of ComboBox)(frm, "cmbDenryokusen").SelectedIndex = 0
+                 Assert.Equal("山田線", Find(Of ComboBox)(frm, "cmbLineName").Text)
+                 Assert.StartsWith("[1]：", Find(Of ComboBox)(frm, "cmbDenryokusen").Text)
+             End Sub)
     End Sub
 
     <Fact>
@@ -70,10 +79,12 @@ Public Class MainScreenTests
         ChooseMode(frm, "rdoTandoku")
         OnUi(Sub() FillCommon(frm))
 
-        Answer(DialogResult.No)
+        Answer(DialogResult.No, DialogResult.No)
         OnUi(Sub() Find(Of RadioButton)(frm, "rdoKn").PerformClick())
+        OnUi(Sub() frm.tsmTaniTrans.PerformClick())
         OnUi(Sub()
                  Assert.True(Find(Of RadioButton)(frm, "rdoKgf").Checked)
+                 Assert.True(Find(Of RadioButton)(frm, "rdoPrintCGS").Checked)
                  Assert.Equal("2000", Find(Of TextBox)(frm, "txtTmax").Text)
              End Sub)
 
@@ -268,8 +279,8 @@ Public Class MainScreenTests
     End Sub
 
     ''' <summary>
-    ''' TextBox_Cust refuses text its rule does not allow; 注釈 takes no more key presses at 60
-    ''' Shift_JIS bytes (30 full-width characters); Enter moves on to the next box.
+    ''' TextBox_Cust refuses text its rule does not allow; 注釈 takes no key press that would take
+    ''' it past 60 Shift_JIS bytes (30 full-width characters); Enter moves on to the next box.
     ''' </summary>
     <Fact>
     Public Sub Typing_rules_of_the_input_boxes()
@@ -290,6 +301,10 @@ Public Class MainScreenTests
                  Assert.Equal("a"c, e.KeyChar)
                  note.Text = New String("あ"c, 30)
                  e = New KeyPressEventArgs("a"c)
+                 onKeyPress.Invoke(note, {e})
+                 Assert.Equal(ChrW(0), e.KeyChar)
+                 note.Text = New String("a"c, 59)
+                 e = New KeyPressEventArgs("あ"c)
                  onKeyPress.Invoke(note, {e})
                  Assert.Equal(ChrW(0), e.KeyChar)
              End Sub)
