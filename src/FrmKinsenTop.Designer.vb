@@ -184,8 +184,8 @@ Namespace DMKinsenSekou
             '
             'FrmKinsenTop
             '
-            Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+            ' Mono では ＭＳ ゴシック が幅の広いフォントに置き換わり、Font で拡大すると画面に収まらないため拡大しない。
+            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
             Me.ClientSize = New System.Drawing.Size(1060, 510)
             Me.Controls.Add(Me.lblLine)
             Me.Controls.Add(Me.dgvLine)
@@ -205,7 +205,8 @@ Namespace DMKinsenSekou
             Me.MinimizeBox = False
             Me.Name = "FrmKinsenTop"
             Me.ShowInTaskbar = False
-            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+            ' Mono は所有者を渡さない ShowDialog では CenterParent でも中央に置かないため、画面の中央に出す。
+            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
             Me.Text = "緊線施工データメンテナンス"
             CType(Me.dgvLine, System.ComponentModel.ISupportInitialize).EndInit()
             CType(Me.dgvTower, System.ComponentModel.ISupportInitialize).EndInit()

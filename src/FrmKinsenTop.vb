@@ -52,7 +52,9 @@ Namespace DMKinsenSekou
         ''' <summary>線路の表で選んでいる線路の鉄塔を出す。</summary>
         Private Sub ShowTowers() Handles dgvLine.CurrentCellChanged
             dgvTower.EndEdit()
-            If dgvLine.CurrentRow Is Nothing Then
+            ' Mono は途中の線路を削除すると、表から行を除く前に次の行へ移ってここを呼ぶ。その行は
+            ' まだ DataBoundItem を持たないので何も出さず、削除のあとの呼び出しに任せる。
+            If dgvLine.CurrentRow Is Nothing OrElse dgvLine.CurrentRow.DataBoundItem Is Nothing Then
                 dgvTower.DataSource = Nothing
             Else
                 dgvTower.DataSource = _towers(CType(dgvLine.CurrentRow.DataBoundItem, DataRowView)(ClsCH.KINSEN_CONTROLCODE).ToString)
@@ -120,6 +122,27 @@ Namespace DMKinsenSekou
                     MessageBoxCust.Show((i + 1) & "行目の線路名が入力されていません。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
+            Next
+
+            ' 鉄塔の行（各線路の先頭を除く）の S は数値が要る。H は空欄（0 と読む）か数値。
+            For Each line As DataRowView In lines
+                Dim towers As DataView = _towers(line(ClsCH.KINSEN_CONTROLCODE).ToString).DefaultView
+                For i As Integer = 1 To towers.Count - 1
+                    Dim sp As String = towers(i)(ClsCH.KINSEN2_CN_S).ToString.Trim
+                    Dim h As String = towers(i)(ClsCH.KINSEN2_CN_H).ToString.Trim
+                    Dim msg As String = Nothing
+                    If sp = "" Then
+                        msg = "「" & ClsCH.KINSEN2_CN_S & "」が入力されていません。"
+                    ElseIf Not IsNumeric(sp) Then
+                        msg = "「" & ClsCH.KINSEN2_CN_S & "」が数値ではありません。"
+                    ElseIf h <> "" AndAlso Not IsNumeric(h) Then
+                        msg = "「" & ClsCH.KINSEN2_CN_H & "」が数値ではありません。"
+                    End If
+                    If msg IsNot Nothing Then
+                        MessageBoxCust.Show(line(ClsCH.KINSEN_LINENAME).ToString.Trim & "の" & (i + 1) & "行目の" & msg, "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        Exit Sub
+                    End If
+                Next
             Next
 
             ' 一つのトランザクションで Master と KinsenSekou を全部消し、表の内容を入れ直す。

@@ -100,8 +100,8 @@ Namespace DMPowerLine
             '
             'FrmPowerLineDataMainte
             '
-            Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
-            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+            ' Mono では ＭＳ ゴシック が幅の広いフォントに置き換わり、Font で拡大すると画面に収まらないため拡大しない。
+            Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
             Me.ClientSize = New System.Drawing.Size(960, 490)
             Me.Controls.Add(Me.lblTitle)
             Me.Controls.Add(Me.dgvPowerLine)
@@ -114,7 +114,8 @@ Namespace DMPowerLine
             Me.MinimizeBox = False
             Me.Name = "FrmPowerLineDataMainte"
             Me.ShowInTaskbar = False
-            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+            ' Mono は所有者を渡さない ShowDialog では CenterParent でも中央に置かないため、画面の中央に出す。
+            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
             Me.Text = "電力線データメンテナンス"
             CType(Me.dgvPowerLine, System.ComponentModel.ISupportInitialize).EndInit()
             Me.ResumeLayout(False)

@@ -84,20 +84,69 @@ Public Class MaintenanceTests
         Assert.Equal("S = 350.0 [m]", After(items, "No.2～No.3", "Keikan_S"))
     End Sub
 
+    ''' <summary>
+    ''' An empty line name, a span that is not a number and the empty span of an inserted tower
+    ''' are each refused with a message naming the row; nothing is written.
+    ''' </summary>
     <Fact>
-    Public Sub An_empty_line_name_is_refused_and_nothing_is_written()
+    Public Sub An_empty_line_name_or_a_bad_span_is_refused_and_nothing_is_written()
         Dim frm As FrmMain = NewMain()
+        Dim n As Integer = Dialogs.Count
         Answer(New Func(Of Form, DialogResult)(Function(f)
+                                                   Dim lines = Find(Of DataGridView)(f, "dgvLine")
+                                                   Dim towers = Find(Of DataGridView)(f, "dgvTower")
+                                                   Answer(DialogResult.OK, DialogResult.OK, DialogResult.OK)
                                                    Grid(f, "dgvLine").Rows(0)("LineName") = ""
-                                                   Answer(DialogResult.OK)
+                                                   Save(f)
+                                                   Grid(f, "dgvLine").Rows(0)("LineName") = "山田線"
+                                                   lines.CurrentCell = lines.Rows(1).Cells(0)
+                                                   Grid(f, "dgvTower").Rows(2)("S(ｍ)") = "abc"
+                                                   Save(f)
+                                                   Grid(f, "dgvTower").Rows(2)("S(ｍ)") = "280"
+                                                   towers.CurrentCell = towers.Rows(2).Cells(1)
+                                                   Find(Of Button)(f, "btnTowerInsert").PerformClick()
                                                    Save(f)
                                                    Find(Of Button)(f, "btnClose").PerformClick()
                                                    Return f.DialogResult
                                                End Function))
         OnUi(Sub() frm.tsmKinsenMente.PerformClick())
 
-        Assert.Contains("線路名が入力されていません。", LastDialog())
+        Assert.Contains("1行目の線路名が入力されていません。", Dialogs(n + 1))
+        Assert.Contains("川口支線の3行目の「S(ｍ)」が数値ではありません。", Dialogs(n + 2))
+        Assert.Contains("川口支線の3行目の「S(ｍ)」が入力されていません。", Dialogs(n + 3))
         Assert.Equal("山田線", ClsDB.GetKinsenMasterDt().Rows(0)("LineName"))
+        Assert.Equal(3, ClsDB.GetKinsenDt("002").Rows.Count)
+    End Sub
+
+    ''' <summary>
+    ''' 川口支線, the middle one of three lines, deleted: the tower grid shows the towers of the
+    ''' line now current, and 保存 leaves two lines.
+    ''' </summary>
+    <Fact>
+    Public Sub A_middle_line_deleted_goes_and_the_towers_follow_the_current_line()
+        Dim frm As FrmMain = NewMain()
+        Dim code As String = Nothing, shown As Integer, err As Exception = Nothing
+        Answer(New Func(Of Form, DialogResult)(Function(f)
+                                                   Dim lines = Find(Of DataGridView)(f, "dgvLine")
+                                                   lines.CurrentCell = lines.Rows(1).Cells(0)
+                                                   ' Caught, so that an error fails the test instead of leaving the window open.
+                                                   Try
+                                                       Find(Of Button)(f, "btnLineDelete").PerformClick()
+                                                   Catch ex As Exception
+                                                       err = ex
+                                                       Return DialogResult.Cancel
+                                                   End Try
+                                                   code = CType(lines.CurrentRow.DataBoundItem, DataRowView)("ControlCode").ToString
+                                                   shown = Grid(f, "dgvTower").Rows.Count
+                                                   Save(f)
+                                                   Return f.DialogResult
+                                               End Function))
+        OnUi(Sub() frm.tsmKinsenMente.PerformClick())
+
+        Assert.Null(err)
+        Assert.NotEqual("002", code)
+        Assert.Equal(ClsDB.GetKinsenDt(code).Rows.Count, shown)
+        Assert.Equal(2, ClsDB.GetKinsenMasterDt().Rows.Count)
     End Sub
 
 End Class
