@@ -122,14 +122,12 @@ Namespace DMKinsenSekou
                     MessageBoxCust.Show((i + 1) & "行目の線路名が入力されていません。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                     Exit Sub
                 End If
-            Next
 
-            ' 鉄塔の行（各線路の先頭を除く）の S は数値が要る。H は空欄（0 と読む）か数値。
-            For Each line As DataRowView In lines
-                Dim towers As DataView = _towers(line(ClsCH.KINSEN_CONTROLCODE).ToString).DefaultView
-                For i As Integer = 1 To towers.Count - 1
-                    Dim sp As String = towers(i)(ClsCH.KINSEN2_CN_S).ToString.Trim
-                    Dim h As String = towers(i)(ClsCH.KINSEN2_CN_H).ToString.Trim
+                ' 鉄塔の行（各線路の先頭を除く）の S は数値が要る。H は空欄（0 と読む）か数値。
+                Dim towers As DataView = _towers(lines(i)(ClsCH.KINSEN_CONTROLCODE).ToString).DefaultView
+                For t As Integer = 1 To towers.Count - 1
+                    Dim sp As String = towers(t)(ClsCH.KINSEN2_CN_S).ToString.Trim
+                    Dim h As String = towers(t)(ClsCH.KINSEN2_CN_H).ToString.Trim
                     Dim msg As String = Nothing
                     If sp = "" Then
                         msg = "「" & ClsCH.KINSEN2_CN_S & "」が入力されていません。"
@@ -139,7 +137,7 @@ Namespace DMKinsenSekou
                         msg = "「" & ClsCH.KINSEN2_CN_H & "」が数値ではありません。"
                     End If
                     If msg IsNot Nothing Then
-                        MessageBoxCust.Show(line(ClsCH.KINSEN_LINENAME).ToString.Trim & "の" & (i + 1) & "行目の" & msg, "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        MessageBoxCust.Show(lines(i)(ClsCH.KINSEN_LINENAME).ToString.Trim & "の" & (t + 1) & "行目の" & msg, "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Warning)
                         Exit Sub
                     End If
                 Next
