@@ -106,7 +106,7 @@ Public Class ComboBoxLine
     <System.Diagnostics.DebuggerStepThrough()> _
     Protected Overrides Sub OnSelectedIndexChanged(ByVal e As System.EventArgs)
 
-        If (_calcContinue Is Nothing AndAlso Me.DropDownStyle = ComboBoxStyle.DropDownList) OrElse Me.SelectedIndex = -1 Then
+        If _calcContinue Is Nothing OrElse Me.SelectedIndex = -1 Then
             MyBase.OnSelectedIndexChanged(e)
             Exit Sub
         End If

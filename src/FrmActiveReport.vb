@@ -121,7 +121,7 @@ Public Class FrmActiveReport
         '保存ダイアログを表示
         Dim sfd As New SaveFileDialog
         Dim htmlExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
-        Dim _rpt As New rptTandoku
+        Dim _rpt As rptTandoku
         _rpt = report1
         Dim FileName As String = ""
         Try
@@ -166,7 +166,7 @@ Public Class FrmActiveReport
         '保存ダイアログを表示
         Dim sfd As New SaveFileDialog
         Dim htmlExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
-        Dim _rpt As New rptRenzoku
+        Dim _rpt As rptRenzoku
         _rpt = report2
         Dim FileName As String = ""
         Try

@@ -160,10 +160,11 @@ Partial Public Class FrmMain
             dtCal.Rows(cnt)("W5") = X * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D * WK_v
             dtCal.Rows(cnt)("QK") = (Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strWK)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(strWK))
 
-            ' QL equal to QH divides by zero, and a high-season temperature below the low-season
-            ' one puts a negative value under the root; the resulting non-finite Double cannot be
-            ' stored in the Decimal column and ends in the catch.
-            If CDec(dtCal.Rows(cnt)("QL")) <= CDec(dtCal.Rows(cnt)("QH")) Then
+            ' QL equal to QH takes the Else branch, since the low season then governs every span.
+            ' A high-season temperature below the low-season one puts a negative value under the
+            ' root; the resulting non-finite Double cannot be stored in the Decimal column and ends
+            ' in the catch.
+            If CDec(dtCal.Rows(cnt)("QL")) < CDec(dtCal.Rows(cnt)("QH")) Then
                 dtCal.Rows(cnt)("Sc") = (CDec(dtCal.Rows(cnt)("F1")) / CDec(dtCal.Rows(cnt)("DEL1"))) * (Math.Sqrt((24 * CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (CDec(dtCal.Rows(cnt)("高温季(温度)")) - CDec(dtCal.Rows(cnt)("低温季(温度)")))) / (CDec(dtCal.Rows(cnt)("QH")) ^ 2 - CDec(dtCal.Rows(cnt)("QL")) ^ 2)))
             Else
                 dtCal.Rows(cnt)("Sc") = 0D
@@ -181,17 +182,16 @@ Partial Public Class FrmMain
                 ' here, before any loop starts.
                 J = CInt(Math.Truncate(CDec(CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))))
 
-                ' ReDim Preserve may change only the last dimension, so once these arrays hold
-                ' data from a call with another span count, this throws and ends in the catch with
-                ' the input message.
+                ' The 2-D arrays are made anew: ReDim Preserve may change only their last
+                ' dimension, and the slots the sheet reads are written again below.
                 ReDim Preserve S_cgs(J)
                 ' The second dimension gives temperature slots 1 to 10, slot 0 unused. More than
                 ' ten temperatures, e.g. -10 to 40 step 5 giving 11 values, fails at the eleventh
                 ' write and ends in the catch.
-                ReDim Preserve T_cgs(J, 10)
-                ReDim Preserve D_cgs(J, 10)
-                ReDim Preserve T_si(J, 10)
-                ReDim Preserve D_si(J, 10)
+                ReDim T_cgs(J, 10)
+                ReDim D_cgs(J, 10)
+                ReDim T_si(J, 10)
+                ReDim D_si(J, 10)
 
             End If
 

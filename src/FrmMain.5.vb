@@ -134,9 +134,9 @@ Partial Public Class FrmMain
                 dtCal.Rows(cnt)("QK") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + (CDec(dtCal.Rows(cnt)("W4"))) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan))
 
 
-                If CDec((dtCal.Rows(cnt)("QL"))) <= CDec((dtCal.Rows(cnt)("QH"))) Then
+                If CDec((dtCal.Rows(cnt)("QL"))) < CDec((dtCal.Rows(cnt)("QH"))) Then
                     ' Critical span from the difference between the two seasons' temperatures and
-                    ' load factors. It is only computed when QL ≤ QH.
+                    ' load factors. It is only computed when QL < QH.
                     dtCal.Rows(cnt)("Sc") = CDec(dtCal.Rows(cnt)("F1")) / CDec(dtCal.Rows(cnt)("DEL1")) * Math.Sqrt(24 * CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (CDec(dtCal.Rows(cnt)("高温季(温度)")) - CDec(dtCal.Rows(cnt)("低温季(温度)"))) / (CDec(dtCal.Rows(cnt)("QH")) ^ 2 - CDec(dtCal.Rows(cnt)("QL")) ^ 2))
                 Else
                     dtCal.Rows(cnt)("Sc") = 0
@@ -177,9 +177,12 @@ Partial Public Class FrmMain
                         PSW(i) = 1
                     End If
 
-                    s1_CGS = s1_CGS + S_cgs(i)
-                    s2_CGS = s2_CGS + S_cgs(i) ^ 3
-
+                    ' A section that runs to a last support with a zero entry already added its
+                    ' last span in the loop above.
+                    If TKS(i + 1) <> 0 Then
+                        s1_CGS = s1_CGS + S_cgs(i)
+                        s2_CGS = s2_CGS + S_cgs(i) ^ 3
+                    End If
 
                     ' Every span of the section shares one ruling span. Example: spans 100 and 200
                     ' give Σs³ = 9,000,000 and Σs = 300, so the ruling span is sqrt(30000) ≈

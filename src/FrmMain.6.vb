@@ -172,8 +172,8 @@ Partial Public Class FrmMain
             dtCal.Rows(cnt)("QK") = Sqrt(((CDec(dtSelectPowerLine.Rows(0)(weightCol)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
 
             ' Sc is the span length at which the reference state below switches seasons. When QL
-            ' exceeds QH, Sc is set to 0, and every span then takes the low-season branch.
-            If CDec(dtCal.Rows(cnt)("QL")) <= CDec(dtCal.Rows(cnt)("QH")) Then
+            ' equals or exceeds QH, Sc is set to 0, and every span then takes the low-season branch.
+            If CDec(dtCal.Rows(cnt)("QL")) < CDec(dtCal.Rows(cnt)("QH")) Then
                 dtCal.Rows(cnt)("Sc") = ((CDec(dtCal.Rows(cnt)("F1")) / CDec(dtCal.Rows(cnt)("DEL1"))) * Sqrt((24 * CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (CDec(dtCal.Rows(cnt)("高温季(温度)")) - CDec(dtCal.Rows(cnt)("低温季(温度)")))) / (CDec(dtCal.Rows(cnt)("QH")) ^ 2 - CDec(dtCal.Rows(cnt)("QL")) ^ 2)))
             Else
                 dtCal.Rows(cnt)("Sc") = 0D
@@ -194,12 +194,12 @@ Partial Public Class FrmMain
                 ReDim Preserve S_cgs(Sc_num)
                 ' The second bound of 10 allows at most ten temperature steps, because column 0 is
                 ' never used. For example, -10 to 40 step 5 gives eleven steps and lands in the
-                ' Catch. ReDim Preserve can resize only the last dimension, so a span count that
-                ' differs from these arrays' existing first dimension also raises an error.
-                ReDim Preserve T_cgs(Sc_num, 10)
-                ReDim Preserve D_cgs(Sc_num, 10)
-                ReDim Preserve T_si(Sc_num, 10)
-                ReDim Preserve D_si(Sc_num, 10)
+                ' Catch. These arrays are made anew, since ReDim Preserve can resize only the last
+                ' dimension and the slots the sheet reads are written again below.
+                ReDim T_cgs(Sc_num, 10)
+                ReDim D_cgs(Sc_num, 10)
+                ReDim T_si(Sc_num, 10)
+                ReDim D_si(Sc_num, 10)
             End If
 
             CNT_num = Sc_num

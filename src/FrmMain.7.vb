@@ -199,9 +199,9 @@ Partial Public Class FrmMain
             '他の計算は全てcgs単位系にて行っているが、もしSI単位系でもcgs単位系と同一な結果なるならば単位系にかかわらず
             '計算が出来る事が証明できる
 
-            If CDec(dtCal.Rows(cnt)("QL")) <= CDec(dtCal.Rows(cnt)("QH")) Then
-                ' Sc is computed only when QL <= QH. If QH = QL, the divisor is zero and the Catch
-                ' reports it as bad input.
+            If CDec(dtCal.Rows(cnt)("QL")) < CDec(dtCal.Rows(cnt)("QH")) Then
+                ' Sc is computed only when QL < QH. If QH = QL, the low season governs every span
+                ' and Sc is 0 below.
                 dtCal.Rows(cnt)("Sc") = (CDec(dtCal.Rows(cnt)("F1")) / CDec(dtCal.Rows(cnt)("DEL1"))) _
                             * Math.Sqrt(24 * CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) _
                             * (CDec(dtCal.Rows(cnt)("高温季(温度)")) - CDec(dtCal.Rows(cnt)("低温季(温度)"))) _
@@ -254,9 +254,12 @@ Partial Public Class FrmMain
                     PSW(j) = 1
                 End If
 
-                wkS = wkS + S_cgs(j)
-                Mk = Mk + S_cgs(j) ^ 3
-
+                ' A section that runs to a last support with a zero entry already added its last
+                ' span in the loop above.
+                If TKS(j + 1) <> 0 Then
+                    wkS = wkS + S_cgs(j)
+                    Mk = Mk + S_cgs(j) ^ 3
+                End If
 
                 For i = k To j
                     ' Ruling span is sqrt(sum of s^3 / sum of s). For spans of 200 and 300 this is

@@ -761,13 +761,17 @@ Partial Public Class FrmMain
                         System.IO.File.Copy(backupFilePath, outputFilePath)
 
                     Catch ex
+                        ' A failed copy ends the program like a missing backup does.
+                        MessageBoxCust.Show("「" & FileName & "」の復元に失敗しました。" & Environment.NewLine & ex.Message, ErrorMsgTitle, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        _AppError = True
+                        Return False
                     End Try
                     MessageBoxCust.Show("「" & FileName & "」の復元が完了しました。", "ファイルの復元", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End If
             End If
         End If
-        ' False is returned only when the user declines or the backup is missing. Otherwise the
-        ' result is True.
+        ' False is returned only when the user declines, the backup is missing or the copy fails.
+        ' Otherwise the result is True.
         Return True
     End Function
 
@@ -782,7 +786,7 @@ Partial Public Class FrmMain
                                 & Environment.NewLine _
                                 & "アプリケーションを終了します。"
         Dim ErrorMsgTitle As String = "復元の失敗"
-        ' The result is CsvExistent's: True when the file exists or the restore went ahead.
+        ' The result is CsvExistent's: True when the file exists or was restored.
         Return CsvExistent(filePath, fileName, ErrorMsg, ErrorMsgTitle)
 
     End Function

@@ -219,11 +219,13 @@ Public Class TextBox_Cust
     End Sub
 
     ''' <summary>
-    ''' With None, no key is filtered. The base call comes last, so KeyPress subscribers see Handled
-    ''' already set.
+    ''' With None, no key is filtered, nor is a Ctrl key (copy, paste, cut, undo). The base call
+    ''' comes last, so KeyPress subscribers see Handled already set.
     ''' </summary>
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If InputValueRegulation = CType(Inputregulation_Type.RealNumber, Inputregulation_Type) Then
+        If Char.IsControl(e.KeyChar) AndAlso (Control.ModifierKeys And Keys.Control) = Keys.Control Then
+            ' Ctrl+C, Ctrl+V, Ctrl+X and Ctrl+Z reach the edit control as they are.
+        ElseIf InputValueRegulation = CType(Inputregulation_Type.RealNumber, Inputregulation_Type) Then
             Dbl(e)
         ElseIf InputValueRegulation = CType(Inputregulation_Type.RealNumberPlus, Inputregulation_Type) Then
             DblPlus(e)
@@ -253,9 +255,9 @@ Public Class TextBox_Cust
     Private Const WM_PASTE As Integer = &H302
     <System.Diagnostics.DebuggerStepThrough()> _
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
-        ' Pastes are screened only when ImeMode is Disable; in other IME modes the paste passes
-        ' through unchecked.
-        If m.Msg = WM_PASTE AndAlso Me.ImeMode = ImeMode.Disable Then
+        ' Pastes are screened only when ImeMode is Disable and the clipboard holds text; in other
+        ' IME modes the paste passes through unchecked, and with no text the base pastes nothing.
+        If m.Msg = WM_PASTE AndAlso Me.ImeMode = ImeMode.Disable AndAlso Clipboard.GetDataObject().GetDataPresent(DataFormats.Text) Then
             ' 貼り付け操作(WM_PASTEメッセージがあった時) でかつ IMEがオフの場合
             ' - クリップボードのデータをString型で取得。
             ' - 最大長オーバーしていたら取り出し調整、足りなければ全て取得。

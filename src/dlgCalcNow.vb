@@ -23,7 +23,7 @@ Public Class dlgCalcNow
     End Property
 
     Private Sub dlgCalcNow_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        _IstDlgWait = Nothing
+        If _IstDlgWait Is Me Then _IstDlgWait = Nothing
     End Sub
 
     ''' <summary>

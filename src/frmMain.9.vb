@@ -207,15 +207,22 @@ Partial Public Class FrmMain
         End If
 
         '計算する温度が10点を超えている場合
-        If Int((CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal)) + 1 > 10 Then
-            Dim ret As DialogResult = DialogResult.Yes
-            ret = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+        ' A box left without its Leave check, as when 印刷 is chosen from the menu, may still hold a
+        ' step of 0 or a temperature that is not a number; that is refused like other bad input.
+        Try
+            If Int((CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal)) + 1 > 10 Then
+                Dim ret As DialogResult = DialogResult.Yes
+                ret = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                Return False
+            ElseIf (CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal) + 1 <= 0 Then
+                Dim ret As DialogResult = DialogResult.Yes
+                ret = MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                Return False
+            End If
+        Catch ex As Exception
+            MessageBoxCust.Show("入力項目の値が正しくありません、再度入力して下さい。", "入力項目の値確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
-        ElseIf (CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal) + 1 <= 0 Then
-            Dim ret As DialogResult = DialogResult.Yes
-            ret = MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-            Return False
-        End If
+        End Try
 
         Return rtn
 

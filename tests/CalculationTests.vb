@@ -29,7 +29,8 @@ Public Class CalculationTests
 
     <Fact>
     Public Sub Tandoku_CGS_sheet_shows_the_state_equation_results()
-        Dim items = Calculate(Tandoku())
+        Dim frm As FrmMain = Tandoku()
+        Dim items = Calculate(frm)
 
         Assert.NotNull(items)
         Assert.Equal("ACSR", Printed(items, "DenryokuSyubetsu"))
@@ -48,6 +49,15 @@ Public Class CalculationTests
             Assert.Equal(sag(n - 1), After(items, "S = 200", "d" & n))
         Next
         Assert.Equal("", After(items, "S = 200", "ty7"))
+
+        ' Equal wind pressures and no ice give QL = QH: the low season governs every span.
+        OnUi(Sub()
+                 SetText(frm, "txtTeionkiFuatsu", "100")
+                 SetText(frm, "txtSekkeiSurito", "0")
+             End Sub)
+        items = Calculate(frm)
+        Assert.NotNull(items)
+        Assert.Equal("0.0", Printed(items, "RinkaiSC"))
     End Sub
 
     <Fact>
@@ -64,6 +74,19 @@ Public Class CalculationTests
         Next
         Assert.Equal("4.04", After(items, "S = 200", "d3"))
         Assert.Equal("19.61", Printed(items, "Tmax"))
+
+        ' Input in kN, with equal wind pressures and no ice (QL = QH).
+        Answer(DialogResult.Yes)
+        OnUi(Sub() Find(Of RadioButton)(frm, "rdoKn").PerformClick())
+        OnUi(Sub()
+                 SetText(frm, "txtTmax", "19.61")
+                 SetText(frm, "txtKouonkiFuatsu", "0.98")
+                 SetText(frm, "txtTeionkiFuatsu", "0.98")
+                 SetText(frm, "txtSekkeiSurito", "0")
+             End Sub)
+        items = Calculate(frm)
+        Assert.NotNull(items)
+        Assert.Equal("0.0", Printed(items, "RinkaiSC"))
     End Sub
 
     <Fact>
@@ -82,6 +105,11 @@ Public Class CalculationTests
         ' -10 to 40 by 5: 11 temperatures.
         Assert.Null(Calculate(frm, DialogResult.OK))
         Assert.Contains("計算温度が10段階を超えています。", LastDialog())
+
+        ' A step of 0 not yet checked by leaving its box.
+        OnUi(Sub() SetText(frm, "txtSetOndoStep", "0"))
+        Assert.Null(Calculate(frm, DialogResult.OK))
+        Assert.Contains("入力項目の値が正しくありません", LastDialog())
     End Sub
 
     <Fact>
@@ -115,6 +143,8 @@ Public Class CalculationTests
     ''' 305, 290). At 10 ℃ the first section's stress gives T 832.52 kgf, and span No.1～No.2
     ''' (320 m, H 5.0 m) D 11.30 m and length 320·(1 + 8/3·(D/S)²) + H²/(2·S) = 321.10 m; the
     ''' second section gives T 833.47 kgf, and span No.7～No.8 (295 m, H -2.0 m) D 9.59 m, L 295.84 m.
+    ''' No.12 made a suspension tower leaves the second section and its ruling span as they are,
+    ''' with input in kgf and in kN.
     ''' </summary>
     <Fact>
     Public Sub Renzoku_sheet_shows_towers_and_each_span()
@@ -138,6 +168,28 @@ Public Class CalculationTests
         Assert.Equal("833.5", After(items, "No.7～No.8", "ty3"))
         Assert.Equal("9.59", After(items, "No.7～No.8", "d3"))
         Assert.Equal("295.84", After(items, "No.7～No.8", "l3"))
+
+        Answer(New Func(Of Form, DialogResult)(Function(f)
+                                                   CType(Find(Of DataGridView)(f, "dgvTower").DataSource, DataTable).Rows(11)("碍子0K_1T") = "0"
+                                                   Find(Of Button)(f, "btnSave").PerformClick()
+                                                   Return f.DialogResult
+                                               End Function))
+        OnUi(Sub() frm.tsmKinsenMente.PerformClick())
+        OnUi(Sub() Find(Of ComboBox)(frm, "cmbLineName").SelectedIndex = 0)
+        items = Calculate(frm)
+        Assert.Equal("懸垂", items.Where(Function(it) it.Name = "TKS2").ElementAt(1).Text)
+        Assert.Equal("SR = 302.3 [m]  *  *", After(items, "No.7～No.8", "Keikan_SR"))
+        Assert.Equal("833.5", After(items, "No.7～No.8", "ty3"))
+
+        Answer(DialogResult.Yes)
+        OnUi(Sub() Find(Of RadioButton)(frm, "rdoKn").PerformClick())
+        OnUi(Sub()
+                 SetText(frm, "txtTmax", "19.61")
+                 SetText(frm, "txtKouonkiFuatsu", "0.98")
+                 SetText(frm, "txtTeionkiFuatsu", "0.49")
+             End Sub)
+        items = Calculate(frm)
+        Assert.Equal("SR = 302.3 [m]  *  *", After(items, "No.7～No.8", "Keikan_SR"))
     End Sub
 
     <Fact>

@@ -183,7 +183,8 @@ Public Module Harness
         Dim items As List(Of PageItem) = Nothing
         Answer(before)
         Answer(New Func(Of Form, DialogResult)(Function(f)
-                                                   items = SheetItems(f)
+                                                   ' A message box instead of the sheet leaves Nothing.
+                                                   If TypeOf f Is FrmActiveReport Then items = SheetItems(f)
                                                    Return DialogResult.Cancel
                                                End Function))
         OnUi(Sub() Find(Of Button)(frm, "btnKeisan").PerformClick())
