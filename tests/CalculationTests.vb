@@ -170,8 +170,8 @@ Public Class CalculationTests
         Assert.Equal("295.84", After(items, "No.7～No.8", "l3"))
 
         Answer(New Func(Of Form, DialogResult)(Function(f)
-                                                   CType(Find(Of DataGridView)(f, "dgvTower").DataSource, DataTable).Rows(11)("碍子0K_1T") = "0"
-                                                   Find(Of Button)(f, "btnSave").PerformClick()
+                                                   Grid(f, "dgvTower").Rows(11)("碍子0K_1T") = "0"
+                                                   Save(f)
                                                    Return f.DialogResult
                                                End Function))
         OnUi(Sub() frm.tsmKinsenMente.PerformClick())

@@ -144,6 +144,16 @@ Public Module Harness
     Public Function Find(Of T As Control)(ByVal frm As Control, ByVal name As String) As T
         Return CType(frm.Controls.Find(name, True)(0), T)
     End Function
+    ''' <summary>The table behind a grid of a maintenance screen.</summary>
+    Public Function Grid(ByVal f As Form, ByVal name As String) As DataTable
+        Return CType(Find(Of DataGridView)(f, name).DataSource, DataTable)
+    End Function
+
+    ''' <summary>Presses a maintenance screen's 保存.</summary>
+    Public Sub Save(ByVal f As Form)
+        Find(Of Button)(f, "btnSave").PerformClick()
+    End Sub
+
     ''' <summary>Sets a text box of the main screen (the box's own text checks run).</summary>
     Public Sub SetText(ByVal frm As Control, ByVal name As String, ByVal value As String)
         Find(Of TextBox)(frm, name).Text = value

@@ -3,14 +3,6 @@
 ''' </summary>
 Public Class MaintenanceTests
 
-    Private Shared Function Grid(ByVal f As Form, ByVal name As String) As DataTable
-        Return CType(Find(Of DataGridView)(f, name).DataSource, DataTable)
-    End Function
-
-    Private Shared Sub Save(ByVal f As Form)
-        Find(Of Button)(f, "btnSave").PerformClick()
-    End Sub
-
     <Fact>
     Public Sub A_conductor_added_there_can_be_chosen_and_calculated()
         Dim frm As FrmMain = NewMain()
