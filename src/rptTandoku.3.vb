@@ -1,4 +1,0 @@
-Partial Public Class rptTandoku
-    Inherits DataDynamics.ActiveReports.ActiveReport3
-
-End Class
