@@ -6,10 +6,10 @@ Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' True only while Form1_Load runs; rdoKgf_Click reads it to tell loading apart from a user
+    ''' True only while FrmMain_Load runs; rdoTani_Click reads it to tell loading apart from a user
     ''' click.
     ''' </summary>
-    Private flag As Boolean = False
+    Private _IsLoading As Boolean = False
     ''' <summary>
     ''' The number of confirmed mode clicks since the last reset; 0 means the mode dialog is still
     ''' pending.
@@ -83,7 +83,7 @@ Partial Public Class FrmMain
         With My.Settings
             tsmAutoSaveSetting.Checked = .AutoSave
 
-            ' Tag True marks the active unit so that rdoKgf_Click skips conversion for it.
+            ' Tag True marks the active unit so that rdoTani_Click skips conversion for it.
             If .tsmTaniTrans = True Then
                 tsmTaniTrans.Text = "CGS単位系 [ kgf ]に切替"
 
@@ -135,8 +135,8 @@ Partial Public Class FrmMain
 
 #Region "FrmMain読込時処理"
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        flag = True
+    Private Sub FrmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        _IsLoading = True
         '-----------------------------------------------------------
         '   画面のコントロールの状態を設定
         '-----------------------------------------------------------
@@ -168,23 +168,21 @@ Partial Public Class FrmMain
         '前回終了時の設定を読込
         Call LoadSetting()
 
-        flag = False
+        _IsLoading = False
     End Sub
 
 #End Region
 
     Private Sub tsmAllInputClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmAllInputClear.Click
-        Dim bln As DialogResult
+        Dim Ret As DialogResult
 
-        bln = MessageBoxCust.Show("全ての入力値がクリアされますがよろしいですか？", "入力値の全クリア", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
-        If bln = Windows.Forms.DialogResult.Yes Then
+        Ret = MessageBoxCust.Show("全ての入力値がクリアされますがよろしいですか？", "入力値の全クリア", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2)
+        If Ret = Windows.Forms.DialogResult.Yes Then
             Call ControlValueClear(False)
         End If
     End Sub
 
     Private Sub tsmStrPaste_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmStrPaste.Click
-        ' Only a focused TextBox takes part; for any other control, Copy, Cut and Paste do
-        ' nothing.
         If TypeOf ActiveControl Is TextBox Then
             CType(ActiveControl, TextBox).Paste()
         End If
@@ -210,21 +208,19 @@ Partial Public Class FrmMain
     End Sub
 
 
-    Private Sub rdoKgf_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoKn.Click, rdoKgf.Click
-        Dim optTandoku As RadioButton
+    Private Sub rdoTani_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rdoKn.Click, rdoKgf.Click
+        Dim optTani As RadioButton
 
-        ' This handler serves both unit radios. Tag True marks the unit already in force, so
-        ' clicking that unit's radio again does not call TaniTrans.
-        optTandoku = sender
+        ' Tag True marks the unit already in force, so clicking that unit's radio again does not
+        ' call TaniTrans.
+        optTani = sender
 
         '初期読込み時と単位系の変換時に判定が変わらないようにする
         '初期読込時は、判定を行う
-        If optTandoku Is rdoKn AndAlso Convert.ToBoolean(optTandoku.Tag) = False Then
-            ' The second argument is False while Form1_Load runs, because flag is True during
-            ' loading, and True afterwards.
-            Call TaniTrans(MSGKN, (flag = False))
-        ElseIf optTandoku Is rdoKgf AndAlso Convert.ToBoolean(optTandoku.Tag) = False Then
-            Call TaniTrans(MSGKGF, (flag = False))
+        If optTani Is rdoKn AndAlso Convert.ToBoolean(optTani.Tag) = False Then
+            Call TaniTrans(MSGKN, (_IsLoading = False))
+        ElseIf optTani Is rdoKgf AndAlso Convert.ToBoolean(optTani.Tag) = False Then
+            Call TaniTrans(MSGKGF, (_IsLoading = False))
         End If
     End Sub
 
@@ -458,10 +454,8 @@ Partial Public Class FrmMain
     End Sub
 
     '計算種別の再選択
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReSelect.Click
+    Private Sub btnReSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReSelect.Click
         Dim Ret As DialogResult
-
-        Ret = Windows.Forms.DialogResult.Yes
 
         Ret = MessageBoxCust.Show("架線弛度張力計算を再度選択しますか？" & vbCrLf & "その際値はすべてクリアされます。", "架線弛度張力計算再選択確認", MessageBoxButtons.YesNo, MessageBoxIcon.Information, MessageBoxDefaultButton.Button2)
         If Ret = Windows.Forms.DialogResult.Yes Then
@@ -503,7 +497,6 @@ Partial Public Class FrmMain
             Msg = Msg & "　　ください。"
 
         Else
-            ' The lower bound shown is the minimum text exactly as typed.
             Msg = Msg & "　【入力可能範囲：" & txtMinkeikan.Text & "～999】"
 
         End If
@@ -593,7 +586,6 @@ Partial Public Class FrmMain
             dcMin = MathSn.MyRoundDown(((CDec(Convert.ToInt32(txtMaxSetOndo.Text) - Convert.ToInt32(txtMinSetOndo.Text)) / 10) + 1), 0, False, "")
             dcMax = CDec(Convert.ToInt32(txtMaxSetOndo.Text) - Convert.ToInt32(txtMinSetOndo.Text)) + 1
 
-            ' A rounded lower limit of 0 is shown as 1.
             If dcMin = 0 Then
                 dcMin = 1
             End If
@@ -870,7 +862,6 @@ Partial Public Class FrmMain
             Exit Sub
         End If
 
-        ' intPLindex is set from the combo just before SelectPowerLine is called.
         intPLindex = cmbDenryokusen.SelectedIndex
         Call SelectPowerLine()
 

@@ -99,8 +99,7 @@ Partial Public Class FrmMain
         ' counts them. Example: min 0, max 100, step 10 gives 11 and is rejected; step 11 gives 10
         ' and passes. CDec is reached only after every field above is known to be non-empty.
         If Int((CDec(Me.txtMaxSetOndo.Text) - CDec(Me.txtMinSetOndo.Text)) / CDec(Me.txtSetOndoStep.Text)) + 1 > 10 Then
-            Dim messageboxresult As Windows.Forms.DialogResult = Windows.Forms.DialogResult.Yes
-            messageboxresult = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", _
+            MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", _
                             "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button2)
             Return False
@@ -109,8 +108,7 @@ Partial Public Class FrmMain
         ' Adding 1 counts the first temperature too. Example: min 20, max 0, step 10 gives −2 + 1
         ' = −1, which is rejected.
         If (CDec(Me.txtMaxSetOndo.Text) - CDec(Me.txtMinSetOndo.Text)) / CDec(Me.txtSetOndoStep.Text) + 1 <= 0 Then
-            Dim messageboxresult As Windows.Forms.DialogResult = Windows.Forms.DialogResult.Yes
-            messageboxresult = MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", _
+            MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", _
                             "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                             MessageBoxDefaultButton.Button2)
             Return False
@@ -570,7 +568,7 @@ Partial Public Class FrmMain
     ''' <param name="sender"></param>
     ''' <param name="e"></param>
     ''' <remarks></remarks>
-    Private Sub 電力線データメンテナンスToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDenryokusenMente.Click
+    Private Sub tsmDenryokusenMente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmDenryokusenMente.Click
         Dim DMDenryokusen As New DMPowerLine.FrmPowerLineDataMainte
         DMDenryokusen.ShowDialog()
         ' The power line table is reloaded only when the maintenance screen returns Yes. The old
@@ -586,7 +584,7 @@ Partial Public Class FrmMain
         End If
     End Sub
 
-    Private Sub ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKinsenMente.Click
+    Private Sub tsmKinsenMente_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmKinsenMente.Click
         Dim DMKinsen As New DMKinsenSekou.FrmKinsenTop
         Dim i As Integer
         DMKinsen.ShowDialog()
@@ -611,7 +609,7 @@ Partial Public Class FrmMain
     End Sub
     Private Sub tsmTaniTransCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tsmTaniTransCalc.Click
         ' Only one calculator is kept open: an existing one is brought to the front instead of
-        ' opening another. Show(Me) opens it modeless and owned by the main form.
+        ' opening another.
         For Each targetForm As Form In Application.OpenForms
             If TypeOf targetForm Is FrmCalculator Then
                 targetForm.Activate()
@@ -737,7 +735,6 @@ Partial Public Class FrmMain
         If Not System.IO.File.Exists(filePath) Then
             'ファイルが存在しない場合、バックアップからの復元を試みる
             MessageBoxResult = MessageBoxCust.Show(filePath & "が見つかりません。" & Environment.NewLine & "バックアップから復元しますか？", FileName & " ReadError", MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1)
-            ' When the user declines the restore, _AppError is set and False is returned.
             If MessageBoxResult = Windows.Forms.DialogResult.No Then
                 _AppError = True
                 Return False
@@ -786,7 +783,6 @@ Partial Public Class FrmMain
                                 & Environment.NewLine _
                                 & "アプリケーションを終了します。"
         Dim ErrorMsgTitle As String = "復元の失敗"
-        ' The result is CsvExistent's: True when the file exists or was restored.
         Return CsvExistent(filePath, fileName, ErrorMsg, ErrorMsgTitle)
 
     End Function

@@ -211,12 +211,10 @@ Partial Public Class FrmMain
         ' step of 0 or a temperature that is not a number; that is refused like other bad input.
         Try
             If Int((CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal)) + 1 > 10 Then
-                Dim ret As DialogResult = DialogResult.Yes
-                ret = MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                MessageBoxCust.Show("計算温度が10段階を超えています。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 Return False
             ElseIf (CType(Me.txtMaxSetOndo.Text, Decimal) - CType(Me.txtMinSetOndo.Text, Decimal)) / CType(Me.txtSetOndoStep.Text, Decimal) + 1 <= 0 Then
-                Dim ret As DialogResult = DialogResult.Yes
-                ret = MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
+                MessageBoxCust.Show("計算温度が0段階以下です。再度入力して下さい。", "計算温度チェック", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
                 Return False
             End If
         Catch ex As Exception
@@ -278,7 +276,6 @@ Partial Public Class FrmMain
         If e.KeyCode = (Keys.Shift + Keys.Enter) Then
             Dim ret As Boolean = False
             If Not ret Then
-                Dim bln As Boolean = (e.Modifiers <> Keys.Shift)
                 Me.TopLevelControl.SelectNextControl(Me, False, True, True, True)
             End If
         End If
@@ -419,7 +416,6 @@ Partial Public Class FrmMain
         End If
 
         Dim openData As ClsFIO
-        Dim obj As Object = Nothing
 
         '保存ファイルのパスを設定
         Using dlg As New OpenFileDialog
@@ -443,8 +439,7 @@ Partial Public Class FrmMain
             Dim bf As New BinaryFormatter
             Using fs As New FileStream(dlg.FileName, FileMode.Open, FileAccess.Read)
                 Try
-                    obj = bf.Deserialize(fs)
-                    openData = CType(obj, ClsFIO)
+                    openData = CType(bf.Deserialize(fs), ClsFIO)
                 Catch ex As Exception
                     MessageBoxCust.Show("ファイルの読み込みに失敗しました。" & System.Environment.NewLine & _
                                         "ファイルが破損している可能性があります。", "前回入力データの読込み失敗", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -17,9 +17,6 @@ Partial Public Class FrmMain
     Private WithEvents rtxtMessage As System.Windows.Forms.RichTextBox
     Private WithEvents txtKeikanStep As Global.GasenJidoTyouryoku.TextBox_Cust
 
-    ''' <summary>
-    ''' Pi cut to five decimals as a Decimal.
-    ''' </summary>
     Public Const PAI As Decimal = 3.14159
 
 #Region "単位変換メニュー・ダイアログ"
@@ -140,15 +137,12 @@ Partial Public Class FrmMain
             ' The bound list moves back to its first row and reselects it (Mono); from there the
             ' selection can be taken off.
             Me.cmbDenryokusen.SelectedIndex = -1
-            ' Also blanks any typed text left in these two boxes.
             Me.cmbLineName.Text = ""
             Me.cmbDenryokusen.Text = ""
         End If
     End Sub
     Private Sub TaniChangeClear()
 
-        ' Clearing happens only when one of these two modes is checked; with neither checked, no
-        ' input is reset.
         If Me.rdoTandoku.Checked Then
 
             ' Only Tmax and the two wind pressures carry force units, which match the labels set

@@ -23,18 +23,11 @@ Partial Public Class FrmMain
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Try/Finally makes sure the base Dispose still runs if disposing the component container
-        ' throws, so the window handle is always released.
         Try
-            ' When disposing is False the call comes from the finalizer, and managed objects such
-            ' as the container must not be touched. The container is Nothing when the designer
-            ' added no components.
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' The base call must stay last, so the form's own resources are released after its
-            ' components.
             MyBase.Dispose(disposing)
         End Try
     End Sub
@@ -76,10 +69,6 @@ Partial Public Class FrmMain
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
 
 #Region " CONST "
-    ''' <summary>
-    ''' This is an absolute path on drive C. Windows accepts forward slashes in file paths, so the
-    ''' separators work as written.
-    ''' </summary>
     Public Const MDBFOLDER_PASS As String = "C:/PLCData/"
 
     ''' <summary>
@@ -98,23 +87,12 @@ Partial Public Class FrmMain
     ''' </summary>
     Private Const CGS_SAIDAITYOURYOKU As String = "【入力可能範囲 100～9000】"
     Private Const SI_SAIDAITYOURYOKU As String = "【入力可能範囲 1.00～90.00】"
-    ''' <summary>
-    ''' The high- and low-temperature ranges are separate constants even though their text is the
-    ''' same, so either can be changed alone.
-    ''' </summary>
     Private Const KOUONKIONDO As String = "【入力可能範囲 -50～50】"
     Private Const TEIONKIONDO As String = "【入力可能範囲 -50～50】"
-    ''' <summary>
-    ''' The CGS wind pressure has one constant per season, while SI_FUATSU serves both seasons.
-    ''' Changing the SI range changes the text for both.
-    ''' </summary>
     Private Const CGS_KOUONFUUATSU As String = "【入力可能範囲 1～200】"
     Private Const CGS_TEIONFUUATSU As String = "【入力可能範囲 1～200】"
     Private Const SI_FUATSU As String = "【入力可能範囲 0.01～2.00】"
     Private Const SEKKEISURITO As String = "【入力可能範囲 0～50】"
-    ''' <summary>
-    ''' These are bare file names with no folder.
-    ''' </summary>
     Private Const KINSEN_NAME As String = "KinsenSekou.mdb"
     Private Const POWERLINE As String = "PowerLine.mdb"
     Private Const MSGKGF As String = "CGS単位系 [ kgf ]"
