@@ -5,8 +5,6 @@ Partial Public Class FrmMain
 
     Public Function RenzokuCal_CGS(ByVal cnt As Integer, ByVal dlgCalc As dlgCalcNow) As Boolean
         Try
-            ' Reset drops columns as well as rows. Without it, the Columns.Add calls below would
-            ' fail with duplicate names on a second call.
             dtCal.Reset()            'F_cgs> 計算用データテーブル 定義（定義）
 
             dtCal.Columns.Add("DEL1", GetType(Decimal))
@@ -36,7 +34,7 @@ Partial Public Class FrmMain
             Dim strNaiyou_k As String 'K*単位用
             Dim strNaiyou_J_Keisan As String
             Dim renzokuSi As Decimal
-            Dim Ydelim() As Decimal
+            Dim stress() As Decimal
             Dim YO As Decimal
 
             If cnt = 0 Then
@@ -122,15 +120,15 @@ Partial Public Class FrmMain
                 ' 1.0, pressure 40 and diameter 20 give W1 = 0.8 and QH = sqrt(1.64) ≈ 1.281.
                 dtCal.Rows(cnt)("QH") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan)) ^ 2 + CDec(dtCal.Rows(cnt)("W1")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan))
                 dtCal.Rows(cnt)("W2") = CDec(dtCal.Rows(cnt)("低温季(風圧)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D
-                Dim middle As Decimal = (0.9D)
+                Dim hijyu As Decimal = 0.9D
                 ' π·t·(D + t) is the cross-section of a ring of thickness t around diameter D.
                 ' Example: D = 20 and t = 6 give about 490.1 before the other factors.
-                dtCal.Rows(cnt)("W3") = (middle) * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D * renzokuSi
+                dtCal.Rows(cnt)("W3") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D * renzokuSi
                 dtCal.Rows(cnt)("QL") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan)) + CDec(dtCal.Rows(cnt)("W3"))) ^ 2 + CDec(dtCal.Rows(cnt)("W2")) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan))
                 ' Example: wind speed 40 gives 1600 / 16 = 100 before the SI factor.
                 dtCal.Rows(cnt)("P3") = CDec((1 / 16) * (CDec(dtCal.Rows(cnt)("風速")) ^ 2)) * renzokuSi
-                dtCal.Rows(cnt)("W4") = CDec(((CDec(dtCal.Rows(cnt)("P3"))) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D))
-                dtCal.Rows(cnt)("W5") = CDec((middle) * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D) * renzokuSi
+                dtCal.Rows(cnt)("W4") = CDec(dtCal.Rows(cnt)("P3")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D
+                dtCal.Rows(cnt)("W5") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D * renzokuSi
                 dtCal.Rows(cnt)("QK") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + (CDec(dtCal.Rows(cnt)("W4"))) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_J_Keisan))
 
 
@@ -142,12 +140,12 @@ Partial Public Class FrmMain
                     dtCal.Rows(cnt)("Sc") = 0
                 End If
 
-                dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + CDec((CDec((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec((dtCal.Rows(cnt)("QH")))))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k)))
-                dtCal.Rows(cnt)("TEC1") = CDec((CDec(dtCal.Rows(cnt)("Ｔmax")) / (CDec(dtCal.Rows(cnt)("QH")))))
+                dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QH")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k))
+                dtCal.Rows(cnt)("TEC1") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QH"))
 
-                dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + CDec((CDec((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec((dtCal.Rows(cnt)("QL")))))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k)))
+                dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QL")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k))
 
-                dtCal.Rows(cnt)("TEC2") = CDec((CDec(dtCal.Rows(cnt)("Ｔmax")) / (CDec(dtCal.Rows(cnt)("QL")))))
+                dtCal.Rows(cnt)("TEC2") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QL"))
 
                 ReDim SR(TK) : ReDim PSW(TK) : ReDim L(TK, 10)
 
@@ -193,7 +191,7 @@ Partial Public Class FrmMain
 
                     Dim n As Integer = 1   '最初の支線はとばすため n=1をセット
 
-                    ReDim Preserve Ydelim(n)
+                    ReDim Preserve stress(n)
 
                     Dim TS As Integer     '設定温度
                     ' TS is Integer, so the Decimal bounds and step are converted to whole
@@ -220,7 +218,7 @@ Partial Public Class FrmMain
 
                         End If
 
-                        dtCal.Rows(cnt)("M3") = (CDec(CDec(dtCal.Rows(cnt)("QK")) * CDec(CDec(dtCal.Rows(cnt)("DEL1")))) ^ 2 * SR(i) ^ 2 * CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k))) / 24
+                        dtCal.Rows(cnt)("M3") = ((CDec(dtCal.Rows(cnt)("QK")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2 * SR(i) ^ 2 * CDec(dtSelectPowerLine.Rows(0)(strNaiyou_k))) / 24
                         Dim Y As Decimal = 0
                         ' DataTable column lookups ignore case here, so "k3" written above and
                         ' "K3" read here are the same column.
@@ -233,89 +231,89 @@ Partial Public Class FrmMain
                             dtCal.Rows(cnt)("Y") = FNC(Y, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
                         End While
 
-                        Dim YU As Decimal = Y - 1
-                        Dim UXD As Decimal = Y
-                        Dim SSZG As Decimal
+                        Dim YLow As Decimal = Y - 1
+                        Dim YHigh As Decimal = Y
+                        Dim YPrev As Decimal
 
                         Do
-                            dtCal.Rows(cnt)("Y1") = FNC(YU, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
-                            dtCal.Rows(cnt)("Y2") = FNC(UXD, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
-                            SSZG = YU
+                            dtCal.Rows(cnt)("Y1") = FNC(YLow, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
+                            dtCal.Rows(cnt)("Y2") = FNC(YHigh, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
+                            YPrev = YLow
                             dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y1")
-                        Loop While (YU >= UXD) OrElse (Math.Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Math.Sign(CDec(dtCal.Rows(cnt)("Y2"))))
+                        Loop While (YLow >= YHigh) OrElse (Math.Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Math.Sign(CDec(dtCal.Rows(cnt)("Y2"))))
 
                         Do
 
-                            If CDec(dtCal.Rows(cnt)("Y1")) = 0 Then Y = YU : Exit Do
-                            If CDec(dtCal.Rows(cnt)("Y2")) = 0 Then Y = UXD : Exit Do
+                            If CDec(dtCal.Rows(cnt)("Y1")) = 0 Then Y = YLow : Exit Do
+                            If CDec(dtCal.Rows(cnt)("Y2")) = 0 Then Y = YHigh : Exit Do
 
-                            Y = (YU + UXD) / 2
+                            Y = (YLow + YHigh) / 2
                             dtCal.Rows(cnt)("Y") = FNC(Y, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
 
                             ' Bisection stops on an exact zero, when the midpoint no longer moves
                             ' in Decimal precision, or when FNC gives the same value twice.
-                            If Y = SSZG Then Exit Do
+                            If Y = YPrev Then Exit Do
                             If CDec(dtCal.Rows(cnt)("Y")) = CDec(dtCal.Rows(cnt)("YO")) Then Exit Do
 
                             If Math.Sign(CDec(dtCal.Rows(cnt)("Y"))) = Math.Sign(CDec(dtCal.Rows(cnt)("Y1"))) Then
-                                YU = Y
+                                YLow = Y
                                 dtCal.Rows(cnt)("Y1") = dtCal.Rows(cnt)("Y")
                             End If
 
                             If Math.Sign(CDec(dtCal.Rows(cnt)("Y"))) = Math.Sign(CDec(dtCal.Rows(cnt)("Y2"))) Then
-                                UXD = Y
+                                YHigh = Y
                                 dtCal.Rows(cnt)("Y2") = dtCal.Rows(cnt)("Y")
                             End If
 
-                            SSZG = Y : dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y")
+                            YPrev = Y : dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y")
 
                             Do While Math.Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Math.Sign(CDec(dtCal.Rows(cnt)("Y2")))
                                 Do
-                                    dtCal.Rows(cnt)("Y1") = FNC(YU, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
-                                    dtCal.Rows(cnt)("Y2") = FNC(UXD, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
-                                    SSZG = YU : YO = CDec(dtCal.Rows(cnt)("Y1"))
+                                    dtCal.Rows(cnt)("Y1") = FNC(YLow, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
+                                    dtCal.Rows(cnt)("Y2") = FNC(YHigh, dtCal.Rows(cnt)("K3"), dtCal.Rows(cnt)("M3"))
+                                    YPrev = YLow : YO = CDec(dtCal.Rows(cnt)("Y1"))
                                     dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y1")
-                                Loop While YU >= UXD
+                                Loop While YLow >= YHigh
                             Loop
                         Loop
 
-                        ' Index n follows the temperature order, matching Jus below.
-                        Ydelim(n) = Y         'delimとる
-                        n = n + 1             '配列 Ydelimの要素数を加える
+                        ' Index n follows the temperature order, matching ondoNo below.
+                        stress(n) = Y
+                        n = n + 1             '配列 stressの要素数を加える
 
-                        ReDim Preserve Ydelim(n)
+                        ReDim Preserve stress(n)
 
                     Next TS
 
-                    ' Ydelim holds one stress per temperature for the whole section, so every span
+                    ' stress holds one value per temperature for the whole section, so every span
                     ' k..i reuses it with its own length.
                     For n = k To i
 
-                        Dim Jus As Integer = 1
+                        Dim ondoNo As Integer = 1
                         For TS = dtCal.Rows(cnt)("設定温度(MIN)") To dtCal.Rows(cnt)("設定温度(MAX)") Step dtCal.Rows(cnt)("設定温度(STEP)")
 
-                            ReDim Preserve RenOndo(Jus)
-                            RenOndo(Jus) = TS
+                            ReDim Preserve RenOndo(ondoNo)
+                            RenOndo(ondoNo) = TS
 
-                            T_cgs(n, Jus) = Ydelim(Jus) * CDec(dtSelectPowerLine.Rows(0)("合計断面積"))
+                            T_cgs(n, ondoNo) = stress(ondoNo) * CDec(dtSelectPowerLine.Rows(0)("合計断面積"))
                             ' Tension rounds to 0.1, and sag and length round to 0.01, with halves
                             ' going away from zero.
-                            T_cgs(n, Jus) = Math.Round(T_cgs(n, Jus) * 10, 0, MidpointRounding.AwayFromZero) / 10  '四捨五入
+                            T_cgs(n, ondoNo) = Math.Round(T_cgs(n, ondoNo) * 10, 0, MidpointRounding.AwayFromZero) / 10  '四捨五入
                             ' Parabolic sag at this temperature's stress. Example: DEL1·QK = 0.01,
                             ' span 200 and stress 5 give 0.01·40000 / 40 = 10.
-                            D_cgs(n, Jus) = (CDec(dtCal.Rows(cnt)("DEL1")) * CDec(dtCal.Rows(cnt)("QK"))) * (S_cgs(n) ^ 2) / (8 * Ydelim(Jus))
-                            D_cgs(n, Jus) = Math.Round(D_cgs(n, Jus) * 100, 0, MidpointRounding.AwayFromZero) / 100  '四捨五入
+                            D_cgs(n, ondoNo) = (CDec(dtCal.Rows(cnt)("DEL1")) * CDec(dtCal.Rows(cnt)("QK"))) * (S_cgs(n) ^ 2) / (8 * stress(ondoNo))
+                            D_cgs(n, ondoNo) = Math.Round(D_cgs(n, ondoNo) * 100, 0, MidpointRounding.AwayFromZero) / 100  '四捨五入
 
                             ' A zero span leaves L at 0 from the ReDim above.
                             If S_cgs(n) <> 0 Then
                                 ' Length with sag, plus the height difference to the next support,
                                 ' H(n + 1). Example: span 200, sag 4 and H = 10 give about 200.213
                                 ' + 0.25 ≈ 200.46.
-                                L(n, Jus) = S_cgs(n) * (1 + 8 * (CDec(D_cgs(n, Jus) / S_cgs(n))) ^ 2 / 3) + (H((n + 1)) ^ 2 / (2 * S_cgs(n)))
+                                L(n, ondoNo) = S_cgs(n) * (1 + 8 * (D_cgs(n, ondoNo) / S_cgs(n)) ^ 2 / 3) + (H((n + 1)) ^ 2 / (2 * S_cgs(n)))
                             End If
 
-                            L(n, Jus) = Math.Round(L(n, Jus) * 100, 0, MidpointRounding.AwayFromZero) / 100  '四捨五入
-                            Jus = Jus + 1
+                            L(n, ondoNo) = Math.Round(L(n, ondoNo) * 100, 0, MidpointRounding.AwayFromZero) / 100  '四捨五入
+                            ondoNo = ondoNo + 1
 
                         Next TS
 
@@ -328,13 +326,11 @@ Partial Public Class FrmMain
                 End While
 
             Else
-                ' Missing input returns False with no message here. The Finally block still
-                ' disposes the dialog.
+                ' Missing input returns False with no message here.
                 Exit Function
             End If
 
         Catch ex As Exception
-            ' Any failed conversion or calculation above ends here, and the report is not shown.
             Gslsn08.Win.Forms.MessageBoxCust.Show("入力項目の値が正しくありません、再度入力して下さい。", "入力項目の値確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return (False)
         Finally
@@ -342,17 +338,16 @@ Partial Public Class FrmMain
         End Try
 
 
-        Dim tst As New FrmActiveReport
+        Dim frmReport As New FrmActiveReport
 
-        ' Report errors are swallowed, and True is still returned.
         Try
-            tst.ServeRepName("弛度張力計算検討結果(連続径間)")
-            tst.ShowInTaskbar = False
-            tst.ShowDialog()
+            frmReport.ServeRepName("弛度張力計算検討結果(連続径間)")
+            frmReport.ShowInTaskbar = False
+            frmReport.ShowDialog()
 
         Catch exRef As Exception
         Finally
-            tst.Dispose()
+            frmReport.Dispose()
         End Try
 
         Return (True)

@@ -22,7 +22,7 @@ Partial Public Class FrmMain
         Dim i As Integer, j As Integer, k As Integer, a As Integer
 
         Dim wkS As Decimal
-        Dim Mk As Decimal
+        Dim wkS3 As Decimal
         Dim wkH As Decimal
 
         Dim SINO() As Decimal
@@ -35,13 +35,11 @@ Partial Public Class FrmMain
 
         '単位重量  0:cgs単位系  1:SI単位系
         Dim TANI As Decimal
-        Dim YOUSURYO As Decimal
+        Dim KEISU As Decimal
         Dim TANISTR As String
-        Dim wkYOUSOSUU As String
+        Dim DANSEISTR As String
 
         Try
-            ' Reset also drops the columns, so the Columns.Add calls do not collide on a repeat
-            ' run.
             dtCal.Reset()
 
             dtCal.Columns.Add("DEL1", GetType(Decimal))
@@ -73,15 +71,15 @@ Partial Public Class FrmMain
                 TANI = 9.80665D
 
                 TANISTR = "重量"
-                wkYOUSOSUU = "弾性係数_CGS"
-                YOUSURYO = 1
+                DANSEISTR = "弾性係数_CGS"
+                KEISU = 1
 
             Else
                 TANI = 1
 
                 TANISTR = "重量_SI"
-                wkYOUSOSUU = "弾性係数_SI"
-                YOUSURYO = 9.80665D
+                DANSEISTR = "弾性係数_SI"
+                KEISU = 9.80665D
 
             End If
 
@@ -176,22 +174,22 @@ Partial Public Class FrmMain
             ' Ratio of the resultant of weight and wind load to bare weight; it is always >= 1.
             dtCal.Rows(cnt)("QH") = Math.Sqrt(CDec(dtSelectPowerLine.Rows(0)(TANISTR)) ^ 2 + CDec(dtCal.Rows(cnt)("W1")) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(TANISTR))
 
-            dtCal.Rows(cnt)("W2") = CDec(dtCal.Rows(cnt)("低温季(風圧)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")))) * 0.001D
+            dtCal.Rows(cnt)("W2") = CDec(dtCal.Rows(cnt)("低温季(風圧)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D
 
             HIJU = 0.9D
 
             ' Ring area of ice t thick around diameter d is pi * t * (d + t). For d = 20 and t = 6
-            ' this is 490 mm2, giving 0.441 before YOUSURYO.
-            dtCal.Rows(cnt)("W3") = (HIJU * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")))) * 0.001D * YOUSURYO
+            ' this is 490 mm2, giving 0.441 before KEISU.
+            dtCal.Rows(cnt)("W3") = (HIJU * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")))) * 0.001D * KEISU
 
             dtCal.Rows(cnt)("QL") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(TANISTR)) + CDec(dtCal.Rows(cnt)("W3"))) ^ 2 + CDec(dtCal.Rows(cnt)("W2")) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(TANISTR))
 
-            ' 0.0625 is 1/16, so a wind speed of 40 gives 100 before YOUSURYO.
-            dtCal.Rows(cnt)("P3") = CDec(0.0625 * CDec(dtCal.Rows(cnt)("風速")) ^ 2) * YOUSURYO
+            ' 0.0625 is 1/16, so a wind speed of 40 gives 100 before KEISU.
+            dtCal.Rows(cnt)("P3") = CDec(0.0625 * CDec(dtCal.Rows(cnt)("風速")) ^ 2) * KEISU
 
-            dtCal.Rows(cnt)("W4") = CDec(dtCal.Rows(cnt)("P3")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")))) * 0.001D
+            dtCal.Rows(cnt)("W4") = CDec(dtCal.Rows(cnt)("P3")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D
 
-            dtCal.Rows(cnt)("W5") = (HIJU * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")))) * 0.001D * YOUSURYO
+            dtCal.Rows(cnt)("W5") = (HIJU * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")))) * 0.001D * KEISU
 
             dtCal.Rows(cnt)("QK") = Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(TANISTR)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2) / CDec(dtSelectPowerLine.Rows(0)(TANISTR))
 
@@ -213,11 +211,11 @@ Partial Public Class FrmMain
             End If
 
             'TC1
-            dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + CDec(((CDec(dtCal.Rows(cnt)("F1")) * (1 - (1 / CDec(dtCal.Rows(cnt)("QH"))))) / (CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU)))))
+            dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - (1 / CDec(dtCal.Rows(cnt)("QH"))))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))
             'TEC1
             dtCal.Rows(cnt)("TEC1") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QH"))
             'TC2
-            dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + CDec(((CDec(dtCal.Rows(cnt)("F1")) * (1 - (1 / CDec(dtCal.Rows(cnt)("QL"))))) / (CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU)))))
+            dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - (1 / CDec(dtCal.Rows(cnt)("QL"))))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))
             'TEC2
             dtCal.Rows(cnt)("TEC2") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QL"))
 
@@ -230,13 +228,13 @@ Partial Public Class FrmMain
             k = 1
             For j = 1 To (TK - 1) Step 1
                 wkS = 0
-                Mk = 0
+                wkS3 = 0
                 ' TKS(j + 1) = 0 joins the next span to the same section. Spans k..j share one
                 ' ruling span and one stress per temperature.
                 While TKS(j + 1) = 0
                     wkS = wkS + S_cgs(j)
 
-                    Mk = Mk + S_cgs(j) ^ 3
+                    wkS3 = wkS3 + S_cgs(j) ^ 3
 
 
                     If j + 1 = TK Then
@@ -258,13 +256,13 @@ Partial Public Class FrmMain
                 ' span in the loop above.
                 If TKS(j + 1) <> 0 Then
                     wkS = wkS + S_cgs(j)
-                    Mk = Mk + S_cgs(j) ^ 3
+                    wkS3 = wkS3 + S_cgs(j) ^ 3
                 End If
 
                 For i = k To j
                     ' Ruling span is sqrt(sum of s^3 / sum of s). For spans of 200 and 300 this is
                     ' sqrt(35000000 / 500) = 264.6.
-                    SR(i) = Math.Sqrt(CDec(Mk / wkS))
+                    SR(i) = Math.Sqrt(wkS3 / wkS)
 
 
 
@@ -284,22 +282,22 @@ Partial Public Class FrmMain
                         ' "k3" reaches the "K3" column because DataTable column lookup ignores
                         ' case when only one column matches; FNC below reads the same value as
                         ' "K3".
-                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
-                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))))
+                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
+                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))))
 
                     ElseIf SR(j) > CDec(dtCal.Rows(cnt)("Sc")) Then
 
                         ' A ruling span longer than Sc uses the high-season state (QH and the high
                         ' temperature). Shorter spans use the low-season state.
-                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QH")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
-                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("高温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))))
+                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QH")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
+                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("高温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))))
                     Else
-                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
-                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))))
+                        dtCal.Rows(cnt)("k3") = CDec(dtCal.Rows(cnt)("F1")) - (((CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))) / (24 * ((CDec(dtCal.Rows(cnt)("F1"))) ^ 2)))
+                        dtCal.Rows(cnt)("k3") = -(CDec(dtCal.Rows(cnt)("k3")) - (CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))))
                     End If
 
                     '長期許容張力(滑輪)
-                    dtCal.Rows(cnt)("M3") = ((CDec(dtCal.Rows(cnt)("QK")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(wkYOUSOSUU))) / 24
+                    dtCal.Rows(cnt)("M3") = ((CDec(dtCal.Rows(cnt)("QK")) * CDec(dtCal.Rows(cnt)("DEL1"))) ^ 2) * (SR(j) ^ 2) * (CDec(dtSelectPowerLine.Rows(0)(DANSEISTR))) / 24
 
                     '昇順なので、最小値の場合　y=0　を求める。
                     wkH = 0
@@ -461,9 +459,6 @@ NEWRAP:
             Next
 
         Catch ex As Exception
-            ' Any exception in the calculation ends here, including text that will not parse, a
-            ' zero divisor or an index overflow. The Finally still disposes dlgCalc, including on
-            ' the early return after the input check.
             Gslsn08.Win.Forms.MessageBoxCust.Show("入力項目の値が正しくありません、再度入力して下さい。", _
                                                   "入力項目の値確認", System.Windows.Forms.MessageBoxButtons.OK, _
                                                   System.Windows.Forms.MessageBoxIcon.Warning)
@@ -478,8 +473,6 @@ NEWRAP:
 
         'アクティブレポート実行
         ofrmActiveReport = New FrmActiveReport
-        ' Report errors are swallowed. The function still returns True once the calculation has
-        ' succeeded.
         Try
 
 

@@ -11,23 +11,21 @@ Partial Public Class FrmMain
         Dim J As Integer
         Dim K_cgs As Decimal
         Dim KI_cgs As Decimal
-        Dim WK_v As Decimal
+        Dim keisu As Decimal
         Dim A_cgs As Decimal()
         Dim intCnt As Integer
-        Dim strWK As String
-        Dim strSekisu As String
+        Dim weightCol As String
+        Dim eiColName As String
         Dim intNum As Integer
-        Dim X As Decimal
+        Dim hijyu As Decimal
         Dim AI As Decimal
         Dim XI As Decimal
         Dim X_v As Decimal
         Dim Z As Decimal
-        Dim J1_cgs As Decimal
+        Dim prevJ As Decimal
 
         Try
-            ' Reset drops columns as well as rows, so the schema is rebuilt on every call. Both
-            ' rows are added so Rows(cnt) exists; only row cnt is filled, and a cnt above 1 throws
-            ' at the first write and ends in the catch.
+            ' Both rows are added so that Rows(cnt) exists; only row cnt is filled.
             dtCal.Reset()
 
             intCnt = 0
@@ -80,18 +78,18 @@ Partial Public Class FrmMain
             XI = 0
             Z = 0
             A_cgs = Nothing
-            J1_cgs = 0
+            prevJ = 0
 
             If cnt = 0 Then
                 ' cnt 0 selects the CGS columns with factor 1; any other value selects the SI
                 ' columns and scales by 9.80665, the kgf-to-newton factor.
-                WK_v = 1
-                strWK = "重量"
-                strSekisu = "弾性係数_CGS"
+                keisu = 1
+                weightCol = "重量"
+                eiColName = "弾性係数_CGS"
             Else
-                WK_v = 9.80665D
-                strWK = "重量_SI"
-                strSekisu = "弾性係数_SI"
+                keisu = 9.80665D
+                weightCol = "重量_SI"
+                eiColName = "弾性係数_SI"
             End If
 
             ' Returns False without a message from here and without showing the report.
@@ -102,7 +100,7 @@ Partial Public Class FrmMain
             strTyuusyaku = Me.TxtTyuusyaku.Text
 
             ' In SI the entered maximum tension is scaled too: 1000 becomes 9806.65.
-            dtCal.Rows(cnt)("Ｔmax") = CDec(Me.txtTmax.Text) * WK_v
+            dtCal.Rows(cnt)("Ｔmax") = CDec(Me.txtTmax.Text) * keisu
 
             dtCal.Rows(cnt)("高温季(温度)") = CDec(Me.txtKouonkiOndo.Text)
             If cnt = 0 Then
@@ -133,7 +131,7 @@ Partial Public Class FrmMain
             dtCal.Rows(cnt)("着氷雪厚さ(計算)") = CDec(Me.txtKeisanSurito.Text)
 
             '2009/03/19 DEL1の計算に係る変更 MIN⇒始まり
-            dtCal.Rows(cnt)("DEL1") = CDec(dtSelectPowerLine.Rows(0)(strWK)) / CDec(dtSelectPowerLine.Rows(0)("合計断面積"))
+            dtCal.Rows(cnt)("DEL1") = CDec(dtSelectPowerLine.Rows(0)(weightCol)) / CDec(dtSelectPowerLine.Rows(0)("合計断面積"))
             '2009/03/19 DEL1の計算に係る変更 MIN⇒終わり
 
 
@@ -142,23 +140,23 @@ Partial Public Class FrmMain
             dtCal.Rows(cnt)("W1") = CDec(dtCal.Rows(cnt)("高温季(風圧)")) * CDec(dtSelectPowerLine.Rows(0)("直径")) * 0.001D
             ' Ratio of the resultant of weight and wind load to the weight alone, never below 1:
             ' weight 1.0 with W1 0.75 gives 1.25.
-            dtCal.Rows(cnt)("QH") = (System.Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strWK)) ^ 2 + CDec(dtCal.Rows(cnt)("W1")) ^ 2))) / CDec(dtSelectPowerLine.Rows(0)(strWK))
+            dtCal.Rows(cnt)("QH") = (System.Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(weightCol)) ^ 2 + CDec(dtCal.Rows(cnt)("W1")) ^ 2))) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
 
             ' Wind acts on the iced diameter, the diameter plus twice the thickness.
             dtCal.Rows(cnt)("W2") = CDec(dtCal.Rows(cnt)("低温季(風圧)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D
-            X = 0.9D
+            hijyu = 0.9D
             ' π·t·(d+t) is the area of a ring of thickness t around diameter d; d 20 and t 6 give
-            ' 490.09, and times X and 0.001 give 0.441.
-            dtCal.Rows(cnt)("W3") = X * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D * WK_v
-            dtCal.Rows(cnt)("QL") = (Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strWK)) + CDec(dtCal.Rows(cnt)("W3"))) ^ 2 + CDec(dtCal.Rows(cnt)("W2")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(strWK))
+            ' 490.09, and times hijyu and 0.001 give 0.441.
+            dtCal.Rows(cnt)("W3") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)"))) * 0.001D * keisu
+            dtCal.Rows(cnt)("QL") = (Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(weightCol)) + CDec(dtCal.Rows(cnt)("W3"))) ^ 2 + CDec(dtCal.Rows(cnt)("W2")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
 
             '2009/03/19 風圧荷重の計算に係る変更 MIN⇒始まり
-            dtCal.Rows(cnt)("P3") = CDec(0.0625 * CDec(dtCal.Rows(cnt)("風速")) ^ 2) * WK_v
+            dtCal.Rows(cnt)("P3") = CDec(0.0625 * CDec(dtCal.Rows(cnt)("風速")) ^ 2) * keisu
             '2009/03/19 風圧荷重の計算に係る変更 MIN⇒終わり
 
             dtCal.Rows(cnt)("W4") = CDec(dtCal.Rows(cnt)("P3")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D
-            dtCal.Rows(cnt)("W5") = X * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D * WK_v
-            dtCal.Rows(cnt)("QK") = (Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(strWK)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(strWK))
+            dtCal.Rows(cnt)("W5") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D * keisu
+            dtCal.Rows(cnt)("QK") = (Math.Sqrt((CDec(dtSelectPowerLine.Rows(0)(weightCol)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
 
             ' QL equal to QH takes the Else branch, since the low season then governs every span.
             ' A high-season temperature below the low-season one puts a negative value under the
@@ -171,16 +169,16 @@ Partial Public Class FrmMain
             End If
 
 
-            dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QH")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strSekisu))
+            dtCal.Rows(cnt)("TC1") = CDec(dtCal.Rows(cnt)("高温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QH")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(eiColName))
             dtCal.Rows(cnt)("TEC1") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QH"))
-            dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QL")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(strSekisu))
+            dtCal.Rows(cnt)("TC2") = CDec(dtCal.Rows(cnt)("低温季(温度)")) + ((CDec(dtCal.Rows(cnt)("F1")) * (1 - 1 / CDec(dtCal.Rows(cnt)("QL")))) / CDec(dtSelectPowerLine.Rows(0)("線膨張係数"))) / CDec(dtSelectPowerLine.Rows(0)(eiColName))
             dtCal.Rows(cnt)("TEC2") = CDec(dtCal.Rows(cnt)("Ｔmax")) / CDec(dtCal.Rows(cnt)("QL"))
 
             If J = 0 Then
                 ' Index of the last span: MIN 100, MAX 320, STEP 50 gives J = 4, so spans 100 to
                 ' 300 land in rows 0 to 4, the same count the span loop runs. A zero step throws
                 ' here, before any loop starts.
-                J = CInt(Math.Truncate(CDec(CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))))
+                J = CInt(Math.Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))))
 
                 ' The 2-D arrays are made anew: ReDim Preserve may change only their last
                 ' dimension, and the slots the sheet reads are written again below.
@@ -195,11 +193,11 @@ Partial Public Class FrmMain
 
             End If
 
-            J1_cgs = CDec(J)
+            prevJ = CDec(J)
 
-            J = CInt(Math.Truncate(CDec(CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))))
+            J = CInt(Math.Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))))
 
-            If CDec(J) <> J1_cgs Then
+            If CDec(J) <> prevJ Then
                 ReDim Preserve S_cgs(J)
                 ReDim Preserve T_cgs(J, 10)
                 ReDim Preserve D_cgs(J, 10)
@@ -224,19 +222,19 @@ Partial Public Class FrmMain
                     ' spans longer than Sc use the high-season state (QH) and its temperature
                     ' instead.
                     If CDec(dtCal.Rows(cnt)("Sc")) = 0 Then
-                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(strSekisu))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
-                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(strSekisu)))
+                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1")), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(eiColName))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
+                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(eiColName)))
                     ElseIf S_cgs(intCnt) > CDec(dtCal.Rows(cnt)("Sc")) Then
-                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(CDec(dtCal.Rows(cnt)("QH")) * CDec(dtCal.Rows(cnt)("DEL1"))), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(strSekisu))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
-                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("高温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(strSekisu)))
+                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(dtCal.Rows(cnt)("QH")) * CDec(dtCal.Rows(cnt)("DEL1")), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(eiColName))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
+                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("高温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(eiColName)))
                     Else
-                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1"))), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(strSekisu))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
-                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(strSekisu)))
+                        dtCal.Rows(cnt)("K3") = CDbl(CDec(dtCal.Rows(cnt)("F1"))) - Math.Pow(CDec(dtCal.Rows(cnt)("QL")) * CDec(dtCal.Rows(cnt)("DEL1")), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(eiColName))) / (24 * Math.Pow(CDec(dtCal.Rows(cnt)("F1")), 2))
+                        dtCal.Rows(cnt)("K3") = -(CDec(dtCal.Rows(cnt)("K3")) - CDec(dtSelectPowerLine.Rows(0)("線膨張係数")) * (KI_cgs - CDec(dtCal.Rows(cnt)("低温季(温度)"))) * CDec(dtSelectPowerLine.Rows(0)(eiColName)))
                     End If
 
                     ' K3 and M3 are rebuilt for each span and temperature and passed with X_v to
                     ' FNC; only the root X_v is kept.
-                    dtCal.Rows(cnt)("M3") = Math.Pow(CDec(CDec(dtCal.Rows(cnt)("QK")) * CDec(dtCal.Rows(cnt)("DEL1"))), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(strSekisu))) / 24
+                    dtCal.Rows(cnt)("M3") = Math.Pow(CDec(dtCal.Rows(cnt)("QK")) * CDec(dtCal.Rows(cnt)("DEL1")), 2) * Math.Pow(S_cgs(intCnt), 2) * CDbl(CDec(dtSelectPowerLine.Rows(0)(eiColName))) / 24
 
                     X_v = 0
 
@@ -359,7 +357,6 @@ Partial Public Class FrmMain
             Next
 
         Catch ex As Exception
-            ' Any failure in the calculation lands here; the report is not shown.
             Gslsn08.Win.Forms.MessageBoxCust.Show("入力項目の値が正しくありません、再度入力して下さい。", "入力項目の値確認", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Return False
 
@@ -378,7 +375,6 @@ Partial Public Class FrmMain
             frmReport.Dispose()
 
         End Try
-        ' True is returned even when the report fails, since that catch is empty.
         Return True
 
     End Function

@@ -14,9 +14,8 @@ Partial Public Class FrmMain
     ''' <param name="cnt">  SI、CGSの切り分け </param>
     Public Function TandokuCal_SI(ByVal cnt As Integer) As Boolean
         ' cnt picks both the unit system and the dtCal row. 0 is CGS and uses row 0. SI must pass
-        ' 1, since only two rows exist and the SI sag reads row 1. If NyuuryokuNullCheck fails,
-        ' the function returns False without a message or report.
-        Dim Sc_num As Integer
+        ' 1, since only two rows exist and the SI sag reads row 1.
+        Dim lastSpan As Integer
         Dim Cnt0_n As Integer
         Dim Cnt0_m As Integer
 
@@ -75,21 +74,21 @@ Partial Public Class FrmMain
 
             Dim i As Decimal
             Dim k As Decimal
-            Dim CNT_num As Decimal
+            Dim prevLastSpan As Decimal
             Dim TABLE_FO() As Decimal
-            Dim cnt_a As Decimal
-            Dim cnt1 As Decimal
-            Dim cnt2 As Decimal
+            Dim lowX As Decimal
+            Dim highX As Decimal
+            Dim prevX As Decimal
 
             Cnt0_n = 0
             i = 0
             Cnt0_m = 0
             k = 0
-            cnt_a = 0
-            cnt1 = 0
-            cnt2 = 0
+            lowX = 0
+            highX = 0
+            prevX = 0
             TABLE_FO = Nothing
-            CNT_num = 0
+            prevLastSpan = 0
             'CGSの場合
             If cnt = 0 Then
                 gako = 9.80665D
@@ -159,7 +158,7 @@ Partial Public Class FrmMain
             hijyu = 0.9D
             ' Ice load per length with specific gravity 0.9. Thickness 6 on diameter 10 gives 0.9
             ' × 3.14159 × 6 × 16 × 0.001 ≈ 0.2714, then times keisu.
-            dtCal.Rows(cnt)("W3") = hijyu * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * ((CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")))) * 0.001D * keisu
+            dtCal.Rows(cnt)("W3") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")) * ((CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(設計)")))) * 0.001D * keisu
 
             dtCal.Rows(cnt)("QL") = Sqrt(((CDec(dtSelectPowerLine.Rows(0)(weightCol)) + CDec(dtCal.Rows(cnt)("W3"))) ^ 2 + CDec(dtCal.Rows(cnt)("W2")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
             ' Wind speed 40 gives 0.0625 × 1600 = 100 in CGS, and about 980.7 in SI after keisu.
@@ -167,7 +166,7 @@ Partial Public Class FrmMain
 
             dtCal.Rows(cnt)("W4") = CDec(dtCal.Rows(cnt)("P3")) * (CDec(dtSelectPowerLine.Rows(0)("直径")) + 2 * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)"))) * 0.001D
 
-            dtCal.Rows(cnt)("W5") = hijyu * 3.14159D * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * ((CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")))) * 0.001D * keisu
+            dtCal.Rows(cnt)("W5") = hijyu * PAI * CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")) * ((CDec(dtSelectPowerLine.Rows(0)("直径")) + CDec(dtCal.Rows(cnt)("着氷雪厚さ(計算)")))) * 0.001D * keisu
 
             dtCal.Rows(cnt)("QK") = Sqrt(((CDec(dtSelectPowerLine.Rows(0)(weightCol)) + CDec(dtCal.Rows(cnt)("W5"))) ^ 2 + CDec(dtCal.Rows(cnt)("W4")) ^ 2)) / CDec(dtSelectPowerLine.Rows(0)(weightCol))
 
@@ -186,33 +185,33 @@ Partial Public Class FrmMain
 
             '径間長(MIN)～(MAX)のループ数を求める
 
-            If Sc_num = 0 Then
+            If lastSpan = 0 Then
                 ' Counts the span steps after the first, truncated. MIN 100, MAX 320, STEP 50
                 ' gives 4, so indices 0 to 4 hold spans 100 to 300, matching the For loop below. A
                 ' STEP of 0 raises a divide-by-zero, which the Catch below handles.
-                Sc_num = Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)")))
-                ReDim Preserve S_cgs(Sc_num)
+                lastSpan = Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)")))
+                ReDim Preserve S_cgs(lastSpan)
                 ' The second bound of 10 allows at most ten temperature steps, because column 0 is
                 ' never used. For example, -10 to 40 step 5 gives eleven steps and lands in the
                 ' Catch. These arrays are made anew, since ReDim Preserve can resize only the last
                 ' dimension and the slots the sheet reads are written again below.
-                ReDim T_cgs(Sc_num, 10)
-                ReDim D_cgs(Sc_num, 10)
-                ReDim T_si(Sc_num, 10)
-                ReDim D_si(Sc_num, 10)
+                ReDim T_cgs(lastSpan, 10)
+                ReDim D_cgs(lastSpan, 10)
+                ReDim T_si(lastSpan, 10)
+                ReDim D_si(lastSpan, 10)
             End If
 
-            CNT_num = Sc_num
+            prevLastSpan = lastSpan
 
-            Sc_num = Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)")))
+            lastSpan = Truncate((CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) - CDec(dtCal.Rows(cnt)("設定径間長(MIN)"))) / CDec(dtCal.Rows(cnt)("設定径間長(STEP)")))
 
-            If Sc_num <> CNT_num Then
+            If lastSpan <> prevLastSpan Then
 
-                ReDim Preserve S_cgs(Sc_num)
-                ReDim Preserve T_cgs(Sc_num, 10)
-                ReDim Preserve D_cgs(Sc_num, 10)
-                ReDim Preserve T_si(Sc_num, 10)
-                ReDim Preserve D_si(Sc_num, 10)
+                ReDim Preserve S_cgs(lastSpan)
+                ReDim Preserve T_cgs(lastSpan, 10)
+                ReDim Preserve D_cgs(lastSpan, 10)
+                ReDim Preserve T_si(lastSpan, 10)
+                ReDim Preserve D_si(lastSpan, 10)
             End If
 
             For i = CDec(dtCal.Rows(cnt)("設定径間長(MIN)")) To CDec(dtCal.Rows(cnt)("設定径間長(MAX)")) Step CDec(dtCal.Rows(cnt)("設定径間長(STEP)"))
@@ -247,35 +246,35 @@ Partial Public Class FrmMain
                         dtCal.Rows(cnt)("Y") = FNC(P1, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
                     Loop
 
-                    cnt_a = P1 - 1
-                    cnt1 = P1
+                    lowX = P1 - 1
+                    highX = P1
 
                     ' Evaluates both ends of the bracket. It repeats only while the ends share a
                     ' sign. When P1 > 0 the scan avoids that, since Y1 ≤ 0 and Y2 > 0.
                     Do
-                        dtCal.Rows(cnt)("Y1") = FNC(cnt_a, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
-                        dtCal.Rows(cnt)("Y2") = FNC(cnt1, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
-                        'cnt2初期化
-                        cnt2 = cnt_a
+                        dtCal.Rows(cnt)("Y1") = FNC(lowX, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
+                        dtCal.Rows(cnt)("Y2") = FNC(highX, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
+                        'prevX初期化
+                        prevX = lowX
                         dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y1")
-                    Loop While cnt_a >= cnt1 OrElse Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Sign(CDec(dtCal.Rows(cnt)("Y2")))
+                    Loop While lowX >= highX OrElse Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Sign(CDec(dtCal.Rows(cnt)("Y2")))
 
                     ' Bisection on Decimal values. An exact zero at either end stops the search at
-                    ' once. cnt2 and YO hold the previous midpoint and its value. The search also
+                    ' once. prevX and YO hold the previous midpoint and its value. The search also
                     ' stops when the midpoint no longer moves at Decimal precision, or when Y
                     ' repeats.
                     Do
                         If CDec(dtCal.Rows(cnt)("Y1")) = 0 Then
-                            P1 = cnt_a
+                            P1 = lowX
                             Exit Do
                         ElseIf CDec(dtCal.Rows(cnt)("Y2")) = 0 Then
-                            P1 = cnt1
+                            P1 = highX
                             Exit Do
                         End If
-                        P1 = (cnt_a + cnt1) / 2
+                        P1 = (lowX + highX) / 2
                         dtCal.Rows(cnt)("Y") = FNC(P1, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
 
-                        If P1 = cnt2 Then ' cnt2を関数から抜ける為の判定変更
+                        If P1 = prevX Then ' 前回の中点と同じなら抜ける
                             Exit Do
                         End If
 
@@ -284,30 +283,30 @@ Partial Public Class FrmMain
                         End If
 
                         ' Whichever end has the same sign as Y moves to P1. If Y is exactly 0,
-                        ' neither end moves, so the next midpoint equals cnt2 and the loop ends
+                        ' neither end moves, so the next midpoint equals prevX and the loop ends
                         ' with that root.
                         If Sign(CDec(dtCal.Rows(cnt)("Y"))) = Sign(CDec(dtCal.Rows(cnt)("Y1"))) Then
-                            cnt_a = P1
+                            lowX = P1
                             dtCal.Rows(cnt)("Y1") = dtCal.Rows(cnt)("Y")
                         End If
 
                         If Sign(CDec(dtCal.Rows(cnt)("Y"))) = Sign(CDec(dtCal.Rows(cnt)("Y2"))) Then
-                            cnt1 = P1
+                            highX = P1
                             dtCal.Rows(cnt)("Y2") = dtCal.Rows(cnt)("Y")
                         End If
 
-                        cnt2 = P1
+                        prevX = P1
                         dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y")
 
                         Do While Sign(CDec(dtCal.Rows(cnt)("Y1"))) = Sign(CDec(dtCal.Rows(cnt)("Y2")))
                             Do
-                                dtCal.Rows(cnt)("Y1") = FNC(cnt_a, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
-                                dtCal.Rows(cnt)("Y2") = FNC(cnt1, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
+                                dtCal.Rows(cnt)("Y1") = FNC(lowX, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
+                                dtCal.Rows(cnt)("Y2") = FNC(highX, CDec(dtCal.Rows(cnt)("K3")), CDec(dtCal.Rows(cnt)("M3")))
 
-                                'cnt2初期化
-                                cnt2 = cnt_a
+                                'prevX初期化
+                                prevX = lowX
                                 dtCal.Rows(cnt)("YO") = dtCal.Rows(cnt)("Y1")
-                            Loop While cnt_a >= cnt1
+                            Loop While lowX >= highX
                         Loop
                     Loop
                     ' TABLE_FO is used from index 1 and grown one slot ahead, so index 0 and the
@@ -349,16 +348,12 @@ Partial Public Class FrmMain
                 Cnt0_n = Cnt0_n + 1
             Next i
         Catch ex As Exception
-            ' Any exception above ends here, including text that CDec cannot parse. The report is
-            ' not shown, and the tables may be partly filled.
             MessageBoxCust.Show("入力値が正しくありません、再度入力して下さい。", "入力項目の値確認", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return False
         End Try
 
         Dim frm As New FrmActiveReport
 
-        ' Errors from the report are swallowed and the form is always disposed. The function still
-        ' returns True.
         Try
             frm.ServeRepName("弛度張力計算検討結果(単独径間)")
             frm.ShowInTaskbar = False
