@@ -24,7 +24,7 @@ Public Class FrmActiveReport
 
 #Region "各種設定"
 
-    Private Sub ActRptForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub FrmActiveReport_Load(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         ' ServeRepName must be called before the form loads, because Load copies ReportName into
         ' the title only once.
         Me.Text = ReportName
@@ -39,11 +39,8 @@ Public Class FrmActiveReport
         If FrmMain.rdoTandoku.Checked Then
             report1 = New rptTandoku
             Try
-                ' Run must finish before its Document is handed to the viewer.
                 report1.Run()
                 Me.Viewer1.Document = report1.Document
-                ' Exit Sub stops the continuous branch from also running. The Finally block still
-                ' runs.
                 Exit Sub
             Catch ex As Exception
                 MessageBoxCust.Show(ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -108,7 +105,6 @@ Public Class FrmActiveReport
                                 End If
             End Select
         Catch ex As Exception
-            ' Shows the full exception text, not just the message.
             MessageBoxCust.Show(ex.ToString())
         End Try
     End Sub
@@ -120,7 +116,7 @@ Public Class FrmActiveReport
     Private Sub PdfExportTandoku()
         '保存ダイアログを表示
         Dim sfd As New SaveFileDialog
-        Dim htmlExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
+        Dim pdfExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
         Dim _rpt As rptTandoku
         _rpt = report1
         Dim FileName As String = ""
@@ -137,23 +133,20 @@ Public Class FrmActiveReport
                 ' in parentheses. The time of day is dropped.
                 .FileName = FileName & "(" & DateTime.Now.Date.ToString("yyyyMMdd") & ")"
 
-                ' On cancel, nothing is exported and no confirmation is shown. The Finally block
-                ' still runs.
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                     'デフォルトの設定でエクスポートする
-                    htmlExporter.Export(_rpt.Document, .FileName)
+                    pdfExporter.Export(_rpt.Document, .FileName)
                 Else
                     Exit Sub
                 End If
             End With
         Catch ex As Exception
             MessageBoxCust.Show("PDFのエクスポートに失敗しました。" & vbCrLf & vbCrLf & ex.Message, "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' Returning here skips the success message below.
             Exit Sub
         Finally
             sfd.Dispose()
             _rpt.Dispose()
-            htmlExporter.Dispose()
+            pdfExporter.Dispose()
         End Try
         MessageBoxCust.Show(sfd.FileName & vbCrLf & "に保存しました。", "PDF Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -165,7 +158,7 @@ Public Class FrmActiveReport
     Private Sub PdfExportRenzoku()
         '保存ダイアログを表示
         Dim sfd As New SaveFileDialog
-        Dim htmlExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
+        Dim pdfExporter As New DataDynamics.ActiveReports.Export.Pdf.PdfExport
         Dim _rpt As rptRenzoku
         _rpt = report2
         Dim FileName As String = ""
@@ -181,7 +174,7 @@ Public Class FrmActiveReport
                 .FileName = FileName & "(" & DateTime.Now.Date.ToString("yyyyMMdd") & ")"
                 If .ShowDialog() = Windows.Forms.DialogResult.OK Then
                     'デフォルトの設定でエクスポートする
-                    htmlExporter.Export(_rpt.Document, .FileName)
+                    pdfExporter.Export(_rpt.Document, .FileName)
                 Else
                     Exit Sub
                 End If
@@ -192,7 +185,7 @@ Public Class FrmActiveReport
         Finally
             sfd.Dispose()
             _rpt.Dispose()
-            htmlExporter.Dispose()
+            pdfExporter.Dispose()
         End Try
         MessageBoxCust.Show(sfd.FileName & vbCrLf & "に保存しました。", "PDF Export", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub

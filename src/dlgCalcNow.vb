@@ -1,7 +1,7 @@
 Public Class dlgCalcNow
 
     Private _istFrmOwner As Form
-    Private Shared _IstDlgWait As dlgCalcNow
+    Private Shared _IstDlgCalcNow As dlgCalcNow
 
     Public Sub New(ByVal owner As Form)
 
@@ -10,20 +10,20 @@ Public Class dlgCalcNow
 
         ' InitializeComponent() 呼び出しの後で初期化を追加します。
         _istFrmOwner = owner
-        ' IstDialogWait exposes the most recently created dialog until it is disposed, then
+        ' IstDlgCalcNow exposes the most recently created dialog until it is disposed, then
         ' returns Nothing.
-        _IstDlgWait = Me
+        _IstDlgCalcNow = Me
         Me.TopMost = True
     End Sub
 
-    Public Shared ReadOnly Property IstDialogWait() As dlgCalcNow
+    Public Shared ReadOnly Property IstDlgCalcNow() As dlgCalcNow
         Get
-            Return _IstDlgWait
+            Return _IstDlgCalcNow
         End Get
     End Property
 
     Private Sub dlgCalcNow_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
-        If _IstDlgWait Is Me Then _IstDlgWait = Nothing
+        If _IstDlgCalcNow Is Me Then _IstDlgCalcNow = Nothing
     End Sub
 
     ''' <summary>

@@ -15,13 +15,13 @@ Partial Public Class rptRenzoku
             DenryokuSize.Text = dtSelectPowerLine.Rows(0).Item("サイズ").ToString
 
             ' The elastic modulus is scaled by 10^-3, so 21000 prints as "21.00".
-            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_CGS"))) * 10 ^ -3, "#0.00").ToString
+            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_CGS"))) * 10 ^ -3, "#0.00")
             ' The expansion coefficient is scaled by 10^6, so 0.0000193 prints as "19.30".
-            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 10 ^ +6, "##0.00").ToString
-            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000").ToString
-            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00").ToString
-            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000").ToString
-            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_CGS")), "#######").ToString
+            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 10 ^ +6, "##0.00")
+            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000")
+            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00")
+            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000")
+            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_CGS")), "#######")
 
             T_Size.Text = "[mm  ]"
             T_Dansei.Text = "[kgf/mm  ]"
@@ -32,7 +32,7 @@ Partial Public Class rptRenzoku
             T_Tyouryoku.Text = "[kgf]"
 
             ' Tmax is passed to Format without CDec, unlike the SI branch.
-            Tmax.Text = Format(dtCal.Rows(0).Item("Ｔmax"), "####0").ToString
+            Tmax.Text = Format(dtCal.Rows(0).Item("Ｔmax"), "####0")
 
             ' A positive temperature gets a leading "+". Zero and negative values print unchanged.
             ' The same rule applies to every temperature field below.
@@ -42,7 +42,7 @@ Partial Public Class rptRenzoku
                 KouonkiOndo.Text = dtCal.Rows(0).Item("高温季(温度)").ToString
             End If
 
-            KouonkiFuuatsu.Text = Format(kouFuatu, "##0").ToString
+            KouonkiFuuatsu.Text = Format(kouFuatu, "##0")
 
             If CDec(dtCal.Rows(0).Item("低温季(温度)")) > 0 Then
                 TeionkiOndo.Text = "+" + dtCal.Rows(0).Item("低温季(温度)").ToString
@@ -50,7 +50,7 @@ Partial Public Class rptRenzoku
                 TeionkiOndo.Text = dtCal.Rows(0).Item("低温季(温度)").ToString
             End If
 
-            TeionkiFuatsu.Text = Format(teiFuatu, "##0").ToString
+            TeionkiFuatsu.Text = Format(teiFuatu, "##0")
             CyakuhyouFukasa.Text = dtCal.Rows(0).Item("着氷雪厚さ(設計)").ToString
             T_Tmax.Text = "[kgf]"
             T_KouonkiOndo.Text = "[℃]"
@@ -79,18 +79,18 @@ Partial Public Class rptRenzoku
             T_OndoStep.Text = "[℃]"
             T_Fusoku.Text = "[m/sec]"
             T_KeisanTyakuhyou.Text = "[mm]"
-            TaniJyuryo.Text = Format(CDec(dtCal.Rows(0).Item("DEL1")), "#0.000").ToString
-            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(0).Item("F1")), "#0.0000").ToString
+            TaniJyuryo.Text = Format(CDec(dtCal.Rows(0).Item("DEL1")), "#0.000")
+            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(0).Item("F1")), "#0.0000")
             T_Tanijyuryo.Text = "[kg/m・mm  ]"
             T_TaniTyouryoku.Text = "[kgf/mm  ]"
-            KouonkiQh.Text = Format(CDec(dtCal.Rows(0).Item("QH")), "#0.0000").ToString
-            TeionkiQl.Text = Format(CDec(dtCal.Rows(0).Item("QL")), "#0.0000").ToString
-            FukaQk.Text = Format(CDec(dtCal.Rows(0).Item("QK")), "#0.0000").ToString
-            RinkaiSC.Text = Format(CDec(dtCal.Rows(0).Item("Sc")), "###0.0").ToString
-            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC1")), "#0.0").ToString)
-            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC2")), "#0.0").ToString)
-            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(0).Item("TEC1")), "######0").ToString
-            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(0).Item("TEC2")), "######0").ToString
+            KouonkiQh.Text = Format(CDec(dtCal.Rows(0).Item("QH")), "#0.0000")
+            TeionkiQl.Text = Format(CDec(dtCal.Rows(0).Item("QL")), "#0.0000")
+            FukaQk.Text = Format(CDec(dtCal.Rows(0).Item("QK")), "#0.0000")
+            RinkaiSC.Text = Format(CDec(dtCal.Rows(0).Item("Sc")), "###0.0")
+            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC1")), "#0.0"))
+            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC2")), "#0.0"))
+            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(0).Item("TEC1")), "######0")
+            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(0).Item("TEC2")), "######0")
             T_RinkaiSC.Text = "[ m ]"
             T_KouonkiOndo1.Text = "[ ℃]"
             T_TeionkiOndo2.Text = "[ ℃]"
@@ -104,12 +104,12 @@ Partial Public Class rptRenzoku
             DenryokuSyubetsu.Text = dtSelectPowerLine.Rows(0).Item("種別").ToString
             DenryokuSize.Text = dtSelectPowerLine.Rows(0).Item("サイズ").ToString
 
-            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_SI"))) * 10 ^ -3, "#0.00").ToString
-            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 10 ^ +6, "##0.00").ToString
-            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000").ToString
-            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00").ToString
-            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000").ToString
-            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_SI")), "####0.000").ToString
+            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_SI"))) * 10 ^ -3, "#0.00")
+            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 10 ^ +6, "##0.00")
+            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000")
+            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00")
+            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000")
+            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_SI")), "####0.000")
 
             T_Size.Text = "[mm  ]"
             T_Dansei.Text = "[kN/mm  ]"
@@ -125,7 +125,7 @@ Partial Public Class rptRenzoku
 
             ' The row 1 value is divided by 1000 to match the kN label, so 12340 prints as
             ' "12.34".
-            Tmax.Text = Format(CDec(dtCal.Rows(1).Item("Ｔmax")) / 1000, "###0.00").ToString
+            Tmax.Text = Format(CDec(dtCal.Rows(1).Item("Ｔmax")) / 1000, "###0.00")
 
             If CDec(dtCal.Rows(1).Item("高温季(温度)")) > 0 Then
                 KouonkiOndo.Text = "+" + dtCal.Rows(1).Item("高温季(温度)").ToString
@@ -134,7 +134,7 @@ Partial Public Class rptRenzoku
             End If
 
             ' The SI wind pressure keeps two decimals, while CGS rounds it to a whole number.
-            KouonkiFuuatsu.Text = Format(kouFuatu, "#0.00").ToString
+            KouonkiFuuatsu.Text = Format(kouFuatu, "#0.00")
 
             If CDec(dtCal.Rows(1).Item("低温季(温度)")) > 0 Then
                 TeionkiOndo.Text = "+" + dtCal.Rows(1).Item("低温季(温度)").ToString
@@ -142,7 +142,7 @@ Partial Public Class rptRenzoku
                 TeionkiOndo.Text = dtCal.Rows(1).Item("低温季(温度)").ToString
             End If
 
-            TeionkiFuatsu.Text = Format(teiFuatu, "#0.00").ToString
+            TeionkiFuatsu.Text = Format(teiFuatu, "#0.00")
             CyakuhyouFukasa.Text = dtCal.Rows(1).Item("着氷雪厚さ(設計)").ToString
             T_Tmax.Text = "[kN]"
             T_KouonkiOndo.Text = "[℃]"
@@ -173,22 +173,22 @@ Partial Public Class rptRenzoku
             T_KeisanTyakuhyou.Text = "[mm]"
             ' Dividing by 9.80665 brings the row 1 value back to the kg/m·mm label, so 0.0196133
             ' prints as "0.002".
-            TaniJyuryo.Text = Format(CDec(dtCal.Rows(1).Item("DEL1")) / 9.80665D, "#0.000").ToString '単位長.重量[kg/m・mm]
+            TaniJyuryo.Text = Format(CDec(dtCal.Rows(1).Item("DEL1")) / 9.80665D, "#0.000") '単位長.重量[kg/m・mm]
             ' The value is divided by 1000 for the kN/mm label and shown with six decimals,
             ' against four decimals in CGS.
-            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(1).Item("F1")) / 1000, "##0.000000").ToString
+            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(1).Item("F1")) / 1000, "##0.000000")
             T_Tanijyuryo.Text = "[kg/m・mm  ]"
             T_TaniTyouryoku.Text = "[kN/mm  ]"
-            KouonkiQh.Text = Format(CDec(dtCal.Rows(1).Item("QH")), "#0.0000").ToString
-            TeionkiQl.Text = Format(CDec(dtCal.Rows(1).Item("QL")), "#0.0000").ToString
-            FukaQk.Text = Format(CDec(dtCal.Rows(1).Item("QK")), "#0.0000").ToString()
-            RinkaiSC.Text = Format(CDec(dtCal.Rows(1).Item("Sc")), "###0.0").ToString
-            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC1")), "#0.0").ToString)
-            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC2")), "#0.0").ToString)
+            KouonkiQh.Text = Format(CDec(dtCal.Rows(1).Item("QH")), "#0.0000")
+            TeionkiQl.Text = Format(CDec(dtCal.Rows(1).Item("QL")), "#0.0000")
+            FukaQk.Text = Format(CDec(dtCal.Rows(1).Item("QK")), "#0.0000")
+            RinkaiSC.Text = Format(CDec(dtCal.Rows(1).Item("Sc")), "###0.0")
+            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC1")), "#0.0"))
+            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC2")), "#0.0"))
             ' The critical-span tensions are divided by 1000 here as well, so 45670 prints as
             ' "45.67" kN.
-            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(1).Item("TEC1")) / 1000, "###0.00").ToString
-            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(1).Item("TEC2")) / 1000, "###0.00").ToString
+            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(1).Item("TEC1")) / 1000, "###0.00")
+            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(1).Item("TEC2")) / 1000, "###0.00")
             T_RinkaiSC.Text = "[ m ]"
             T_KouonkiOndo1.Text = "[ ℃]"
             T_TeionkiOndo2.Text = "[ ℃]"
@@ -205,8 +205,7 @@ Partial Public Class rptRenzoku
     Private Sub GroupFooter1_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles GroupFooter1.Format
 
         ' A new subreport instance is created every time the footer formats.
-        Dim rpt As New rptSubRenzoku
-        SubReport1.Report = rpt
+        SubReport1.Report = New rptSubRenzoku
 
     End Sub
 
@@ -232,9 +231,9 @@ Partial Public Class rptRenzoku
         RenH.Text = "   H[m]   ："                      '高差
 
         If ((cnt * 10) + 1) <= TK Then
-            NO1.Text = NO(cnt * 10 + 1).ToString
+            NO1.Text = NO(cnt * 10 + 1)
             ' SUS becomes 懸垂 and STR becomes 耐張. Any other code passes through unchanged.
-            TKS1.Text = TKS_NAME(cnt * 10 + 1).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
+            TKS1.Text = TKS_NAME(cnt * 10 + 1).Replace("SUS", "懸垂").Replace("STR", "耐張")
             ' The very first tower has no span or height difference before it, so it prints "-".
             ' The first slot of later records still shows real values.
             If cnt = 0 Then
@@ -242,7 +241,7 @@ Partial Public Class rptRenzoku
             Else
                 ' The span shown beside tower i is S_cgs(i - 1). From the second record on, slot 1
                 ' shows S_cgs(cnt*10).
-                S1.Text = Format(S_cgs(cnt * 10 + 1 - 1), "####0.0").ToString
+                S1.Text = Format(S_cgs(cnt * 10 + 1 - 1), "####0.0")
             End If
             If cnt = 0 Then
                 H1.Text = "-"
@@ -263,9 +262,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 2) <= TK Then
-            NO2.Text = NO(cnt * 10 + 2).ToString
-            TKS2.Text = TKS_NAME(cnt * 10 + 2).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S2.Text = Format(S_cgs(cnt * 10 + 2 - 1), "####0.0").ToString
+            NO2.Text = NO(cnt * 10 + 2)
+            TKS2.Text = TKS_NAME(cnt * 10 + 2).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S2.Text = Format(S_cgs(cnt * 10 + 2 - 1), "####0.0")
             If H(cnt * 10 + 2) > 0 Then
                 H2.Text = "+" + H(cnt * 10 + 2).ToString '高差
             Else
@@ -279,9 +278,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 3) <= TK Then
-            NO3.Text = NO(cnt * 10 + 3).ToString
-            TKS3.Text = TKS_NAME(cnt * 10 + 3).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S3.Text = Format(S_cgs(cnt * 10 + 3 - 1), "####0.0").ToString
+            NO3.Text = NO(cnt * 10 + 3)
+            TKS3.Text = TKS_NAME(cnt * 10 + 3).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S3.Text = Format(S_cgs(cnt * 10 + 3 - 1), "####0.0")
             If H(cnt * 10 + 3) > 0 Then
                 H3.Text = "+" + H(cnt * 10 + 3).ToString '高差
             Else
@@ -295,9 +294,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 4) <= TK Then
-            NO4.Text = NO(cnt * 10 + 4).ToString
-            TKS4.Text = TKS_NAME(cnt * 10 + 4).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S4.Text = Format(S_cgs(cnt * 10 + 4 - 1), "####0.0").ToString
+            NO4.Text = NO(cnt * 10 + 4)
+            TKS4.Text = TKS_NAME(cnt * 10 + 4).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S4.Text = Format(S_cgs(cnt * 10 + 4 - 1), "####0.0")
             If H(cnt * 10 + 4) > 0 Then
                 H4.Text = "+" + H(cnt * 10 + 4).ToString '高差
             Else
@@ -311,9 +310,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 5) <= TK Then
-            NO5.Text = NO(cnt * 10 + 5).ToString
-            TKS5.Text = TKS_NAME(cnt * 10 + 5).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S5.Text = Format(S_cgs(cnt * 10 + 5 - 1), "####0.0").ToString
+            NO5.Text = NO(cnt * 10 + 5)
+            TKS5.Text = TKS_NAME(cnt * 10 + 5).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S5.Text = Format(S_cgs(cnt * 10 + 5 - 1), "####0.0")
             If H(cnt * 10 + 5) > 0 Then
                 H5.Text = "+" + H(cnt * 10 + 5).ToString '高差
             Else
@@ -327,9 +326,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 6) <= TK Then
-            NO6.Text = NO(cnt * 10 + 6).ToString
-            TKS6.Text = TKS_NAME(cnt * 10 + 6).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S6.Text = Format(S_cgs(cnt * 10 + 6 - 1), "####0.0").ToString
+            NO6.Text = NO(cnt * 10 + 6)
+            TKS6.Text = TKS_NAME(cnt * 10 + 6).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S6.Text = Format(S_cgs(cnt * 10 + 6 - 1), "####0.0")
             If H(cnt * 10 + 6) > 0 Then
                 H6.Text = "+" + H(cnt * 10 + 6).ToString '高差
             Else
@@ -343,9 +342,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 7) <= TK Then
-            NO7.Text = NO(cnt * 10 + 7).ToString
-            TKS7.Text = TKS_NAME(cnt * 10 + 7).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S7.Text = Format(S_cgs(cnt * 10 + 7 - 1), "####0.0").ToString
+            NO7.Text = NO(cnt * 10 + 7)
+            TKS7.Text = TKS_NAME(cnt * 10 + 7).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S7.Text = Format(S_cgs(cnt * 10 + 7 - 1), "####0.0")
             If H(cnt * 10 + 7) > 0 Then
                 H7.Text = "+" + H(cnt * 10 + 7).ToString '高差
             Else
@@ -359,9 +358,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 8) <= TK Then
-            NO8.Text = NO(cnt * 10 + 8).ToString
-            TKS8.Text = TKS_NAME(cnt * 10 + 8).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S8.Text = Format(S_cgs(cnt * 10 + 8 - 1), "####0.0").ToString
+            NO8.Text = NO(cnt * 10 + 8)
+            TKS8.Text = TKS_NAME(cnt * 10 + 8).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S8.Text = Format(S_cgs(cnt * 10 + 8 - 1), "####0.0")
             If H(cnt * 10 + 8) > 0 Then
                 H8.Text = "+" + H(cnt * 10 + 8).ToString '高差
             Else
@@ -375,9 +374,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 9) <= TK Then
-            NO9.Text = NO(cnt * 10 + 9).ToString
-            TKS9.Text = TKS_NAME(cnt * 10 + 9).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S9.Text = Format(S_cgs(cnt * 10 + 9 - 1), "####0.0").ToString
+            NO9.Text = NO(cnt * 10 + 9)
+            TKS9.Text = TKS_NAME(cnt * 10 + 9).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S9.Text = Format(S_cgs(cnt * 10 + 9 - 1), "####0.0")
             If H(cnt * 10 + 9) > 0 Then
                 H9.Text = "+" + H(cnt * 10 + 9).ToString '高差
             Else
@@ -391,9 +390,9 @@ Partial Public Class rptRenzoku
         End If
 
         If ((cnt * 10) + 10) <= TK Then
-            NO10.Text = NO(cnt * 10 + 10).ToString
-            TKS10.Text = TKS_NAME(cnt * 10 + 10).ToString.Replace("SUS", "懸垂").Replace("STR", "耐張")
-            S10.Text = Format(S_cgs(cnt * 10 + 10 - 1), "####0.0").ToString
+            NO10.Text = NO(cnt * 10 + 10)
+            TKS10.Text = TKS_NAME(cnt * 10 + 10).Replace("SUS", "懸垂").Replace("STR", "耐張")
+            S10.Text = Format(S_cgs(cnt * 10 + 10 - 1), "####0.0")
             If H(cnt * 10 + 10) > 0 Then
                 H10.Text = "+" + H(cnt * 10 + 10).ToString '高差
             Else
@@ -440,7 +439,7 @@ Partial Public Class rptRenzoku
     '------------------------------
     ' ページ開始
     '------------------------------
-    Private Sub ActiveRptResult_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.PageStart
+    Private Sub rptRenzoku_PageStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.PageStart
         ' The wait dialog is only created on page 1, yet NowCount runs on every page. m_nowPage
         ' must therefore be 1 when printing starts, or m_waitDlg is still Nothing here.
         If m_nowPage = 1 Then
@@ -455,7 +454,7 @@ Partial Public Class rptRenzoku
     '------------------------------
     ' ページ終了
     '------------------------------
-    Private Sub ActiveRptResult_PageEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.PageEnd
+    Private Sub rptRenzoku_PageEnd(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.PageEnd
         ' The dialog closes on the page whose number equals PAGE_NUM. If PAGE_NUM is larger than
         ' the real page count, the dialog stays open until ReportEnd.
         If m_nowPage = PAGE_NUM Then
@@ -478,10 +477,7 @@ Partial Public Class rptRenzoku
         cultureInfo.DateTimeFormat.Calendar = New System.Globalization.JapaneseCalendar()
 
         ' 日本の元号を使用した和暦を書式化する
-        Dim sDateTime As String
-        sDateTime = DateTime.Now.ToString("ggyy年M月d日", cultureInfo)
-
-        Return sDateTime
+        Return DateTime.Now.ToString("ggyy年M月d日", cultureInfo)
 
     End Function
 

@@ -2,10 +2,6 @@
 Partial Public Class rptRenzoku
     Inherits DataDynamics.ActiveReports.ActiveReport3
 
-    ''' <summary>
-    ''' Private, unlike the other controls, so code outside this class cannot reach the detail
-    ''' section directly.
-    ''' </summary>
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
     Friend WithEvents TeionkiFuatsu As DataDynamics.ActiveReports.Label
     Friend WithEvents CyakuhyouFukasa As DataDynamics.ActiveReports.Label
@@ -86,23 +82,10 @@ Partial Public Class rptRenzoku
 
 #Region " Windows フォーム デザイナで生成されたコード "
 
-    ''' <summary>
-    ''' Held at class level, so the count carries over between event calls for the whole report run
-    ''' and goes back to 0 only when a new instance is built.
-    ''' </summary>
     Private cnt As Int32 = 0
-    ''' <summary>
-    ''' Starts at 1, not 0 like cnt. As a field it keeps its last value if the same report instance
-    ''' is run again.
-    ''' </summary>
     Private i As Int32 = 1
 
-    ''' <summary>
-    ''' Overloads is required because the base class also has a Dispose with no parameters. The
-    ''' disposing flag is passed on unchanged.
-    ''' </summary>
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' Without this call the base report would not release what it holds when disposed.
         MyBase.Dispose(disposing)
     End Sub
 
@@ -118,31 +101,16 @@ Partial Public Class rptRenzoku
 
 #Region " プロパティー "
 
-    ''' <summary>
-    ''' Page counting starts at 1. Like the other counters, it is reset only by constructing a new
-    ''' report.
-    ''' </summary>
     Private m_nowPage As Integer = 1
 
-    ''' <summary>
-    ''' Const, so it is fixed when compiled and cannot be changed while the report runs.
-    ''' </summary>
     Private Const PAGE_NUM As Integer = 100
 
-    ''' <summary>
-    ''' The report name is kept as a Const, so editing the text changes it everywhere this class
-    ''' uses it.
-    ''' </summary>
     Private Const RPT_NAME As String = "架線張力の検討"
 
 #End Region
 
 #Region "納品書エンジンプロパティー"
 
-    ''' <summary>
-    ''' Starts as Nothing, not as an empty string, until something assigns it, so any code reading
-    ''' it must allow for Nothing.
-    ''' </summary>
     Private result As String
 
 #End Region

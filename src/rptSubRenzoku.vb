@@ -33,13 +33,13 @@ Partial Public Class rptSubRenzoku
 
         '径間見出し
         Keikan_NO.Text = "*  *  " & NOtoNO(a)
-        Keikan_S.Text = "S = " & Format(S_cgs(a), "####0.0").ToString & " [m]"
+        Keikan_S.Text = "S = " & Format(S_cgs(a), "####0.0") & " [m]"
         If H(a + 1) > 0 Then
             Keikan_H.Text = "H = +" & H(a + 1).ToString & " [m]"
         Else
             Keikan_H.Text = "H = " & H(a + 1).ToString & " [m]"
         End If
-        Keikan_SR.Text = "SR = " & Format(SR(a), "####0.0").ToString & " [m]  *  *"
+        Keikan_SR.Text = "SR = " & Format(SR(a), "####0.0") & " [m]  *  *"
 
         '温度の数 (RenOndo(1..n))
         Dim ondoKai As Integer = 0
@@ -60,12 +60,12 @@ Partial Public Class rptSubRenzoku
                     tLbl(n - 1).Text = RenOndo(n).ToString
                 End If
                 If FrmMain.rdoPrintCGS.Checked = True Then
-                    tyLbl(n - 1).Text = Format(T_cgs(a, n), "####0.0").ToString
+                    tyLbl(n - 1).Text = Format(T_cgs(a, n), "####0.0")
                 Else
-                    tyLbl(n - 1).Text = Format(T_cgs(a, n) / 1000, "###0.000").ToString
+                    tyLbl(n - 1).Text = Format(T_cgs(a, n) / 1000, "###0.000")
                 End If
-                dLbl(n - 1).Text = Format(D_cgs(a, n), "##0.00").ToString
-                lLbl(n - 1).Text = Format(L(a, n), "###0.00").ToString
+                dLbl(n - 1).Text = Format(D_cgs(a, n), "##0.00")
+                lLbl(n - 1).Text = Format(L(a, n), "###0.00")
             Else
                 tLbl(n - 1).Text = ""
                 tyLbl(n - 1).Text = ""

@@ -58,13 +58,13 @@ Partial Public Class rptTandoku
             If FrmMain.rdoPrintCGS.Checked = True Then
                 ' CGS tension is shown with one decimal, so 1234.56 prints as "1234.6". Sag is
                 ' shown with two decimals, so 3.456 prints as "3.46".
-                ty1.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d1.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty1.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d1.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
                 ' SI tension is divided by 1000 and shown with three decimals, so 12345 prints as
                 ' "12.345".
-                ty1.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d1.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty1.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d1.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -77,11 +77,11 @@ Partial Public Class rptTandoku
                 t2.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty2.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d2.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty2.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d2.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty2.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d2.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty2.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d2.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -94,11 +94,11 @@ Partial Public Class rptTandoku
                 t3.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty3.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d3.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty3.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d3.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty3.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d3.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty3.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d3.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -111,11 +111,11 @@ Partial Public Class rptTandoku
                 t4.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty4.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d4.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty4.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d4.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty4.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d4.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty4.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d4.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -128,11 +128,11 @@ Partial Public Class rptTandoku
                 t5.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty5.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d5.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty5.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d5.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty5.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d5.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty5.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d5.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -145,11 +145,11 @@ Partial Public Class rptTandoku
                 t6.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty6.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d6.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty6.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d6.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty6.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d6.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty6.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d6.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -162,11 +162,11 @@ Partial Public Class rptTandoku
                 t7.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty7.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d7.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty7.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d7.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty7.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d7.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty7.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d7.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -179,11 +179,11 @@ Partial Public Class rptTandoku
                 t8.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty8.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d8.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty8.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d8.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty8.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d8.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty8.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d8.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -196,11 +196,11 @@ Partial Public Class rptTandoku
                 t9.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty9.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d9.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty9.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d9.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty9.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d9.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty9.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d9.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 
@@ -213,11 +213,11 @@ Partial Public Class rptTandoku
                 t10.Text = Ondo(cnt1).ToString
             End If
             If FrmMain.rdoPrintCGS.Checked = True Then
-                ty10.Text = Format(T_cgs(j, cnt1), "####0.0").ToString
-                d10.Text = Format(D_cgs(j, cnt1), "##0.00").ToString
+                ty10.Text = Format(T_cgs(j, cnt1), "####0.0")
+                d10.Text = Format(D_cgs(j, cnt1), "##0.00")
             Else
-                ty10.Text = Format(T_si(j, cnt1) / 1000, "###0.000").ToString
-                d10.Text = Format(D_si(j, cnt1), "##0.00").ToString
+                ty10.Text = Format(T_si(j, cnt1) / 1000, "###0.000")
+                d10.Text = Format(D_si(j, cnt1), "##0.00")
             End If
         End If
 

@@ -12,16 +12,16 @@ Partial Public Class rptTandoku
 
             DenryokuSyubetsu.Text = dtSelectPowerLine.Rows(0).Item("種別").ToString
             DenryokuSize.Text = dtSelectPowerLine.Rows(0).Item("サイズ").ToString
-            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_CGS"))) * 0.001, "#0.00").ToString    ' Add @6　※[　箇所 @MOD 6-4] kgf/cm2→kgf/mm2 変換
+            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_CGS"))) * 0.001, "#0.00")    ' Add @6　※[　箇所 @MOD 6-4] kgf/cm2→kgf/mm2 変換
             ' The expansion coefficient is scaled by 1,000,000 for display. For example, 0.0000191
             ' shows as "19.10".
-            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 1000000, "##0.00").ToString
-            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000").ToString
-            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00").ToString
-            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000").ToString
+            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 1000000, "##0.00")
+            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000")
+            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00")
+            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000")
             ' This pattern has no decimal places, so the value is rounded to whole kgf. For
             ' example, 2865.4 shows as "2865".
-            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_CGS")), "#######").ToString
+            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_CGS")), "#######")
 
             T_Size.Text = "[mm  ]"
             T_Dansei.Text = "[kgf/mm  ]"
@@ -31,7 +31,7 @@ Partial Public Class rptTandoku
             T_Jyuuryou.Text = "[kg/m]"
             T_Tyouryoku.Text = "[kgf]"
 
-            Tmax.Text = Format(dtCal.Rows(0).Item("Ｔmax"), "####0").ToString
+            Tmax.Text = Format(dtCal.Rows(0).Item("Ｔmax"), "####0")
             ' Only positive values get an explicit "+". Negative values already carry "-", and
             ' zero is shown unsigned. The same rule applies to every temperature pair below.
             If CDec(dtCal.Rows(0).Item("高温季(温度)")) > 0 Then
@@ -39,13 +39,13 @@ Partial Public Class rptTandoku
             Else
                 KouonkiOndo.Text = dtCal.Rows(0).Item("高温季(温度)").ToString
             End If
-            KouonkiFuuatsu.Text = Format(dtCal.Rows(0).Item("高温季(風圧)"), "##0").ToString
+            KouonkiFuuatsu.Text = Format(dtCal.Rows(0).Item("高温季(風圧)"), "##0")
             If CDec(dtCal.Rows(0).Item("低温季(温度)")) > 0 Then
                 TeionkiOndo.Text = "+" & dtCal.Rows(0).Item("低温季(温度)").ToString
             Else
                 TeionkiOndo.Text = dtCal.Rows(0).Item("低温季(温度)").ToString
             End If
-            TeionkiFuatsu.Text = Format(dtCal.Rows(0).Item("低温季(風圧)"), "##0").ToString
+            TeionkiFuatsu.Text = Format(dtCal.Rows(0).Item("低温季(風圧)"), "##0")
             CyakuhyouFukasa.Text = dtCal.Rows(0).Item("着氷雪厚さ(設計)").ToString
 
             T_Tmax.Text = "[kgf]"
@@ -85,21 +85,21 @@ Partial Public Class rptTandoku
             T_Fusoku.Text = "[m/sec]"
             T_KeisanTyakuhyou.Text = "[mm]"
 
-            TaniJyuryo.Text = Format(CDec(dtCal.Rows(0).Item("DEL1")), "#0.000").ToString
-            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(0).Item("F1")), "#0.0000").ToString
+            TaniJyuryo.Text = Format(CDec(dtCal.Rows(0).Item("DEL1")), "#0.000")
+            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(0).Item("F1")), "#0.0000")
 
             T_Tanijyuryo.Text = "[kg/m・mm  ]"
             T_TaniTyouryoku.Text = "[kgf/mm  ]"
 
-            KouonkiQh.Text = Format(CDec(dtCal.Rows(0).Item("QH")), "#0.0000").ToString
-            TeionkiQl.Text = Format(CDec(dtCal.Rows(0).Item("QL")), "#0.0000").ToString
-            FukaQk.Text = Format(CDec(dtCal.Rows(0).Item("QK")), "#0.0000").ToString
-            RinkaiSC.Text = Format(CDec(dtCal.Rows(0).Item("Sc")), "###0.0").ToString
+            KouonkiQh.Text = Format(CDec(dtCal.Rows(0).Item("QH")), "#0.0000")
+            TeionkiQl.Text = Format(CDec(dtCal.Rows(0).Item("QL")), "#0.0000")
+            FukaQk.Text = Format(CDec(dtCal.Rows(0).Item("QK")), "#0.0000")
+            RinkaiSC.Text = Format(CDec(dtCal.Rows(0).Item("Sc")), "###0.0")
             ' TC1 and TC2 are rounded to one decimal before StringSignPlus receives the text.
-            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC1")), "#0.0").ToString)
-            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC2")), "#0.0").ToString)
-            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(0).Item("TEC1")), "######0").ToString
-            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(0).Item("TEC2")), "######0").ToString
+            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC1")), "#0.0"))
+            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(0).Item("TC2")), "#0.0"))
+            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(0).Item("TEC1")), "######0")
+            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(0).Item("TEC2")), "######0")
 
             T_RinkaiSC.Text = "[ m ]"
             T_KouonkiOndo1.Text = "[ ℃]"
@@ -116,14 +116,14 @@ Partial Public Class rptTandoku
             DenryokuSize.Text = dtSelectPowerLine.Rows(0).Item("サイズ").ToString
             ' The SI modulus uses the same ×0.001 scaling as the CGS branch, but it is read from
             ' the _SI column.
-            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_SI"))) * 0.001, "##0.00").ToString
-            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 1000000, "##0.00").ToString
-            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000").ToString
-            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00").ToString
-            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000").ToString
+            DenryokuDansei.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("弾性係数_SI"))) * 0.001, "##0.00")
+            DenryokuBoucyou.Text = Format(Convert.ToDouble(CDec(dtSelectPowerLine.Rows(0).Item("線膨張係数"))) * 1000000, "##0.00")
+            DenryokuDanmenseki.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("合計断面積")), "###0.000")
+            DenryokuCyokkei.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("直径")), "##0.00")
+            DenryokuJuuryou.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("重量")), "#0.00000")
             ' SI tension keeps three decimals, unlike the whole-number kgf value in the CGS
             ' branch.
-            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_SI")), "###0.000").ToString
+            DenryokuCyouryoku.Text = Format(CDec(dtSelectPowerLine.Rows(0).Item("張力_SI")), "###0.000")
 
             T_Size.Text = "[mm  ]"
             T_Dansei.Text = "[kN/mm  ]"
@@ -139,7 +139,7 @@ Partial Public Class rptTandoku
 
             ' The row-1 value is divided by 1000 and labelled kN. For example, 24500 shows as
             ' "24.50".
-            Tmax.Text = Format(CDec(dtCal.Rows(1).Item("Ｔmax")) / 1000, "##0.00").ToString
+            Tmax.Text = Format(CDec(dtCal.Rows(1).Item("Ｔmax")) / 1000, "##0.00")
 
             If CDec(dtCal.Rows(1).Item("高温季(温度)")) > 0 Then
                 KouonkiOndo.Text = "+" & dtCal.Rows(1).Item("高温季(温度)").ToString
@@ -148,13 +148,13 @@ Partial Public Class rptTandoku
             End If
             ' SI wind pressures come from kouFuatu and teiFuatu, not from dtCal columns as in the
             ' CGS branch.
-            KouonkiFuuatsu.Text = Format(kouFuatu, "##0.00").ToString
+            KouonkiFuuatsu.Text = Format(kouFuatu, "##0.00")
             If CDec(dtCal.Rows(1).Item("低温季(温度)")) > 0 Then
                 TeionkiOndo.Text = "+" & dtCal.Rows(1).Item("低温季(温度)").ToString
             Else
                 TeionkiOndo.Text = dtCal.Rows(1).Item("低温季(温度)").ToString
             End If
-            TeionkiFuatsu.Text = Format(teiFuatu, "##0.00").ToString
+            TeionkiFuatsu.Text = Format(teiFuatu, "##0.00")
             CyakuhyouFukasa.Text = dtCal.Rows(1).Item("着氷雪厚さ(設計)").ToString
 
             T_Tmax.Text = "[kN]"
@@ -195,11 +195,11 @@ Partial Public Class rptTandoku
             T_KeisanTyakuhyou.Text = "[mm]"
 
             '※[　箇所 @MOD 6-5]---------------------------------------------START
-            TaniJyuryo.Text = Format(CDec(dtCal.Rows(1).Item("DEL1")) / 9.80665D, "#0.000").ToString
+            TaniJyuryo.Text = Format(CDec(dtCal.Rows(1).Item("DEL1")) / 9.80665D, "#0.000")
             ' DEL1 on the line above is divided by standard gravity, 9.80665; for example, 0.02942
             ' gives "0.003". F1 is divided by 1000 and kept to six decimals so that small kN/mm²
             ' values stay visible.
-            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(1).Item("F1")) / 1000, "##0.000000").ToString
+            TaniTyouryoku.Text = Format(CDec(dtCal.Rows(1).Item("F1")) / 1000, "##0.000000")
             '単位重量[kgf/mm]→[kN/mm・m]
             '　(kgf/mm)　　(kg/mm)　　(N/mm)　　　(kN/mm)　　 (kN/m・mm)
             '----------- × ------ × --------- × ----------- = -----------
@@ -213,15 +213,15 @@ Partial Public Class rptTandoku
             T_Tanijyuryo.Text = "[kg/m・mm  ]"
             T_TaniTyouryoku.Text = "[kN/mm  ]"
 
-            KouonkiQh.Text = Format(CDec(dtCal.Rows(1).Item("QH")), "#0.0000").ToString
-            TeionkiQl.Text = Format(CDec(dtCal.Rows(1).Item("QL")), "#0.0000").ToString
-            FukaQk.Text = Format(CDec(dtCal.Rows(1).Item("QK")), "#0.0000").ToString
-            RinkaiSC.Text = Format(CDec(dtCal.Rows(1).Item("Sc")), "###0.0").ToString
-            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC1")), "#0.0").ToString)
-            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC2")), "#0.0").ToString)
+            KouonkiQh.Text = Format(CDec(dtCal.Rows(1).Item("QH")), "#0.0000")
+            TeionkiQl.Text = Format(CDec(dtCal.Rows(1).Item("QL")), "#0.0000")
+            FukaQk.Text = Format(CDec(dtCal.Rows(1).Item("QK")), "#0.0000")
+            RinkaiSC.Text = Format(CDec(dtCal.Rows(1).Item("Sc")), "###0.0")
+            KouonkiOndo1.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC1")), "#0.0"))
+            TeionkiOndo2.Text = MathSn.StringSignPlus(Format(CDec(dtCal.Rows(1).Item("TC2")), "#0.0"))
             ' Tension is divided by 1000 to give kN. For example, 18250 shows as "18.25".
-            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(1).Item("TEC1")) / 1000, "####0.00").ToString
-            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(1).Item("TEC2")) / 1000, "####0.00").ToString
+            KouonkiTyou1.Text = Format(CDec(dtCal.Rows(1).Item("TEC1")) / 1000, "####0.00")
+            TeionkiTyou2.Text = Format(CDec(dtCal.Rows(1).Item("TEC2")) / 1000, "####0.00")
 
             T_RinkaiSC.Text = "[ m ]"
             T_KouonkiOndo1.Text = "[ ℃]"
@@ -256,7 +256,7 @@ Partial Public Class rptTandoku
     End Sub
 
     'レポート開始時に実行
-    Private Sub ActiveRptResult_PageStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageStart
+    Private Sub rptTandoku_PageStart(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageStart
         ' The dialog is created only when m_nowPage is 1. The counter must be reset to 1 before
         ' each run; otherwise the update below works on whatever m_waitDlg already holds.
         If m_nowPage = 1 Then
@@ -271,7 +271,7 @@ Partial Public Class rptTandoku
     End Sub
 
     'レポート1ページ毎に実行
-    Private Sub ActiveRptResult_PageEnd(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageEnd
+    Private Sub rptTandoku_PageEnd(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PageEnd
         ' CloseDlg is called only on the page whose count equals PAGE_NUM. ReportEnd still closes
         ' the dialog if the page count differs.
         If m_nowPage = PAGE_NUM Then '終了
@@ -298,10 +298,7 @@ Partial Public Class rptTandoku
             New System.Globalization.JapaneseCalendar()
 
         '和暦　元号(漢字) + 年(数字).月(数字).日(数字)
-        Dim _dateJpn As String = _
-            System.DateTime.Now.ToString("ggyy年M月d日", _cultureJpn)
-
-        Return _dateJpn
+        Return System.DateTime.Now.ToString("ggyy年M月d日", _cultureJpn)
 
     End Function
 

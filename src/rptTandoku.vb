@@ -5,20 +5,11 @@ Imports DataDynamics.ActiveReports.Document
 Partial Public Class rptTandoku
     Inherits DataDynamics.ActiveReports.ActiveReport3
 
-    ''' <summary>
-    ''' Detail alone is Private, so code outside this class cannot reach it; the other controls are
-    ''' Friend and can be read or set from anywhere in the same assembly.
-    ''' </summary>
     Private WithEvents Detail As DataDynamics.ActiveReports.Detail
     Friend WithEvents Keikan_S As DataDynamics.ActiveReports.Label
     Friend WithEvents Label45 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label46 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label47 As DataDynamics.ActiveReports.Label
-    ''' <summary>
-    ''' The numbered labels t1 to t10, d1 to d10 and ty1 to ty10 are declared out of numeric order
-    ''' (8 before 7, 10 before 9), so any code that fills them by number must go by name and not by
-    ''' declaration order.
-    ''' </summary>
     Friend WithEvents t1 As DataDynamics.ActiveReports.Label
     Friend WithEvents t2 As DataDynamics.ActiveReports.Label
     Friend WithEvents t3 As DataDynamics.ActiveReports.Label
@@ -49,10 +40,6 @@ Partial Public Class rptTandoku
     Friend WithEvents ty7 As DataDynamics.ActiveReports.Label
     Friend WithEvents ty10 As DataDynamics.ActiveReports.Label
     Friend WithEvents ty9 As DataDynamics.ActiveReports.Label
-    ''' <summary>
-    ''' WithEvents lets methods with a Handles clause for these sections attach when the field is
-    ''' assigned and detach when it is replaced or cleared.
-    ''' </summary>
     Friend WithEvents GroupHeader1 As DataDynamics.ActiveReports.GroupHeader
     Friend WithEvents GroupFooter1 As DataDynamics.ActiveReports.GroupFooter
     Friend WithEvents Tyuusyaku As DataDynamics.ActiveReports.Label
@@ -197,10 +184,6 @@ Partial Public Class rptTandoku
     Friend WithEvents Label76 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label81 As DataDynamics.ActiveReports.Label
     Friend WithEvents Label2 As DataDynamics.ActiveReports.Label
-    ''' <summary>
-    ''' Every control field here is declared without New, so it is Nothing until it is assigned;
-    ''' reading one before InitializeComponent has run throws NullReferenceException.
-    ''' </summary>
     Friend WithEvents PageHeader1 As DataDynamics.ActiveReports.PageHeader
     Friend WithEvents PageFooter1 As DataDynamics.ActiveReports.PageFooter
     Friend WithEvents txtPageNo As DataDynamics.ActiveReports.TextBox
@@ -212,52 +195,21 @@ Partial Public Class rptTandoku
     Friend WithEvents Line9 As DataDynamics.ActiveReports.Line
 
 #Region "メンバー定数"
-    ''' <summary>
-    ''' These are instance fields, not constants, so each new report starts again from these values;
-    ''' a report object reused for a second run keeps whatever the first run left.
-    ''' </summary>
     Private j As Integer = 0
-    ''' <summary>
-    ''' cnt1 and _fetchCount start at 1, not 0, so any count or index built on them is one-based
-    ''' unless it is adjusted.
-    ''' </summary>
     Private cnt1 As Integer = 1
-    ''' <summary>
-    ''' ONDOKAI and KAZ have no initializer and start at 0 until something assigns them.
-    ''' </summary>
     Private ONDOKAI As Integer
     Private KAZ As Integer
     Private _fetchCount As Integer = 1
 
-    ''' <summary>
-    ''' m_waitDlg starts as Nothing, so every use must either assign it first or check it for
-    ''' Nothing.
-    ''' </summary>
     Private m_waitDlg As dlgWait        ' Dialog
     Private m_nowPage As Integer = 1    ' Loop上のPage数
-    ''' <summary>
-    ''' Const values are fixed at compile time, so changing this one takes effect only after a
-    ''' rebuild.
-    ''' </summary>
     Private Const PAGE_NUM As Integer = 100
 
-    ''' <summary>
-    ''' The report title is kept in one constant so that every place that shows it prints the same
-    ''' text.
-    ''' </summary>
     Private Const RPT_NAME As String = "架線張力の検討"
 
-    ''' <summary>
-    ''' result starts as Nothing, not as an empty string, so code that reads it must treat Nothing
-    ''' as a possible value.
-    ''' </summary>
     Private result As String
 #End Region
 
-    ''' <summary>
-    ''' MyBase.New must stay the first statement; the control fields can only be used once
-    ''' InitializeComponent has returned, so any setup added here belongs after that call.
-    ''' </summary>
     Public Sub New()
         MyBase.New()
         InitializeComponent()
@@ -265,8 +217,6 @@ Partial Public Class rptTandoku
 
     'フォームがコンポーネントの一覧をクリーンアップするために dispose をオーバーライドします。
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The disposing flag is passed on unchanged, so the base class decides what gets released.
-        ' Any resource this class adds itself would have to be released here, before this call.
         MyBase.Dispose(disposing)
     End Sub
 
