@@ -25,15 +25,9 @@ Public Class ClsCH
 
 
     Public Const PLCDATA_DIR As String = "C:/PLCData/"
-    ''' <summary>
-    ''' These are file names only, with no directory part.
-    ''' </summary>
     Public Const KINSEN_MDBNAME As String = "KinsenSekou.mdb"
     Public Const POWERLINE_MDBNAME As String = "PowerLine.mdb"
 
-    ''' <summary>
-    ''' These are display texts for the two unit systems, SI in kN and CGS in kgf.
-    ''' </summary>
     Public Const TANI_SI As String = "SI単位系 [ kN ]"
     Public Const TANI_CGS As String = "CGS単位系 [ kgf ]"
 
@@ -52,9 +46,6 @@ Public Class ClsCH
     Public Const PL_DT_CN_SIZE As String = "サイズ"
     '弾性係数
     Public Const PL_DT_CN_DANSEIKEISUU_SI As String = "弾性係数_SI"
-    ''' <summary>
-    ''' Unit-dependent values come as a _SI and _CGS pair, like the tension pair below.
-    ''' </summary>
     Public Const PL_DT_CN_DANSEIKEISUU_CGS As String = "弾性係数_CGS"
 
     '線膨張係数
@@ -218,7 +209,7 @@ Public Class ClsCH
     Public Const K03_T_KEIKAN2_PLCHIDO As String = "耐張径間2の電力線弛度"
 
     ''' <summary>
-    ''' Color cannot be a Const, so it is Shared ReadOnly; RGB 255, 251, 223 is a pale yellow.
+    ''' Background colour of read-only grid columns (pale yellow).
     ''' </summary>
     Public Shared ReadOnly readOnlyColor As Color = Color.FromArgb(255, 251, 223)
 

@@ -30,8 +30,7 @@ Public Class ClsDB
     ''' </summary>
     Public Shared ReadOnly Property DtKinsen() As DataTable
         Get
-            Dim cpyKinsen As DataTable = _dtKinsen.Copy
-            Return cpyKinsen
+            Return _dtKinsen.Copy
         End Get
     End Property
 
@@ -56,8 +55,7 @@ Public Class ClsDB
     Private Shared _dtPowerLine As New DataTable
     Public Shared ReadOnly Property DtPowerLine() As DataTable
         Get
-            Dim cpyPowerLine As DataTable = _dtPowerLine.Copy
-            Return cpyPowerLine
+            Return _dtPowerLine.Copy
         End Get
     End Property
 
@@ -92,7 +90,6 @@ Public Class ClsDB
             ElseIf ret = DialogResult.Yes Then
                 ' This path is relative to the current working directory, not to DirPath.
                 Dim backupMdbFilePath As String = "./backup/" & FileName
-                Dim dbMdbFilePath As String = FilePath
                 If Not System.IO.File.Exists(backupMdbFilePath) Then
                     MessageBoxCust.Show(ErrorMsg, _
                          ErrorMsgTitle, _
@@ -103,7 +100,7 @@ Public Class ClsDB
                     ' CreateDirectory does nothing if the folder exists. The copy needs it to be
                     ' present.
                     System.IO.Directory.CreateDirectory(PLCDataDirPath)
-                    System.IO.File.Copy(backupMdbFilePath, dbMdbFilePath)
+                    System.IO.File.Copy(backupMdbFilePath, FilePath)
                 End If
             End If
         End If

@@ -1,6 +1,6 @@
 ''' <summary>
-''' Settings are kept as entered text, with only the unit flag as Boolean. Serializable allows
-''' formatter-based saving.
+''' Settings are kept as entered text, with only the unit flag as Boolean. They are saved with
+''' BinaryFormatter to tandoku.dat / renzoku.dat, so the property names and order are stored data.
 ''' </summary>
 <Serializable()> _
 Public Class ClsFIO

@@ -17,9 +17,9 @@ Public Class TextBox_Cust
     End Enum
 
     ''' <summary>
-    ''' 0 is None, so a new box applies no filtering until the property is set.
+    ''' A new box applies no filtering until the property is set.
     ''' </summary>
-    Private _InputValueRegulation As Inputregulation_Type = 0
+    Private _InputValueRegulation As Inputregulation_Type = Inputregulation_Type.None
     ''' <summary>
     ''' 入力規制プロパティ。
     ''' </summary>
@@ -61,7 +61,7 @@ Public Class TextBox_Cust
     ''' again, with "", which OnTextChanged skips.
     ''' </summary>
     Private Sub RealNum()
-        Dim flg As Boolean = True
+        Dim isValid As Boolean = True
 
         Try
             ' A lone "-" is accepted so that a negative number can be typed sign first. A lone "."
@@ -70,26 +70,26 @@ Public Class TextBox_Cust
                 Dim tmp As Double = Double.Parse(Me.Text)
             End If
         Catch
-            flg = False
+            isValid = False
         End Try
 
-        If flg = False Then
+        If isValid = False Then
             MessageBoxCust.Show("入力形式が間違っています。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.Text = ""
             Exit Sub
         End If
     End Sub
     Private Sub RealNum_test()
-        Dim flg As Boolean = True
+        Dim isValid As Boolean = True
 
         If Me.Text <> "-" Then
             Dim tmp As Double
             If Double.TryParse(Me.Text, tmp) = False Then
-                flg = False
+                isValid = False
             End If
         End If
 
-        If flg = False Then
+        If isValid = False Then
             MessageBoxCust.Show("入力形式が間違っています。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.Text = ""
             Exit Sub
@@ -99,17 +99,17 @@ Public Class TextBox_Cust
     ''' Rejects a minus sign anywhere in the text, then requires the rest to parse as a Double.
     ''' </summary>
     Private Sub RealNumPlus()
-        Dim flg As Boolean = True
+        Dim isValid As Boolean = True
 
         Try
             If Me.Text.IndexOf("-") >= 0 Then Throw New Exception("正の実数以外が入力されています。")
 
             Dim tmp As Double = Double.Parse(Me.Text)
         Catch
-            flg = False
+            isValid = False
         End Try
 
-        If flg = False Then
+        If isValid = False Then
             MessageBoxCust.Show("入力形式が間違っています。", "入力エラー", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Me.Text = ""
             Exit Sub
@@ -164,13 +164,13 @@ Public Class TextBox_Cust
     ''' </summary>
     Protected Overrides Sub OnTextChanged(ByVal e As System.EventArgs)
         If Me.Text <> "" Then
-            If InputValueRegulation = CType(Inputregulation_Type.RealNumber, Inputregulation_Type) Then
+            If InputValueRegulation = Inputregulation_Type.RealNumber Then
                 RealNum()
-            ElseIf InputValueRegulation = CType(Inputregulation_Type.RealNumberPlus, Inputregulation_Type) Then
+            ElseIf InputValueRegulation = Inputregulation_Type.RealNumberPlus Then
                 RealNumPlus()
-            ElseIf InputValueRegulation = CType(Inputregulation_Type.IntNumber, Inputregulation_Type) Then
+            ElseIf InputValueRegulation = Inputregulation_Type.IntNumber Then
                 IntNum()
-            ElseIf InputValueRegulation = CType(Inputregulation_Type.IntNumberPlus, Inputregulation_Type) Then
+            ElseIf InputValueRegulation = Inputregulation_Type.IntNumberPlus Then
                 IntNumPlus()
             End If
         End If
@@ -225,13 +225,13 @@ Public Class TextBox_Cust
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
         If Char.IsControl(e.KeyChar) AndAlso (Control.ModifierKeys And Keys.Control) = Keys.Control Then
             ' Ctrl+C, Ctrl+V, Ctrl+X and Ctrl+Z reach the edit control as they are.
-        ElseIf InputValueRegulation = CType(Inputregulation_Type.RealNumber, Inputregulation_Type) Then
+        ElseIf InputValueRegulation = Inputregulation_Type.RealNumber Then
             Dbl(e)
-        ElseIf InputValueRegulation = CType(Inputregulation_Type.RealNumberPlus, Inputregulation_Type) Then
+        ElseIf InputValueRegulation = Inputregulation_Type.RealNumberPlus Then
             DblPlus(e)
-        ElseIf InputValueRegulation = CType(Inputregulation_Type.IntNumber, Inputregulation_Type) Then
+        ElseIf InputValueRegulation = Inputregulation_Type.IntNumber Then
             Int(e)
-        ElseIf InputValueRegulation = CType(Inputregulation_Type.IntNumberPlus, Inputregulation_Type) Then
+        ElseIf InputValueRegulation = Inputregulation_Type.IntNumberPlus Then
             IntPlus(e)
         End If
         MyBase.OnKeyPress(e)
