@@ -223,7 +223,7 @@ Namespace DataDynamics.ActiveReports
             RaiseEvent ReportEnd(Me, EventArgs.Empty)
         End Sub
 
-        ''' <summary>The font size of the style sheet's "Normal" rule (10pt if none).</summary>
+        ''' <summary>The style of the style sheet's "Normal" rule ("" if none).</summary>
         Friend Function NormalStyle() As String
             Dim rule As DDCssLib.StyleSheetRule = StyleSheet.FirstOrDefault(Function(r) r.Name = "Normal")
             Return If(rule Is Nothing, "", rule.Style)

@@ -211,8 +211,8 @@ Public Class CalculationTests
         Dim pdf As String = Path.Combine(WorkDir, "sheet.pdf")
         Dim pages As Integer = 0
         Dim saveDialog = New Func(Of Form, DialogResult)(Function(f)
-                                                             Dim name = f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("弛度張力計算結果("))
-                                                             name.Text = pdf
+                                                             Dim fileNameBox = f.Controls.OfType(Of ComboBox)().First(Function(c) c.Text.StartsWith("弛度張力計算結果("))
+                                                             fileNameBox.Text = pdf
                                                              f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save").PerformClick()
                                                              Return DialogResult.OK
                                                          End Function)

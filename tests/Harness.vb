@@ -113,8 +113,7 @@ Public Module Harness
                 Dialogs.Add(f.Text & "|" & If(fld Is Nothing, "", CStr(fld.GetValue(f))))
                 ' Answered from the message loop, not inside Tick, so that the timer still runs
                 ' for windows that the answer itself opens.
-                Dim target As Form = f
-                _ui.BeginInvoke(New MethodInvoker(Sub() target.DialogResult = answer(target)))
+                _ui.BeginInvoke(New MethodInvoker(Sub() f.DialogResult = answer(f)))
                 Exit Sub
             End If
         Next
