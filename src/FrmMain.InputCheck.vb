@@ -1,12 +1,8 @@
 Imports GasenJidoTyouryoku.ClsDB
-Imports GasenJidoTyouryoku.ClsCommon
-Imports GasenJidoTyouryoku.ClsCalc
 Imports GasenJidoTyouryoku.Module1
 Imports Gslsn08.Win.Forms
 Imports Gslsn08.Sys
 Imports System.Data.OleDb
-Imports ActiveReports.Viewer
-Imports ActiveReports
 
 Imports PLCMessage.Share
 Imports System.Drawing.Color

@@ -1,6 +1,5 @@
 Option Strict On
 
-Imports GasenJidoTyouryoku.GasenJidoTyouryokuCommon
 Imports Gslsn08.Sys.FIOsn
 Imports Gslsn08.Win.Forms
 Imports System.IO

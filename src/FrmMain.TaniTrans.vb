@@ -1,5 +1,3 @@
-Imports GasenJidoTyouryoku.KobetsuSekkeiData
-Imports GasenJidoTyouryoku.ToriatsukaiChyuuiTankai
 Partial Public Class FrmMain
     Inherits System.Windows.Forms.Form
 

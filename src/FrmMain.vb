@@ -1,20 +1,7 @@
 Imports System.Xml.Serialization
-Imports GasenJidoTyouryoku.ComFunc
 Imports GasenJidoTyouryoku.DB_Connect
-Imports GasenJidoTyouryoku.Struct
-Imports GasenJidoTyouryoku.EBaseCalculator.Particular
-Imports GasenJidoTyouryoku.EBaseStruct
-Imports GasenJidoTyouryoku.EBaseCalculator
-Imports GasenJidoTyouryoku.EBaseCalculator.EBaseSekkeiKeisan
-Imports GasenJidoTyouryoku.EBaseCalculator.EBaseKeikanKeisan
-Imports GasenJidoTyouryoku.EBaseCalculator.EBaseKouonKeisan
-Imports GasenJidoTyouryoku.EBaseCalculator.EBaseTeionKeisan
 Imports GasenJidoTyouryoku.FrmTaniCalc
 Imports Microsoft.VisualBasic.FileIO.FileSystem
-Imports dllNOUKA.FrmBase
-Imports ComFunc_ADV = dllNOUKA.ComFunc.ComFunc_ADV
-Imports ComFunc_BAS = dllNOUKA.ComFunc.ComFunc_BAS
-Imports GasenJidoTyouryoku.DMHideFunc
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class FrmMain
