@@ -117,12 +117,12 @@ Partial Public Class FrmMain
 
         'mdbフォルダチェック
         '緊線施工データ
-        If FileIsNotFound(MDBFOLDER_PASS, KINSEN_NAME) = False Then
+        If FileExistent(MDBFOLDER_PASS, KINSEN_NAME) = False Then
             Me.Close()
         End If
 
         '電力線データ
-        If FileIsNotFound(MDBFOLDER_PASS, POWERLINE) = False Then
+        If FileExistent(MDBFOLDER_PASS, POWERLINE) = False Then
             Me.Close()
         End If
 

@@ -702,7 +702,7 @@ Partial Public Class FrmMain
     ''' <param name="ErrorMsgTitle">エラーメッセージのタイトル</param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function CsvExistent(ByVal DirPath As String, _
+    Public Function MdbExistent(ByVal DirPath As String, _
                                     ByVal FileName As String, _
                                     ByVal ErrorMsg As String, _
                                     ByVal ErrorMsgTitle As String) As Boolean
@@ -774,12 +774,12 @@ Partial Public Class FrmMain
     ''' <param name="filePath"></param>
     ''' <returns></returns>
     ''' <remarks></remarks>
-    Public Function FileIsNotFound(ByVal filePath As String, ByVal fileName As String) As Boolean
+    Public Function FileExistent(ByVal filePath As String, ByVal fileName As String) As Boolean
         Dim ErrorMsg As String = "バックアップファイルが存在しない為復元できませんでした。" _
                                 & Environment.NewLine _
                                 & "アプリケーションを終了します。"
         Dim ErrorMsgTitle As String = "復元の失敗"
-        Return CsvExistent(filePath, fileName, ErrorMsg, ErrorMsgTitle)
+        Return MdbExistent(filePath, fileName, ErrorMsg, ErrorMsgTitle)
 
     End Function
 
